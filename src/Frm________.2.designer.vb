@@ -1,0 +1,66 @@
+Partial Class mFrmプリント範囲
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
+    Public WithEvents CntHP As cntHaedPanel.cntHeadPanel
+
+    Public WithEvents txt店舗From As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt日付From As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt店舗To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents gbox_chk_1 As System.Windows.Forms.GroupBox
+    Public WithEvents txt日付To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents gbox_rbn_1 As System.Windows.Forms.GroupBox
+    Public WithEvents txt年月From As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt年月To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents gbox_chk_2 As System.Windows.Forms.GroupBox
+    Public WithEvents gbox_rbn_2 As System.Windows.Forms.GroupBox
+    Public WithEvents chk1_2 As System.Windows.Forms.CheckBox
+    Public WithEvents chk1_1 As System.Windows.Forms.CheckBox
+    Public WithEvents chk1_4 As System.Windows.Forms.CheckBox
+    Public WithEvents chk1_3 As System.Windows.Forms.CheckBox
+    Public WithEvents rbn1_4 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn1_3 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn1_2 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn1_1 As System.Windows.Forms.RadioButton
+    Public WithEvents chk1_5 As System.Windows.Forms.CheckBox
+    Public WithEvents rbn1_5 As System.Windows.Forms.RadioButton
+    Public WithEvents chk2_4 As System.Windows.Forms.CheckBox
+    Public WithEvents chk2_3 As System.Windows.Forms.CheckBox
+    Public WithEvents chk2_2 As System.Windows.Forms.CheckBox
+    Public WithEvents chk2_1 As System.Windows.Forms.CheckBox
+    Public WithEvents rbn2_5 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_4 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_3 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_2 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_1 As System.Windows.Forms.RadioButton
+    Public WithEvents chk1_6 As System.Windows.Forms.CheckBox
+    Public WithEvents chk2_6 As System.Windows.Forms.CheckBox
+    Public WithEvents rbn1_6 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn2_6 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_3 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_2 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_1 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_4 As System.Windows.Forms.RadioButton
+    Public WithEvents rbn3_6 As System.Windows.Forms.RadioButton
+    Public WithEvents gbox_rbn_3 As System.Windows.Forms.GroupBox
+    Public WithEvents rbn3_5 As System.Windows.Forms.RadioButton
+    Public WithEvents lbl店舗NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl店舗NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl商品NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl店舗 As System.Windows.Forms.Label
+    Public WithEvents lbl処理区分 As System.Windows.Forms.Label
+    Public WithEvents lbl日付 As System.Windows.Forms.Label
+    Public WithEvents lbl店舗から As System.Windows.Forms.Label
+    Public WithEvents lbl日付NmFrom As System.Windows.Forms.Label
+    Public WithEvents cbo店舗From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo店舗To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo日付From As System.Windows.Forms.ComboBox
+    Public WithEvents lbl店舗Note As System.Windows.Forms.Label
+    Public WithEvents lbl日付Note As System.Windows.Forms.Label
+    Public WithEvents lbl日付から As System.Windows.Forms.Label
+    Public WithEvents cbo日付To As System.Windows.Forms.ComboBox
+    Public WithEvents lbl日付NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl年月NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl年月 As System.Windows.Forms.Label
+    Public WithEvents lbl年月Note As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class mFrmプリント範囲
+    Inherits System.Windows.Forms.Form
+
+	Public WithEvents lblステータスNmFrom As System.Windows.Forms.Label
+	Public WithEvents lblステータスから As System.Windows.Forms.Label
+    Public WithEvents txtステータスTo As NnsTextBox.NnsTextBox
+    Public WithEvents lblステータス As System.Windows.Forms.Label
+    Public WithEvents txtステータスFrom As NnsTextBox.NnsTextBox
+    Public WithEvents cboステータスFrom As System.Windows.Forms.ComboBox
+    Public WithEvents lblステータスNote As System.Windows.Forms.Label
+    Public WithEvents txtステータスFree As NnsTextBox.NnsTextBox
+	Public WithEvents lbl手配から As System.Windows.Forms.Label
+    Public WithEvents cbo手配To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo手配From As System.Windows.Forms.ComboBox
+    Public WithEvents lbl手配NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl手配NmTo As System.Windows.Forms.Label
+    Public WithEvents txt手配To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl手配 As System.Windows.Forms.Label
+    Public WithEvents txt手配From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl手配Note As System.Windows.Forms.Label
+    Public WithEvents lbl食事場所から As System.Windows.Forms.Label
+    Public WithEvents cbo食事場所To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo食事場所From As System.Windows.Forms.ComboBox
+    Public WithEvents lbl食事場所NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl食事場所NmTo As System.Windows.Forms.Label
+    Public WithEvents txt食事場所To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl食事場所 As System.Windows.Forms.Label
+    Public WithEvents txt食事場所From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl食事場所Note As System.Windows.Forms.Label
+    Public WithEvents lbl時間帯 As System.Windows.Forms.Label
+    Public WithEvents txt時間帯From As NnsTextBox.NnsTextBox
+    Public WithEvents txt時間帯To As NnsTextBox.NnsTextBox
+    Public WithEvents lbl時間帯NmFrom As System.Windows.Forms.Label
+    Public WithEvents lbl時間帯NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl時間帯Note As System.Windows.Forms.Label
+    Public WithEvents cbo時間帯From As System.Windows.Forms.ComboBox
+    Public WithEvents cbo時間帯To As System.Windows.Forms.ComboBox
+    Public WithEvents lbl時間帯から As System.Windows.Forms.Label
+    Public WithEvents lbl地区から As System.Windows.Forms.Label
+	Public WithEvents cbo地区To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo地区From As System.Windows.Forms.ComboBox
+    Public WithEvents lbl地区Note As System.Windows.Forms.Label
+	Public WithEvents lbl地区NmTo As System.Windows.Forms.Label
+    Public WithEvents lbl地区NmFrom As System.Windows.Forms.Label
+	Public WithEvents txt地区To As NnsTextBox.NnsTextBox
+    Public WithEvents txt地区From As NnsTextBox.NnsTextBox
+    Public WithEvents lbl地区 As System.Windows.Forms.Label
+    Public WithEvents lbl料理から As System.Windows.Forms.Label
+    Public WithEvents cbo料理To As System.Windows.Forms.ComboBox
+    Public WithEvents cbo料理From As System.Windows.Forms.ComboBox
+    Public WithEvents lbl料理Note As System.Windows.Forms.Label
+    Public WithEvents lbl料理NmTo As System.Windows.Forms.Label
+	Public WithEvents lbl料理NmFrom As System.Windows.Forms.Label
+End Class
