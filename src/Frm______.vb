@@ -6,7 +6,7 @@ Imports Microsoft.VisualBasic.Compatibility
 
 Imports cntFkeyPanel.cntFkeyPanel
 Imports cntHaedPanel.cntHeadPanel
-Imports WelvolorTextBox.WelvolorTextBox
+Imports NnsTextBox.NnsTextBox
 
 Imports System.Data
 
@@ -241,7 +241,7 @@ Partial Public Class mFrmプリント範囲
     Private mstrCd As String
     Private mstrNm As String
 
-    Private mTxtBox As WelvolorTextBox.WelvolorTextBox
+    Private mTxtBox As NnsTextBox.NnsTextBox
     Private mintTag As Integer
 
     Private mstrCommand As String

@@ -4,14 +4,14 @@ Partial Class mFrmプリント範囲
     Public WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
     Public WithEvents CntHP As cntHaedPanel.cntHeadPanel
 
-    Public WithEvents txt店舗From As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txt日付From As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txt店舗To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt店舗From As NnsTextBox.NnsTextBox
+    Public WithEvents txt日付From As NnsTextBox.NnsTextBox
+    Public WithEvents txt店舗To As NnsTextBox.NnsTextBox
     Public WithEvents gbox_chk_1 As System.Windows.Forms.GroupBox
-    Public WithEvents txt日付To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt日付To As NnsTextBox.NnsTextBox
     Public WithEvents gbox_rbn_1 As System.Windows.Forms.GroupBox
-    Public WithEvents txt年月From As WelvolorTextBox.WelvolorTextBox
-    Public WithEvents txt年月To As WelvolorTextBox.WelvolorTextBox
+    Public WithEvents txt年月From As NnsTextBox.NnsTextBox
+    Public WithEvents txt年月To As NnsTextBox.NnsTextBox
     Public WithEvents gbox_chk_2 As System.Windows.Forms.GroupBox
     Public WithEvents gbox_rbn_2 As System.Windows.Forms.GroupBox
     Public WithEvents chk1_2 As System.Windows.Forms.CheckBox

@@ -1,17 +1,6 @@
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Offsets from mintPosX for the shop combo boxes. A and D are used while a list is open and B
-    ''' and E once it closes. Open From spans 152 to 354 and closed From spans 335 to 355, so only
-    ''' the arrow stays visible at the right end. To works the same way: 387 to 589 open, 570 to 590
-    ''' closed.
-    ''' </summary>
-    Private Const C_Left_A As Integer = 152
-    Private Const C_Left_B As Integer = 335
-    Private Const C_Left_D As Integer = 387
-    Private Const C_Left_E As Integer = 570
-
     '-----------------------------------------------------------------------
     '  <<ACCESS>>　処理年月
     '-----------------------------------------------------------------------

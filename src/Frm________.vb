@@ -82,8 +82,6 @@ Partial Public Class mFrmプリント範囲
 
     Public mbln有効(60) As Boolean 'カーソル移動制御
 
-    Const C_地区F As Integer = 25
-
     Private mintMax_項目 As Integer = 12
     Public mstr画面定義_File As String = ""
     Private Shift_JIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")

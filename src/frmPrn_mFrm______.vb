@@ -2,9 +2,6 @@ Option Strict Off
 Option Explicit On
 Imports System.Data
 Imports Oracle.DataAccess.Client
-Imports cntFkeyPanel = FKeyPanel.cntFkeyPanel
-Imports cntHaedPanel = HAEDPANEL.cntHAEDPANEL
-Imports NnsTextBox = NNSTEXTBOX.NnsTextBox
 Imports clsCommDB       '共通処理用クラス(ADO)
 Imports clsTENPO
 Imports clsTANTO

@@ -113,12 +113,6 @@ Partial Public Class mFrmプリント範囲
         '追加ここまで 2015/07/16
     End Structure
 
-    ''' <summary>
-    ''' Horizontal gap between an item's stored X position and its name label. Example: mintPosX 40
-    ''' puts the label's Left at 192.
-    ''' </summary>
-    Const C_Left_A = 152            'データの間を表す（スペースを便宜的に作る)
-
     Public Delegate Sub Frmプリント範囲_GotEventHandler(ByVal e As Integer)
     Public Delegate Sub Frmプリント範囲_LostEventHandler(ByVal e As Integer)
     Public Delegate Sub Frmプリント範囲_TxtchgEventHandler(ByVal e As Integer)
