@@ -45,16 +45,31 @@ Public NotInheritable Class Ui
         marshal.BeginInvoke(action)
     End Sub
 
-    ''' <summary>Types keys (SendKeys notation) into the focused control and lets them be handled.</summary>
-    Public Shared Sub Keys(ByVal strKeys As String)
-        Run(Sub() SendKeys.SendWait(strKeys))
+    ''' <summary>
+    ''' Presses keys (xdotool names: "7", "Tab", "Return", "F5", "shift+F1", ...) on the X server, so they
+    ''' reach the active window as a user's would; then lets them be handled.
+    ''' </summary>
+    Public Shared Sub Keys(ByVal ParamArray names() As String)
+        Xdotool("key --delay 30 " & String.Join(" ", names))
+    End Sub
+
+    ''' <summary>Types text on the X server, as Keys does.</summary>
+    Public Shared Sub Type(ByVal text As String)
+        Xdotool("type --delay 30 '" & text & "'")
+    End Sub
+
+    Private Shared Sub Xdotool(ByVal arguments As String)
+        Settle()
+        Using p As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
         Settle()
     End Sub
 
     ''' <summary>Lets the UI thread handle what is queued.</summary>
     Public Shared Sub Settle()
         For i As Integer = 1 To 3
-            Thread.Sleep(50)
+            Thread.Sleep(100)
             Run(Sub() Application.DoEvents())
         Next
     End Sub
@@ -164,6 +179,7 @@ Public Class Host
                    f.Show()
                End Sub)
         Ui.WaitFor(Function() h.Shown, "Frmプリント範囲_ShownGo")
+        Ui.WaitFor(Function() System.Windows.Forms.Form.ActiveForm Is h.Form, "the form to be active")
         Ui.Settle()
         Return h
     End Function
