@@ -66,6 +66,12 @@ Public NotInheritable Class Ui
         Settle()
     End Sub
 
+    ''' <summary>Clicks the middle of the control with the mouse, on the X server.</summary>
+    Public Shared Sub Click(ByVal target As Control, Optional ByVal button As Integer = 1)
+        Dim p As Point = Run(Function() target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2)))
+        Xdotool("mousemove " & p.X & " " & p.Y & " click " & button)
+    End Sub
+
     ''' <summary>Lets the UI thread handle what is queued.</summary>
     Public Shared Sub Settle()
         For i As Integer = 1 To 3
@@ -147,6 +153,25 @@ Public Class Host
         Return data
     End Function
 
+    ''' <summary>A check-box or radio group at (x, y) with the given buttons in a row, the first checked.</summary>
+    Public Shared Function Group(ByVal name As String, ByVal x As Integer, ByVal y As Integer, ByVal ParamArray buttons() As String) As チェックボックス項目
+        Dim g As New チェックボックス項目 With {.mintFlag = 1, .mstrGbxNm = name, .mintLocationX = x, .mintLocationY = y,
+                                               .mintSizeWidth = 16 + 130 * buttons.Length, .mintSizeHeight = 62}
+        Dim boxed As ValueType = g
+        For i As Integer = 1 To buttons.Length
+            For Each field In {"mblnchkNm{0}Flag", "mintchkNm{0}_X", "mintchkNm{0}_Y", "mstrchkNm{0}", "mblnchkNm{0}_Chk"}
+                Dim value As Object = Nothing
+                Select Case field.Substring(0, 4)
+                    Case "mbln" : value = field.EndsWith("Flag") OrElse i = 1
+                    Case "mint" : value = If(field.EndsWith("_X"), 8 + 130 * (i - 1), 26)
+                    Case "mstr" : value = buttons(i - 1)
+                End Select
+                GetType(チェックボックス項目).GetField(String.Format(field, i)).SetValue(boxed, value)
+            Next
+        Next
+        Return CType(boxed, チェックボックス項目)
+    End Function
+
     ''' <summary>
     ''' Opens the form with the given items, usable keys F1, F3, F5 and F12, and what
     ''' configure changes before Show; returns once the form says it is shown.
@@ -194,8 +219,10 @@ Public Class Host
         If IO.Path.GetFullPath(source) <> IO.Path.GetFullPath(target) Then IO.File.Copy(source, target, True)
     End Sub
 
+    ''' <summary>Closes the form as a host does on F1, with the pending field checks cancelled.</summary>
     Public Sub Close()
         Ui.Run(Sub()
+                   Form.mblnChk_Cancel = True
                    Form.Close()
                    Form.Dispose()
                End Sub)
