@@ -313,7 +313,7 @@ Partial Public Class mFrmプリント範囲
             Call Subステータス自由選択()
         ElseIf gudt項目Data(9).mintToTxtFlag = 0 Then
             ' A label cannot take focus, so the tag goes on whatever control currently has focus.
-            Me.ActiveControl.Tag = C_タイプF   'タグセット 
+            Me.ActiveControl.Tag = C_ステータスF   'タグセット 
             Call subタグ処理()
         End If
     End Sub
@@ -467,7 +467,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(8).mintFlag = 10 Or gudt項目Data(8).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(8).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = 1   'タグセット 
+            Me.ActiveControl.Tag = C_タイプF   'タグセット 
             Call subタグ処理()
         End If
     End Sub
@@ -610,7 +610,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(7).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = 1   'タグセット 
+            Me.ActiveControl.Tag = C_パターンF   'タグセット 
             Call subタグ処理()
         End If
     End Sub

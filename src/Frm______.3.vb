@@ -183,7 +183,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(10).mintToTxtFlag = 0 Then
             ' The Tag is set on whichever control has focus, not on the label, before subタグ処理
             ' runs.
-            Me.ActiveControl.Tag = 1
+            Me.ActiveControl.Tag = C_手配F
             subタグ処理()
         End If
     End Sub
@@ -579,7 +579,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl旅行_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lbl旅行.MouseClick
         If gudt項目Data(4).mintFlag = 10 Or gudt項目Data(4).mintFlag = 11 Then Exit Sub
         If gudt項目Data(4).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = 1
+            Me.ActiveControl.Tag = C_旅行F
             subタグ処理()
         End If
     End Sub

@@ -368,7 +368,7 @@ Partial Public Class mFrmプリント範囲
         Else
             If gudt項目Data(11).mintToTxtFlag = 0 Then
                 ' The focused control's Tag is overwritten before subタグ処理 reads it.
-                Me.ActiveControl.Tag = 1
+                Me.ActiveControl.Tag = C_食事場所F
                 Call subタグ処理()
             End If
         End If
