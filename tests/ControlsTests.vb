@@ -138,7 +138,7 @@ Public Class ControlsTests
     End Sub
 
     <Fact>
-    Public Sub Up_Down_and_PageDown_move_the_focus_on_the_form()
+    Public Sub Up_Down_and_PageUp_move_the_focus_on_the_form()
         Dim h = StoreHost()
         Try
             Ui.Run(Sub() h.Form.txt店舗From.Focus())
@@ -148,6 +148,9 @@ Public Class ControlsTests
             Assert.Equal("txt旅行From", Ui.Run(Function() h.Form.ActiveControl.Name))
             Ui.Keys("Up")
             Assert.Equal("txt店舗To", Ui.Run(Function() h.Form.ActiveControl.Name))
+            Ui.Run(Sub() h.Form.txt旅行To.Focus())
+            Ui.Keys("Prior")
+            Assert.Equal("txt店舗From", Ui.Run(Function() h.Form.ActiveControl.Name))
         Finally
             h.Close()
         End Try
