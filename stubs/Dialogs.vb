@@ -39,7 +39,20 @@ Namespace FrmMaster_Get_Rs
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
 
         Public Sub New()
-            Text = "マスター検索"
+            Me.New("マスター検索")
+        End Sub
+
+        ''' <summary>The look-up on one master, for the company that the settings name.</summary>
+        Protected Sub New(ByVal objCommDB As mclsCommDB, ByVal intMaster As Integer, ByVal strTitle As String)
+            Me.New(strTitle)
+            mobjCmn = objCommDB
+            mcnnMate = objCommDB.mcnnMate
+            mintInMaster = intMaster
+            mintInKaisya = CInt(objCommDB.Xml初期設定.Xml会社)
+        End Sub
+
+        Private Sub New(ByVal strTitle As String)
+            Text = strTitle
             ClientSize = New Size(420, 360)
             StartPosition = FormStartPosition.CenterScreen
             KeyPreview = True
@@ -107,11 +120,7 @@ Namespace FrmRyokou_Get
         Inherits FrmMaster_Get_Rs.mfrmMASTER_GET_Rs
 
         Public Sub New(ByVal objCommDB As mclsCommDB)
-            Text = "旅行検索"
-            mobjCmn = objCommDB
-            mcnnMate = objCommDB.mcnnMate
-            mintInMaster = 3
-            mintInKaisya = CInt(objCommDB.Xml初期設定.Xml会社)
+            MyBase.New(objCommDB, 3, "旅行検索")
         End Sub
     End Class
 End Namespace
@@ -122,11 +131,7 @@ Namespace FrmTehai_Get
         Inherits FrmMaster_Get_Rs.mfrmMASTER_GET_Rs
 
         Public Sub New(ByVal objCommDB As mclsCommDB)
-            Text = "手配検索"
-            mobjCmn = objCommDB
-            mcnnMate = objCommDB.mcnnMate
-            mintInMaster = 4
-            mintInKaisya = CInt(objCommDB.Xml初期設定.Xml会社)
+            MyBase.New(objCommDB, 4, "手配検索")
         End Sub
     End Class
 End Namespace

@@ -98,90 +98,91 @@ Namespace clsSYSTM
     End Class
 End Namespace
 
-Namespace clsRyokou
-    ''' <summary>Travel: code, name, branch and telephone.</summary>
-    Public Class mclsRyokou
+Namespace clsMaster
+    ''' <summary>
+    ''' What the code masters below share: their company's rows of one table, code and name, and
+    ''' for travel, arrangements and guides also branch and telephone.
+    ''' </summary>
+    Public MustInherit Class mclsCodeMaster
         Public mcnnMate As OracleConnection
         Public mobjcommDB As mclsCommDB
         Public gintKAISYA As Integer
+        Private ReadOnly mstrSQL As String
+
+        Protected Sub New(ByVal strTable As String, ByVal blnSitenTel As Boolean)
+            mstrSQL = "SELECT cd AS ""CD"", nm AS ""NM""" & If(blnSitenTel, ", siten AS ""SITEN"", tel AS ""TEL""", "") &
+                      " FROM " & strTable & " WHERE kaisya = @p0 ORDER BY cd"
+        End Sub
 
         Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"", siten AS ""SITEN"", tel AS ""TEL"" FROM ryokou WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
+            Return mcnnMate.Fill(dtbTable, mstrSQL, gintKAISYA)
         End Function
+    End Class
+End Namespace
+
+Namespace clsRyokou
+    ''' <summary>Travel.</summary>
+    Public Class mclsRyokou
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("ryokou", True)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsTehai
-    ''' <summary>Arrangements: code, name, branch and telephone.</summary>
+    ''' <summary>Arrangements.</summary>
     Public Class mclsTehai
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"", siten AS ""SITEN"", tel AS ""TEL"" FROM tehai WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("tehai", True)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsAnnai
-    ''' <summary>Guides: code, name, branch and telephone.</summary>
+    ''' <summary>Guides.</summary>
     Public Class mclsAnnai
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"", siten AS ""SITEN"", tel AS ""TEL"" FROM annai WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("annai", True)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsTenjyo
     Public Class mclsTenjyo
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"" FROM tenjyo WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("tenjyo", False)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsRyouri
     ''' <summary>Cuisine.</summary>
     Public Class mclsRyouri
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"" FROM ryouri WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("ryouri", False)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsHotel
     Public Class mclsHotel
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"" FROM hotel WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("hotel", False)
+        End Sub
     End Class
 End Namespace
 
 Namespace clsBUS
     Public Class mclsBUS
-        Public mcnnMate As OracleConnection
-        Public mobjcommDB As mclsCommDB
-        Public gintKAISYA As Integer
-
-        Public Function FncRaed_DataTable1(ByVal dtbTable As DataTable) As Boolean
-            Return mcnnMate.Fill(dtbTable, "SELECT cd AS ""CD"", nm AS ""NM"" FROM bus WHERE kaisya = @p0 ORDER BY cd", gintKAISYA)
-        End Function
+        Inherits clsMaster.mclsCodeMaster
+        Public Sub New()
+            MyBase.New("bus", False)
+        End Sub
     End Class
 End Namespace
