@@ -58,24 +58,24 @@ Public NotInheritable Class Ui
         Xdotool("type --delay 30 '" & text & "'")
     End Sub
 
-    Private Shared Sub Xdotool(ByVal arguments As String)
-        Settle()
+    Private Shared Sub Xdotool(ByVal arguments As String, Optional ByVal settle As Boolean = True)
+        If settle Then Ui.Settle()
         Using p As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})
             p.WaitForExit()
         End Using
-        Settle()
+        If settle Then Ui.Settle()
     End Sub
 
     ''' <summary>Clicks the middle of the control with the mouse, on the X server.</summary>
-    Public Shared Sub Click(ByVal target As Control, Optional ByVal button As Integer = 1)
+    Public Shared Sub Click(ByVal target As Control, Optional ByVal settle As Boolean = True)
         Dim p As Point = Run(Function() target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2)))
-        Xdotool("mousemove " & p.X & " " & p.Y & " click " & button)
+        Xdotool("mousemove " & p.X & " " & p.Y & " click 1", settle)
     End Sub
 
     ''' <summary>Lets the UI thread handle what is queued.</summary>
     Public Shared Sub Settle()
         For i As Integer = 1 To 3
-            Thread.Sleep(100)
+            Thread.Sleep(150)
             Run(Sub() Application.DoEvents())
         Next
     End Sub

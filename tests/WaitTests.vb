@@ -19,9 +19,10 @@ Public Class WaitTests
     <Fact>
     Public Sub A_click_on_the_message_closes_the_wait_form_at_once()
         Dim wait = ShowWait()
-        Dim shown As Date = Now
-        Ui.Click(Ui.Run(Function() wait.Controls(0)))
+        Dim message = Ui.Run(Function() wait.Controls(0))
+        Dim clicked As Date = Now
+        Ui.Click(message, settle:=False)
         Ui.WaitFor(Function() Not wait.Visible, "the wait form to close")
-        Assert.True((Now - shown).TotalSeconds < 1.4)
+        Assert.True((Now - clicked).TotalSeconds < 1.0)
     End Sub
 End Class
