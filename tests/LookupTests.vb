@@ -29,6 +29,11 @@ Public Class LookupTests
         Return dialog
     End Function
 
+    ''' <summary>Waits until no dialog of the type is shown any more.</summary>
+    Private Shared Sub Closed(Of T As Form)()
+        Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of T)().Any(Function(f) f.Visible), GetType(T).Name & " to close")
+    End Sub
+
     Private Shared Function Texts(ByVal h As Host, ByVal ParamArray names() As String) As String()
         Return Ui.Run(Function() names.Select(Function(n) h.Form.Controls.Find(n, True)(0).Text).ToArray())
     End Function
@@ -39,11 +44,11 @@ Public Class LookupTests
         Try
             HomeIn(Of mfrmMASTER_GET_Rs)(h, "txt店舗From")
             Ui.Keys("Down", "Return")
-            Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of mfrmMASTER_GET_Rs)().Any(Function(f) f.Visible), "the look-up to close")
+            Closed(Of mfrmMASTER_GET_Rs)()
             Assert.Equal({"5", "店5", "5", "店5"}, Texts(h, "txt店舗From", "lbl店舗NmFrom", "txt店舗To", "lbl店舗NmTo"))
             HomeIn(Of mfrmMASTER_GET_Rs)(h, "txt店舗To")
             Ui.Keys("Down", "Escape")
-            Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of mfrmMASTER_GET_Rs)().Any(Function(f) f.Visible), "the look-up to close")
+            Closed(Of mfrmMASTER_GET_Rs)()
             Assert.Equal({"5", "店5", "5", "店5"}, Texts(h, "txt店舗From", "lbl店舗NmFrom", "txt店舗To", "lbl店舗NmTo"))
         Finally
             h.Close()
@@ -58,7 +63,7 @@ Public Class LookupTests
             Ui.Keys("Down", "Down", "Return")
             HomeIn(Of FrmTehai_Get.mfrmTEHAI_GET)(h, "txt手配To")
             Ui.Keys("Down", "Return")
-            Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of mfrmMASTER_GET_Rs)().Any(Function(f) f.Visible), "the look-up to close")
+            Closed(Of mfrmMASTER_GET_Rs)()
             Assert.Equal({"7", "旅行7", "7", "5", "手配5"}, Texts(h, "txt旅行From", "lbl旅行NmFrom", "txt旅行To", "txt手配To", "lbl手配NmTo"))
         Finally
             h.Close()
@@ -96,7 +101,7 @@ Public Class LookupTests
             For Each key In {"Escape", "F3"}
                 HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, "txt日付From")
                 Ui.Keys("Right", key)
-                Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of mfrmMASTER_GET_Rs)().Any(Function(f) f.Visible), "the look-up to close")
+                Closed(Of Frmプリント範囲予約.mFrmMCalender)()
                 Assert.Equal("2025/01/21", Texts(h, "txt日付From")(0))
             Next
             HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, "txt日付From")
@@ -116,7 +121,7 @@ Public Class LookupTests
             Ui.Click(Ui.Run(Function() h.Form.lbl旅行))
             Shown(Of FrmRyokou_Get.mfrmRYOKOU_GET)()
             Ui.Keys("Down", "Return")
-            Ui.WaitFor(Function() Not Application.OpenForms.OfType(Of mfrmMASTER_GET_Rs)().Any(Function(f) f.Visible), "the look-up to close")
+            Closed(Of mfrmMASTER_GET_Rs)()
             Assert.Equal({"5", "旅行5"}, Texts(h, "txt旅行From", "lbl旅行NmFrom"))
         Finally
             h.Close()
