@@ -313,14 +313,16 @@ Partial Public Class mFrmプリント範囲
             Call Subステータス自由選択()
         ElseIf gudt項目Data(9).mintToTxtFlag = 0 Then
             ' A label cannot take focus, so the tag goes on whatever control currently has focus.
-            Me.ActiveControl.Tag = C_ステータスF   'タグセット 
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = C_ステータスF   'タグセット 
             Call subタグ処理()
+            objActive.Tag = objTag
         End If
     End Sub
 
     ''' <summary>
     ''' Shows the shared status dialog seeded with row 9's defaults and writes the chosen names into
-    ''' the From name label.
+    ''' the From name label and their codes into the From box.
     ''' </summary>
     Public Sub Subステータス自由選択()
         Dim objForm As Frmステータス選択.mFrmステータス選択
@@ -351,7 +353,7 @@ Partial Public Class mFrmプリント範囲
                 strBuf2 = ""
                 ' Each selected entry adds its code and its trimmed name followed by a comma, e.g.
                 ' codes 3 and 12 named A and B give "3,12," and "A,B,". With nothing selected the
-                ' label becomes empty.
+                ' label and the From box become empty.
                 For i = 0 To objForm.mintStatus_Max - 1
                     If objForm.mudtStatus_SET(i).blnSEL = True Then
                         strBuf = strBuf & Format(objForm.mudtStatus_SET(i).intCd, "####0") & ","
@@ -361,6 +363,7 @@ Partial Public Class mFrmプリント範囲
                 '↑選択されたデータのみ取得↑
 
                 lblステータスNmFrom.Text = strBuf2
+                txtステータスFrom.Text = strBuf
 
             End If
             ' Focus moves past txtステータスFree whether or not the dialog was accepted.
@@ -467,8 +470,10 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(8).mintFlag = 10 Or gudt項目Data(8).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(8).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = C_タイプF   'タグセット 
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = C_タイプF   'タグセット 
             Call subタグ処理()
+            objActive.Tag = objTag
         End If
     End Sub
     Private Sub cboタイプFrom_DropDown(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDown
@@ -610,8 +615,10 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(7).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = C_パターンF   'タグセット 
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = C_パターンF   'タグセット 
             Call subタグ処理()
+            objActive.Tag = objTag
         End If
     End Sub
     Private Sub cboパターンFrom_DropDown(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDown

@@ -183,8 +183,10 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(10).mintToTxtFlag = 0 Then
             ' The Tag is set on whichever control has focus, not on the label, before subタグ処理
             ' runs.
-            Me.ActiveControl.Tag = C_手配F
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = C_手配F
             subタグ処理()
+            objActive.Tag = objTag
         End If
     End Sub
     Private Sub cbo手配From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDown
@@ -579,8 +581,10 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl旅行_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lbl旅行.MouseClick
         If gudt項目Data(4).mintFlag = 10 Or gudt項目Data(4).mintFlag = 11 Then Exit Sub
         If gudt項目Data(4).mintToTxtFlag = 0 Then
-            Me.ActiveControl.Tag = C_旅行F
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = C_旅行F
             subタグ処理()
+            objActive.Tag = objTag
         End If
     End Sub
     Private Sub cbo旅行From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDown

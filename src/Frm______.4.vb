@@ -118,7 +118,7 @@ Partial Public Class mFrmプリント範囲
 
         '★チェックボタンのセット
         chk1_1.Checked = gudtチェックボックス項目Data(1).mblnchkNm1_Chk
-        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk
+        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk Or gudt項目Data(1).mintFlag <= 0
         chk1_3.Checked = gudtチェックボックス項目Data(1).mblnchkNm3_Chk
         chk1_4.Checked = gudtチェックボックス項目Data(1).mblnchkNm4_Chk
         chk1_5.Checked = gudtチェックボックス項目Data(1).mblnchkNm5_Chk

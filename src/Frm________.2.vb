@@ -29,10 +29,10 @@ Partial Public Class mFrmプリント範囲
                     .Left = gudt項目Data(2).mintPosX + C_Left_B + 2
                     ' The month field holds yyyy/MM. Stripping the slash and appending day 01
                     ' builds a yyyyMMdd number: 2023/04 gives 202304 * 100 + 1 = 20230401, and the
-                    ' mask turns that into 2023/04/01. CInt runs before IsDate, so the field must
-                    ' hold only digits and slashes. IsDate then rejects impossible values such as
-                    ' month 13.
-                    If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
+                    ' mask turns that into 2023/04/01. CInt runs only when the field holds a number
+                    ' once the slash is gone, so an empty or partly typed field takes the fallback.
+                    ' IsDate then rejects impossible values such as month 13.
+                    If IsNumeric(Replace(txt年月From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
                         ' This is the fallback when the typed month is not a real date.
@@ -44,7 +44,7 @@ Partial Public Class mFrmプリント範囲
                 Case 4
                     .Top = gudt項目Data(2).mintPosY + 28 + 5
                     .Left = gudt項目Data(2).mintPosX + C_Left_E + 10
-                    If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
+                    If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
@@ -54,9 +54,9 @@ Partial Public Class mFrmプリント範囲
                     .Top = gudt項目Data(3).mintPosY + 28 + 2
                     .Left = gudt項目Data(3).mintPosX + C_Left_B + 2
                     ' Date fields already hold yyyy/MM/dd, so no day is appended: 2023/04/15
-                    ' becomes 20230415 and then 2023/04/15 again. The same digits-only rule
-                    ' applies before IsDate.
-                    If IsDate(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")) = True Then
+                    ' becomes 20230415 and then 2023/04/15 again. The same number check comes
+                    ' before CInt and IsDate.
+                    If IsNumeric(Replace(txt日付From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00"))
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
@@ -65,7 +65,7 @@ Partial Public Class mFrmプリント範囲
                 Case 6
                     .Top = gudt項目Data(3).mintPosY + 28 + 5
                     .Left = gudt項目Data(3).mintPosX + C_Left_E + 10
-                    If IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
+                    If IsNumeric(Replace(txt日付To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
@@ -100,6 +100,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End With
 
+        objMCal.Dispose()
         objMCal = Nothing
         Me.Refresh()
 

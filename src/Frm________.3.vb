@@ -11,7 +11,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
+        If IsNumeric(Replace(txt年月From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
             mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
         Else
             ' gintSTART_Date is already yyyyMMdd, so it only needs slashes. The text is converted
@@ -101,7 +101,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
+        If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
             mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
         Else
             mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
@@ -168,15 +168,17 @@ Partial Public Class mFrmプリント範囲
         '   [Ext] なし
         '-------------------------------------------------------------------
         If gudt項目Data(2).mintToTxtFlag <> 1 Then
-            If IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
+            If IsNumeric(Replace(txt年月From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
             Else
                 mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
             End If
             '-------------------------------------------------------------------
-            Me.ActiveControl.Tag = 3
+            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+            objActive.Tag = 3
             'タグ処理設定
             subタグ処理()
+            objActive.Tag = objTag
             'カーソル移動
             mcl_NotUse.Focus()
         End If
@@ -572,9 +574,11 @@ Partial Public Class mFrmプリント範囲
                 If gudt項目Data(1).mintToTxtFlag = 0 Then
                     '←「branch-from⇔to」に繋がり
 
-                    Me.ActiveControl.Tag = 1
+                    Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+                    objActive.Tag = 1
                     'タグ処理設定
                     subタグ処理()
+                    objActive.Tag = objTag
 
                 End If
             End If

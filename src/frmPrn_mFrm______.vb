@@ -367,9 +367,11 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(11).mintFlag = 10 Or gudt項目Data(11).mintFlag = 11 Then
         Else
             If gudt項目Data(11).mintToTxtFlag = 0 Then
-                ' The focused control's Tag is overwritten before subタグ処理 reads it.
-                Me.ActiveControl.Tag = C_食事場所F
+                ' The focused control's Tag is set for subタグ処理 to read, then put back.
+                Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
+                objActive.Tag = C_食事場所F
                 Call subタグ処理()
+                objActive.Tag = objTag
             End If
         End If
     End Sub
@@ -483,15 +485,14 @@ Partial Public Class mFrmプリント範囲
         Dim intCheck_Code As Integer = 0
 
         ' These home codes open their own dialogs and return early, so none of the generic lookup
-        ' setup below runs for them. The third test compares against C_ComboBoxWidth, so a home
-        ' code equal to that constant opens the 手配 dialog.
+        ' setup below runs for them: 900 the calendar, 201 旅行 and 202 手配.
         If intHomeCode = 900 Then
             Call subCalender_Syori()
             Exit Sub
         ElseIf intHomeCode = 201 Then
             Call subRyokou_Get_Syori()
             Exit Sub
-        ElseIf intHomeCode = C_ComboBoxWidth Then
+        ElseIf intHomeCode = 202 Then
             Call subtehai_Get_Syori()
             Exit Sub
         End If
@@ -511,10 +512,10 @@ Partial Public Class mFrmプリント範囲
             .mlngInCond2_From = 0
             .mlngInCond2_To = 0
 
-            ' Home codes above 13000 carry a sub-master number. For example, 13005 gives sub 5 and
-            ' master 13. The Mod is taken against 13000, so 14005 gives sub 1005 and master 14.
+            ' Home codes above 13000 carry a sub-master number in their last three digits. For
+            ' example, 13005 gives sub 5 and master 13, and 14005 sub 5 and master 14.
             If intHomeCode > 13000 Then
-                intHomeSub = intHomeCode Mod 13000
+                intHomeSub = intHomeCode Mod 1000
                 intHomeCode = Int(intHomeCode / 1000)
             End If
 
@@ -693,6 +694,7 @@ Partial Public Class mFrmプリント範囲
                 End Select
             End If
         End With
+        frmRyokou.Dispose()
         frmRyokou = Nothing
 
     End Sub
@@ -725,6 +727,7 @@ Partial Public Class mFrmプリント範囲
                 End Select
             End If
         End With
+        frmTehai.Dispose()
         frmTehai = Nothing
     End Sub
 

@@ -251,8 +251,13 @@ Partial Public Class mFrmプリント範囲
     Private Sub rbn2_6_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles rbn2_6.CheckedChanged
 
         ' rbn2_6 is the only button in this group that switches to the period layout. Like the
-        ' others, it runs whether the button is being checked or unchecked.
-        Call sub期間指定()
+        ' others, it runs whether the button is being checked or unchecked; unchecked, it puts
+        ' the single-date layout back, as the other buttons do.
+        If rbn2_6.Checked = True Then
+            Call sub期間指定()
+        Else
+            Call sub通常指定()
+        End If
         '画面項目の状態設定
 
         rbn2_1.ForeColor = Color.Black
@@ -731,11 +736,12 @@ Partial Public Class mFrmプリント範囲
         ' A pair is bound only when the item's mintFlag is 1; otherwise both combos keep their
         ' previous DataSource. This method binds items 1, 4 and 7 to 14 only.
         If gudt項目Data(1).mintFlag = 1 Then
-            ' From and To share one DataTable under the form's single BindingContext, so they
-            ' share one current row. Choosing an entry in one combo moves the other.
+            ' From and To share one DataTable; the To combo has a BindingContext of its own, so
+            ' each keeps its own current row and choosing an entry in one leaves the other.
             cbo店舗From.DataSource = gdtbTenpo
             ' Every bound table needs an NM column for the displayed text.
             cbo店舗From.DisplayMember = "NM"
+            cbo店舗To.BindingContext = New BindingContext
             cbo店舗To.DataSource = gdtbTenpo
             cbo店舗To.DisplayMember = "NM"
         End If
@@ -743,6 +749,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(4).mintFlag = 1 Then
             cbo旅行From.DataSource = gdtbRyokou
             cbo旅行From.DisplayMember = "NM"
+            cbo旅行To.BindingContext = New BindingContext
             cbo旅行To.DataSource = gdtbRyokou
             cbo旅行To.DisplayMember = "NM"
         End If
@@ -750,6 +757,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(7).mintFlag = 1 Then
             cboパターンFrom.DataSource = gdtbPATTERN
             cboパターンFrom.DisplayMember = "NM"
+            cboパターンTo.BindingContext = New BindingContext
             cboパターンTo.DataSource = gdtbPATTERN
             cboパターンTo.DisplayMember = "NM"
         End If
@@ -757,6 +765,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(8).mintFlag = 1 Then
             cboタイプFrom.DataSource = gdtbTYPE
             cboタイプFrom.DisplayMember = "NM"
+            cboタイプTo.BindingContext = New BindingContext
             cboタイプTo.DataSource = gdtbTYPE
             cboタイプTo.DisplayMember = "NM"
         End If
@@ -764,6 +773,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(9).mintFlag = 1 Then
             cboステータスFrom.DataSource = gdtbSTATUS
             cboステータスFrom.DisplayMember = "NM"
+            cboステータスTo.BindingContext = New BindingContext
             cboステータスTo.DataSource = gdtbSTATUS
             cboステータスTo.DisplayMember = "NM"
         End If
@@ -771,6 +781,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(10).mintFlag = 1 Then
             cbo手配From.DataSource = gdtbTehai
             cbo手配From.DisplayMember = "NM"
+            cbo手配To.BindingContext = New BindingContext
             cbo手配To.DataSource = gdtbTehai
             cbo手配To.DisplayMember = "NM"
         End If
@@ -778,6 +789,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(11).mintFlag = 1 Then
             cbo食事場所From.DataSource = gdtbSyoAdd
             cbo食事場所From.DisplayMember = "NM"
+            cbo食事場所To.BindingContext = New BindingContext
             cbo食事場所To.DataSource = gdtbSyoAdd
             cbo食事場所To.DisplayMember = "NM"
         End If
@@ -785,6 +797,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(12).mintFlag = 1 Then
             cbo時間帯From.DataSource = gdtbTzAdd
             cbo時間帯From.DisplayMember = "NM"
+            cbo時間帯To.BindingContext = New BindingContext
             cbo時間帯To.DataSource = gdtbTzAdd
             cbo時間帯To.DisplayMember = "NM"
         End If
@@ -792,6 +805,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(13).mintFlag = 1 Then
             cbo地区From.DataSource = gdtbKenAdd
             cbo地区From.DisplayMember = "NM"
+            cbo地区To.BindingContext = New BindingContext
             cbo地区To.DataSource = gdtbKenAdd
             cbo地区To.DisplayMember = "NM"
         End If
@@ -799,6 +813,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(14).mintFlag = 1 Then
             cbo料理From.DataSource = gdtbRyouri
             cbo料理From.DisplayMember = "NM"
+            cbo料理To.BindingContext = New BindingContext
             cbo料理To.DataSource = gdtbRyouri
             cbo料理To.DisplayMember = "NM"
         End If

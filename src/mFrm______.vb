@@ -74,6 +74,7 @@ Partial Public Class mFrmプリント範囲
 
         If gobjCommDB.pfc共通開始(True) = False Then
             MsgBox("プログラム開始できませんでした。強制終了いたします。")
+            Me.Close()
             Exit Sub
         End If
         ' An already open connection means the host supplied one: reuse it and record that this
@@ -82,6 +83,7 @@ Partial Public Class mFrmプリント範囲
         If mcnnMate.State = ConnectionState.Closed Then
             If gobjCommDB.pfcDBOpen() = False Then
                 MsgBox("データベースに接続できませんでした。強制終了いたします。")
+                Me.Close()
                 Exit Sub
             End If
             mcnnMate = gobjCommDB.mcnnMate

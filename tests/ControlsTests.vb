@@ -57,6 +57,28 @@ Public Class ControlsTests
         End Try
     End Sub
 
+    ''' <summary>Opens the combo with Alt+Down and clicks the row in its list, which opens below where the closed combo stands.</summary>
+    Private Shared Sub Pick(ByVal h As Host, ByVal name As String, ByVal row As Integer)
+        Dim combo = CType(Box(h, name), ComboBox)
+        Dim p As Point = Ui.Run(Function() combo.PointToScreen(New Point(20, combo.Height + combo.ItemHeight * row + combo.ItemHeight \ 2)))
+        Ui.Run(Sub() combo.Focus())
+        Ui.Keys("alt+Down")
+        Ui.Click(p)
+    End Sub
+
+    <Fact>
+    Public Sub A_pick_from_the_From_or_To_combo_fills_its_end_and_leaves_the_other_combo_where_it_was()
+        Dim h = StoreHost()
+        Try
+            Pick(h, "cbo店舗From", 1)
+            Pick(h, "cbo店舗To", 2)
+            Assert.Equal({"5", "店5", "7", "店7"}, {Text(h, "txt店舗From"), Text(h, "lbl店舗NmFrom"), Text(h, "txt店舗To"), Text(h, "lbl店舗NmTo")})
+            Assert.Equal({1, 2}, Ui.Run(Function() {h.Form.cbo店舗From.SelectedIndex, h.Form.cbo店舗To.SelectedIndex}))
+        Finally
+            h.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Letters_or_a_value_past_the_maximum_set_the_error_and_look_no_name_up()
         Dim h = StoreHost()

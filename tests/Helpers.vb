@@ -66,10 +66,14 @@ Public NotInheritable Class Ui
         If settle Then Ui.Settle()
     End Sub
 
-    ''' <summary>Clicks the middle of the control with the mouse, on the X server.</summary>
-    Public Shared Sub Click(ByVal target As Control, Optional ByVal settle As Boolean = True)
-        Dim p As Point = Run(Function() target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2)))
-        Xdotool("mousemove " & p.X & " " & p.Y & " click 1", settle)
+    ''' <summary>Clicks the middle of the control with the mouse (twice for a double click), on the X server.</summary>
+    Public Shared Sub Click(ByVal target As Control, Optional ByVal settle As Boolean = True, Optional ByVal times As Integer = 1)
+        Click(Run(Function() target.PointToScreen(New Point(target.Width \ 2, target.Height \ 2))), settle, times)
+    End Sub
+
+    ''' <summary>Clicks the point on the screen.</summary>
+    Public Shared Sub Click(ByVal p As Point, Optional ByVal settle As Boolean = True, Optional ByVal times As Integer = 1)
+        Xdotool("mousemove " & p.X & " " & p.Y & " click --repeat " & times & " 1", settle)
     End Sub
 
     ''' <summary>Lets the UI thread handle what is queued.</summary>
@@ -174,12 +178,14 @@ Public Class Host
 
     ''' <summary>
     ''' Opens the form with the given items, usable keys F1, F3, F5 and F12, and what
-    ''' configure changes before Show; returns once the form says it is shown.
+    ''' configure changes before Show; returns once the form says it is shown, or at once when
+    ''' waitShown is False.
     ''' </summary>
-    Public Shared Function Open(ByVal items() As 項目, Optional ByVal configure As Action(Of Frmプリント範囲予約.mFrmプリント範囲) = Nothing) As Host
+    Public Shared Function Open(ByVal items() As 項目, Optional ByVal configure As Action(Of Frmプリント範囲予約.mFrmプリント範囲) = Nothing,
+                                Optional ByVal waitShown As Boolean = True) As Host
         Dim h As New Host
         PlaceSettings()
-        Ui.Run(Sub()
+        Dim show As Action = Sub()
                    Dim f As New Frmプリント範囲予約.mFrmプリント範囲
                    h.Form = f
                    f.gudt項目Data = items
@@ -202,7 +208,12 @@ Public Class Host
                    AddHandler f.Frmプリント範囲_Rbn2Chg, Sub(e) h.Events.Add("Rbn2Chg" & e)
                    AddHandler f.Frmプリント範囲_Chk1Chg, Sub(e) h.Events.Add("Chk1Chg" & e)
                    f.Show()
-               End Sub)
+               End Sub
+        If Not waitShown Then
+            Ui.Post(show)
+            Return h
+        End If
+        Ui.Run(show)
         Ui.WaitFor(Function() h.Shown, "Frmプリント範囲_ShownGo")
         Ui.WaitFor(Function() System.Windows.Forms.Form.ActiveForm Is h.Form, "the form to be active")
         Ui.Settle()

@@ -81,7 +81,7 @@ Public Class LookupTests
                 Dim dialog = Shown(Of mFrmステータス選択)()
                 Ui.Keys(keys)
                 Ui.WaitFor(Function() Not dialog.Visible, "the dialog to close")
-                Assert.Equal("状態2,状態7,", Texts(h, "lblステータスNmFrom")(0))
+                Assert.Equal({"状態2,状態7,", "2,7,"}, Texts(h, "lblステータスNmFrom", "txtステータスFrom"))
             Next
         Finally
             h.Close()
@@ -107,22 +107,40 @@ Public Class LookupTests
             HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, "txt日付From")
             Ui.Keys("Right", "Down", "Return")
             Assert.Equal("2025/01/29", Texts(h, "txt日付From")(0))
+            For Each box In {"txt年月To", "txt日付To"}
+                Ui.Run(Sub() h.Form.Controls.Find(box, True)(0).Focus())
+                Ui.Keys("ctrl+a", "BackSpace")
+                calendar = HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, box)
+                Assert.Equal(Date.Today, Ui.Run(Function() calendar.mclMCalender1.SelectionEnd))
+                Ui.Keys("Escape")
+                Closed(Of Frmプリント範囲予約.mFrmMCalender)()
+            Next
+            Ui.Run(Sub() h.Form.txt年月From.Focus())
+            Ui.Keys("ctrl+a", "BackSpace")
+            Ui.Click(Ui.Run(Function() h.Form.txt年月From), times:=2)
+            calendar = Shown(Of Frmプリント範囲予約.mFrmMCalender)()
+            Assert.Equal(Date.Today, Ui.Run(Function() calendar.mclMCalender1.SelectionEnd))
+            Ui.Keys("Escape")
+            Closed(Of Frmプリント範囲予約.mFrmMCalender)()
         Finally
             h.Close()
         End Try
     End Sub
 
     <Fact>
-    Public Sub A_click_on_a_single_items_label_opens_that_items_look_up()
+    Public Sub A_click_on_a_single_items_label_opens_that_items_look_up_and_the_focused_box_keeps_its_own()
         Dim travel = Host.Item(4, "旅行", home:=201).Item2
         travel.mintToTxtFlag = 0
-        Dim h = Open(Tuple.Create(4, travel))
+        Dim h = Open(Host.Item(1, "店舗", home:=1), Tuple.Create(4, travel))
         Try
             Ui.Click(Ui.Run(Function() h.Form.lbl旅行))
             Shown(Of FrmRyokou_Get.mfrmRYOKOU_GET)()
             Ui.Keys("Down", "Return")
             Closed(Of mfrmMASTER_GET_Rs)()
             Assert.Equal({"5", "旅行5"}, Texts(h, "txt旅行From", "lbl旅行NmFrom"))
+            Assert.Equal(GetType(mfrmMASTER_GET_Rs), HomeIn(Of mfrmMASTER_GET_Rs)(h, "txt店舗From").GetType())
+            Ui.Keys("Escape")
+            Closed(Of mfrmMASTER_GET_Rs)()
         Finally
             h.Close()
         End Try

@@ -87,13 +87,16 @@ Public Class PeriodTests
     Public Sub Radio_group_2_switches_between_one_date_and_a_period()
         Db.Reset()
         Dim h = Host.Open(Host.Items(Period()),
-                          Sub(f) f.gudtラジオボックス項目Data(2) = Host.Group("指定", 200, 440, "通常", "2", "3", "4", "5", "期間"))
+                          Sub(f) f.gudtラジオボックス項目Data(2) = Host.Group("指定", 8, 440, "通常", "2", "3", "4", "5", "期間", "7"))
         Dim visible = Function() Ui.Run(Function() {h.Form.txt年月From.Visible, h.Form.txt日付From.Visible, h.Form.txt日付To.Visible})
         Try
             Assert.Equal({False, True, False}, visible())
             Ui.Click(Ui.Run(Function() h.Form.rbn2_6))
             Assert.Equal({True, True, True}, visible())
             Assert.Contains(46, h.Outs)
+            Ui.Click(Ui.Run(Function() h.Form.rbn2_7))
+            Assert.Equal({False, True, False}, visible())
+            Ui.Click(Ui.Run(Function() h.Form.rbn2_6))
             Ui.Click(Ui.Run(Function() h.Form.rbn2_1))
             Assert.Equal({False, True, False}, visible())
             Dim today As String = Date.Today.ToString("yyyy/MM/dd")
