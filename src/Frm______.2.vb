@@ -312,11 +312,8 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(9).mintFlag = 10 Or gudt項目Data(9).mintFlag = 11 Then
             Call Subステータス自由選択()
         ElseIf gudt項目Data(9).mintToTxtFlag = 0 Then
-            ' A label cannot take focus, so the tag goes on whatever control currently has focus.
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = C_ステータスF   'タグセット 
-            Call subタグ処理()
-            objActive.Tag = objTag
+            ' A label cannot take focus, so its item's tag is handed to subタグ処理.
+            Call subタグ処理(C_ステータスF)   'タグセット 
         End If
     End Sub
 
@@ -470,10 +467,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(8).mintFlag = 10 Or gudt項目Data(8).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(8).mintToTxtFlag = 0 Then
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = C_タイプF   'タグセット 
-            Call subタグ処理()
-            objActive.Tag = objTag
+            Call subタグ処理(C_タイプF)   'タグセット 
         End If
     End Sub
     Private Sub cboタイプFrom_DropDown(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDown
@@ -615,10 +609,7 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
             '自由作成(未実装)
         ElseIf gudt項目Data(7).mintToTxtFlag = 0 Then
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = C_パターンF   'タグセット 
-            Call subタグ処理()
-            objActive.Tag = objTag
+            Call subタグ処理(C_パターンF)   'タグセット 
         End If
     End Sub
     Private Sub cboパターンFrom_DropDown(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDown

@@ -181,12 +181,9 @@ Partial Public Class mFrmプリント範囲
         ' Clicks on the label are ignored when the item's mintFlag is 10 or 11.
         If gudt項目Data(10).mintFlag = 10 Or gudt項目Data(10).mintFlag = 11 Then Exit Sub
         If gudt項目Data(10).mintToTxtFlag = 0 Then
-            ' The Tag is set on whichever control has focus, not on the label, before subタグ処理
-            ' runs.
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = C_手配F
-            subタグ処理()
-            objActive.Tag = objTag
+            ' The label hands its item's tag to subタグ処理; the focused control's Tag is left as it
+            ' is.
+            subタグ処理(C_手配F)
         End If
     End Sub
     Private Sub cbo手配From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDown
@@ -581,10 +578,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub lbl旅行_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lbl旅行.MouseClick
         If gudt項目Data(4).mintFlag = 10 Or gudt項目Data(4).mintFlag = 11 Then Exit Sub
         If gudt項目Data(4).mintToTxtFlag = 0 Then
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = C_旅行F
-            subタグ処理()
-            objActive.Tag = objTag
+            subタグ処理(C_旅行F)
         End If
     End Sub
     Private Sub cbo旅行From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDown

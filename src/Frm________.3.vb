@@ -174,11 +174,8 @@ Partial Public Class mFrmプリント範囲
                 mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
             End If
             '-------------------------------------------------------------------
-            Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-            objActive.Tag = 3
             'タグ処理設定
-            subタグ処理()
-            objActive.Tag = objTag
+            subタグ処理(3)
             'カーソル移動
             mcl_NotUse.Focus()
         End If
@@ -574,11 +571,8 @@ Partial Public Class mFrmプリント範囲
                 If gudt項目Data(1).mintToTxtFlag = 0 Then
                     '←「branch-from⇔to」に繋がり
 
-                    Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-                    objActive.Tag = 1
                     'タグ処理設定
-                    subタグ処理()
-                    objActive.Tag = objTag
+                    subタグ処理(1)
 
                 End If
             End If

@@ -367,11 +367,8 @@ Partial Public Class mFrmプリント範囲
         If gudt項目Data(11).mintFlag = 10 Or gudt項目Data(11).mintFlag = 11 Then
         Else
             If gudt項目Data(11).mintToTxtFlag = 0 Then
-                ' The focused control's Tag is set for subタグ処理 to read, then put back.
-                Dim objActive As Control = Me.ActiveControl, objTag As Object = objActive.Tag
-                objActive.Tag = C_食事場所F
-                Call subタグ処理()
-                objActive.Tag = objTag
+                ' The item's tag is handed to subタグ処理; the focused control's Tag is left as it is.
+                Call subタグ処理(C_食事場所F)
             End If
         End If
     End Sub
@@ -423,17 +420,21 @@ Partial Public Class mFrmプリント範囲
 #End Region
 
     ''' <summary>
-    ''' Maps the focused control's Tag to its item index: each item has an odd From tag and the next
-    ''' even To tag, e.g. 21/22 map to item 11. A tag with no case leaves Koumoku at 0, so
-    ''' gudt項目Data(0) is checked instead.
+    ''' Maps the focused control's Tag, or the tag a label click hands in, to its item index: each
+    ''' item has an odd From tag and the next even To tag, e.g. 21/22 map to item 11. A tag with no
+    ''' case leaves Koumoku at 0, so gudt項目Data(0) is checked instead.
     ''' </summary>
-    Private Sub subタグ処理()
+    Private Sub subタグ処理(Optional ByVal intTag As Integer = 0)
         Dim Koumoku As Integer
 
         mintTag = 0
         ' The Tag is kept in mintTag because the lookup routines below branch on it after the
         ' dialog closes.
-        mintTag = Me.ActiveControl.Tag
+        If intTag <> 0 Then
+            mintTag = intTag
+        Else
+            mintTag = Me.ActiveControl.Tag
+        End If
         Select Case mintTag
             Case 1, 2
                 Koumoku = 1

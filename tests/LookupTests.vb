@@ -107,21 +107,17 @@ Public Class LookupTests
             HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, "txt日付From")
             Ui.Keys("Right", "Down", "Return")
             Assert.Equal("2025/01/29", Texts(h, "txt日付From")(0))
-            For Each box In {"txt年月To", "txt日付To"}
-                Ui.Run(Sub() h.Form.Controls.Find(box, True)(0).Focus())
+            ' An emptied box opens the calendar on the start date, by Home or by a double-click.
+            For Each target In {("txt年月To", False), ("txt日付To", False), ("txt年月From", True)}
+                Dim box = Ui.Run(Function() h.Form.Controls.Find(target.Item1, True)(0))
+                Ui.Run(Sub() box.Focus())
                 Ui.Keys("ctrl+a", "BackSpace")
-                calendar = HomeIn(Of Frmプリント範囲予約.mFrmMCalender)(h, box)
+                If target.Item2 Then Ui.Click(box, times:=2) Else Ui.Keys("Home")
+                calendar = Shown(Of Frmプリント範囲予約.mFrmMCalender)()
                 Assert.Equal(Date.Today, Ui.Run(Function() calendar.mclMCalender1.SelectionEnd))
                 Ui.Keys("Escape")
                 Closed(Of Frmプリント範囲予約.mFrmMCalender)()
             Next
-            Ui.Run(Sub() h.Form.txt年月From.Focus())
-            Ui.Keys("ctrl+a", "BackSpace")
-            Ui.Click(Ui.Run(Function() h.Form.txt年月From), times:=2)
-            calendar = Shown(Of Frmプリント範囲予約.mFrmMCalender)()
-            Assert.Equal(Date.Today, Ui.Run(Function() calendar.mclMCalender1.SelectionEnd))
-            Ui.Keys("Escape")
-            Closed(Of Frmプリント範囲予約.mFrmMCalender)()
         Finally
             h.Close()
         End Try
