@@ -18,7 +18,7 @@ Public Class mFrmMCalender
     Private Sub mFrmMCalender_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Backward moves stop at 1900/01/01, the calendar's MinDate; forward moves add without a
         ' limit check.
-        Dim m As Date = "1900/01/01"
+        Dim dtmMinDate As Date = "1900/01/01"
         Select Case e.KeyCode
             Case Keys.Escape
                 mblnOutFlag = False
@@ -27,8 +27,8 @@ Public Class mFrmMCalender
                 mblnOutFlag = False
                 Me.Close()
             Case Keys.Up
-                If mclMCalender1.SelectionEnd.AddDays(-7) < m Then
-                    mclMCalender1.SelectionEnd = m
+                If mclMCalender1.SelectionEnd.AddDays(-7) < dtmMinDate Then
+                    mclMCalender1.SelectionEnd = dtmMinDate
                 Else
                     mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(-7)
                 End If
@@ -37,8 +37,8 @@ Public Class mFrmMCalender
             Case Keys.PageUp
                 ' Example: 1900/01/20 minus one month falls before the minimum, so the selection
                 ' becomes 1900/01/01.
-                If mclMCalender1.SelectionEnd.AddMonths(-1) < m Then
-                    mclMCalender1.SelectionEnd = m
+                If mclMCalender1.SelectionEnd.AddMonths(-1) < dtmMinDate Then
+                    mclMCalender1.SelectionEnd = dtmMinDate
                 Else
                     mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddMonths(-1)
                 End If
@@ -47,8 +47,8 @@ Public Class mFrmMCalender
             Case Keys.Right
                 mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(1)
             Case Keys.Left
-                If mclMCalender1.SelectionEnd.AddDays(-1) < m Then
-                    mclMCalender1.SelectionEnd = m
+                If mclMCalender1.SelectionEnd.AddDays(-1) < dtmMinDate Then
+                    mclMCalender1.SelectionEnd = dtmMinDate
                 Else
                     mclMCalender1.SelectionEnd = mclMCalender1.SelectionEnd.AddDays(-1)
                 End If

@@ -47,7 +47,7 @@ Partial Public Class mFrmプリント範囲
 #End Region
 
 #Region "イベントプロシージャ            "
-    Private Sub mFrmプリント範囲予約_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub mFrmプリント範囲_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         gobjCommDB.psb共通終了()
         ' Close the connection only when this form opened it in Load. A connection handed in by
         ' the host stays open for the host to close.
@@ -68,7 +68,7 @@ Partial Public Class mFrmプリント範囲
         gobjBus = Nothing
         gFrmステータス選択 = Nothing
     End Sub
-    Private Sub mFrmプリント範囲予約_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mFrmプリント範囲_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         gstrAPL_PATH = Application.StartupPath
         gobjCommDB.mstrPATH = gstrAPL_PATH
 
@@ -288,7 +288,7 @@ Partial Public Class mFrmプリント範囲
         sub画面項目セット処理()
 
     End Sub
-    Private Sub Frmプリント範囲予約_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub mFrmプリント範囲_Shown(sender As Object, e As EventArgs) Handles Me.Shown
 
 
         ' Odd indices are From fields and even indices are their To fields: 1/2 store, 3/4 month,

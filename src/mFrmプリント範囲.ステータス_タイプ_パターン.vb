@@ -4,7 +4,7 @@ Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Frmプリント範囲予約_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub mFrmプリント範囲_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.ShiftKey Then
             ' Holding Shift switches the function key display to set 2; KeyUp restores set 1.
             CntFP.cntsubFP_Disp(2)
@@ -36,7 +36,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
 
-    Private Sub FrmMT0707_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+    Private Sub mFrmプリント範囲_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         'キーアップイベント
         If e.KeyCode = Keys.ShiftKey Then
             CntFP.cntsubFP_Disp(1)

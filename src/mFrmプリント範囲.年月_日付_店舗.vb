@@ -94,7 +94,7 @@ Partial Public Class mFrmプリント範囲
             End If
         End If
     End Sub
-    Private Sub txt年月to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月To.DoubleClick
+    Private Sub txt年月To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt年月To.DoubleClick
         '-------------------------------------------------------------------
         '   Ｘ年月日　ダブルクリック（・・）
         '   [In]  なし
@@ -355,7 +355,7 @@ Partial Public Class mFrmプリント範囲
         End If
 
     End Sub
-    Private Sub txt日付to_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付To.DoubleClick
+    Private Sub txt日付To_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付To.DoubleClick
         '-------------------------------------------------------------------
         '   Ｘ年月日　ダブルクリック（・・）
         '   [In]  なし

@@ -1,6 +1,4 @@
-Imports Frmプリント範囲予約.mFrmプリント範囲
-
-''' <summary>Jobs 2, 4, 5, 7, 8 and 9: the ranges, keys, buttons and focus moves, typed and clicked.</summary>
+''' <summary>The ranges, keys, buttons and focus moves, typed and clicked.</summary>
 Public Class ControlsTests
     Private Shared Function Box(ByVal h As Host, ByVal name As String) As Control
         Return Ui.Run(Function() h.Form.Controls.Find(name, True)(0))

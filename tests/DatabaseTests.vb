@@ -1,6 +1,4 @@
-Imports Frmプリント範囲予約.mFrmプリント範囲
-
-''' <summary>Job 1 and job 10: the masters the form loads from the database, and the host's name look-ups.</summary>
+''' <summary>The masters the form loads from the database, and the host's name look-ups.</summary>
 Public Class DatabaseTests
     ''' <summary>The rows of each master, put in out of code order, with one name each.</summary>
     Private Shared Sub PutMasters()

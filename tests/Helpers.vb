@@ -6,29 +6,29 @@ Imports Frmプリント範囲予約.mFrmプリント範囲
 
 ''' <summary>The UI thread, with its message loop, that every test drives its forms on.</summary>
 Public NotInheritable Class Ui
-    Private Shared ReadOnly uiThread As New Lazy(Of Control)(AddressOf Start)
+    Private Shared ReadOnly marshalControl As New Lazy(Of Control)(AddressOf Start)
 
     ''' <summary>Starts the UI thread; its control marshals the calls onto it.</summary>
     Private Shared Function Start() As Control
         Dim marshal As Control = Nothing
         Dim ready As New ManualResetEventSlim
-        Dim ui As New Thread(Sub()
-                                 marshal = New Control
-                                 marshal.CreateControl()
-                                 Dim handle = marshal.Handle
-                                 ready.Set()
-                                 Application.Run()
-                             End Sub)
-        ui.SetApartmentState(ApartmentState.STA)
-        ui.IsBackground = True
-        ui.Start()
+        Dim uiThread As New Thread(Sub()
+                                       marshal = New Control
+                                       marshal.CreateControl()
+                                       Dim handle = marshal.Handle
+                                       ready.Set()
+                                       Application.Run()
+                                   End Sub)
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
         ready.Wait()
         Return marshal
     End Function
 
     Private Shared ReadOnly Property marshal As Control
         Get
-            Return uiThread.Value
+            Return marshalControl.Value
         End Get
     End Property
 

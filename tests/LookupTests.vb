@@ -2,7 +2,7 @@ Imports FrmMaster_Get_Rs
 Imports Frmステータス選択
 Imports Frmプリント範囲予約.mFrmプリント範囲
 
-''' <summary>Job 6: the look-ups from a box, each real dialog driven by keys or clicks while it is shown.</summary>
+''' <summary>The look-ups from a box, each real dialog driven by keys or clicks while it is shown.</summary>
 Public Class LookupTests
     Private Shared Function Open(ByVal ParamArray items() As Tuple(Of Integer, 項目)) As Host
         Db.Reset()

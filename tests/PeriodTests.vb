@@ -1,6 +1,6 @@
 Imports Frmプリント範囲予約.mFrmプリント範囲
 
-''' <summary>Job 3: the business period, from the database date and the business calendar.</summary>
+''' <summary>The business period, from the database date and the business calendar.</summary>
 Public Class PeriodTests
     Private Shared Function Period(Optional ByVal monthFrom As Long = 0, Optional ByVal monthTo As Long = 999999,
                                    Optional ByVal dateFrom As Long = 0, Optional ByVal dateTo As Long = 99999999) As Tuple(Of Integer, 項目)()

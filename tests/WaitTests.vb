@@ -1,4 +1,4 @@
-''' <summary>Job 11: the wait message form.</summary>
+''' <summary>The wait message form.</summary>
 Public Class WaitTests
     Private Shared Function ShowWait() As Frmプリント範囲予約.Frmプリント範囲予約予約_Wait
         Dim wait = Ui.Run(Function() New Frmプリント範囲予約.Frmプリント範囲予約予約_Wait())
