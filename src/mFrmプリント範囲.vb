@@ -1,7 +1,7 @@
 Option Explicit On
 
 Imports Microsoft.VisualBasic
-Imports Frmプリント範囲予約.cls共通
+Imports cls共通
 
 Imports Oracle.DataAccess.Client
 
