@@ -192,7 +192,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗.BackColor = System.Drawing.Color.Transparent
         Me.lbl店舗.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗.Location = New System.Drawing.Point(C_RBN1_6, 96)
+        Me.lbl店舗.Location = New System.Drawing.Point(36, 96)
         Me.lbl店舗.Name = "lbl店舗"
         Me.lbl店舗.Size = New System.Drawing.Size(150, 28)
         Me.lbl店舗.TabIndex = 0
@@ -282,10 +282,10 @@ Partial Class mFrmプリント範囲
         Me.lbl日付.BackColor = System.Drawing.Color.Transparent
         Me.lbl日付.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl日付.Location = New System.Drawing.Point(C_RBN1_6, 144)
+        Me.lbl日付.Location = New System.Drawing.Point(36, 144)
         Me.lbl日付.Name = "lbl日付"
         Me.lbl日付.Size = New System.Drawing.Size(150, 28)
-        Me.lbl日付.TabIndex = C_RBN3_6
+        Me.lbl日付.TabIndex = 56
         Me.lbl日付.Tag = "3"
         Me.lbl日付.Text = "日付:"
         Me.lbl日付.TextAlign = System.Drawing.ContentAlignment.BottomRight
@@ -392,7 +392,7 @@ Partial Class mFrmプリント範囲
         Me.gbox_chk_1.Location = New System.Drawing.Point(448, 96)
         Me.gbox_chk_1.Name = "gbox_chk_1"
         Me.gbox_chk_1.Size = New System.Drawing.Size(344, 62)
-        Me.gbox_chk_1.TabIndex = C_RBN1_1
+        Me.gbox_chk_1.TabIndex = 31
         Me.gbox_chk_1.TabStop = False
         Me.gbox_chk_1.Tag = "0"
         Me.gbox_chk_1.Text = "GroupBox_CHK1"
@@ -403,7 +403,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_8.AutoSize = True
         Me.chk1_8.Location = New System.Drawing.Point(268, 20)
         Me.chk1_8.Name = "chk1_8"
-        Me.chk1_8.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_8.Size = New System.Drawing.Size(137, 25)
         Me.chk1_8.TabIndex = 8
         Me.chk1_8.Tag = "0"
         Me.chk1_8.Text = "CheckBox5"
@@ -415,7 +415,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_7.AutoSize = True
         Me.chk1_7.Location = New System.Drawing.Point(244, 20)
         Me.chk1_7.Name = "chk1_7"
-        Me.chk1_7.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_7.Size = New System.Drawing.Size(137, 25)
         Me.chk1_7.TabIndex = 7
         Me.chk1_7.Tag = "0"
         Me.chk1_7.Text = "CheckBox5"
@@ -427,7 +427,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_6.AutoSize = True
         Me.chk1_6.Location = New System.Drawing.Point(224, 20)
         Me.chk1_6.Name = "chk1_6"
-        Me.chk1_6.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_6.Size = New System.Drawing.Size(137, 25)
         Me.chk1_6.TabIndex = 6
         Me.chk1_6.Tag = "0"
         Me.chk1_6.Text = "CheckBox5"
@@ -439,7 +439,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_5.AutoSize = True
         Me.chk1_5.Location = New System.Drawing.Point(192, 20)
         Me.chk1_5.Name = "chk1_5"
-        Me.chk1_5.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_5.Size = New System.Drawing.Size(137, 25)
         Me.chk1_5.TabIndex = 5
         Me.chk1_5.Tag = "0"
         Me.chk1_5.Text = "CheckBox5"
@@ -451,7 +451,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_4.AutoSize = True
         Me.chk1_4.Location = New System.Drawing.Point(156, 20)
         Me.chk1_4.Name = "chk1_4"
-        Me.chk1_4.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_4.Size = New System.Drawing.Size(137, 25)
         Me.chk1_4.TabIndex = 4
         Me.chk1_4.Tag = "0"
         Me.chk1_4.Text = "CheckBox4"
@@ -463,7 +463,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_3.AutoSize = True
         Me.chk1_3.Location = New System.Drawing.Point(96, 20)
         Me.chk1_3.Name = "chk1_3"
-        Me.chk1_3.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_3.Size = New System.Drawing.Size(137, 25)
         Me.chk1_3.TabIndex = 3
         Me.chk1_3.Tag = "0"
         Me.chk1_3.Text = "CheckBox3"
@@ -473,9 +473,9 @@ Partial Class mFrmプリント範囲
         'chk1_2
         '
         Me.chk1_2.AutoSize = True
-        Me.chk1_2.Location = New System.Drawing.Point(C_RBN2_4, 20)
+        Me.chk1_2.Location = New System.Drawing.Point(44, 20)
         Me.chk1_2.Name = "chk1_2"
-        Me.chk1_2.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_2.Size = New System.Drawing.Size(137, 25)
         Me.chk1_2.TabIndex = 2
         Me.chk1_2.Tag = "0"
         Me.chk1_2.Text = "CheckBox2"
@@ -487,7 +487,7 @@ Partial Class mFrmプリント範囲
         Me.chk1_1.AutoSize = True
         Me.chk1_1.Location = New System.Drawing.Point(12, 20)
         Me.chk1_1.Name = "chk1_1"
-        Me.chk1_1.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk1_1.Size = New System.Drawing.Size(137, 25)
         Me.chk1_1.TabIndex = 1
         Me.chk1_1.Tag = "0"
         Me.chk1_1.Text = "CheckBox1"
@@ -520,7 +520,7 @@ Partial Class mFrmプリント範囲
         '
         'cbo日付From
         '
-        Me.cbo日付From.DropDownWidth = C_手配F
+        Me.cbo日付From.DropDownWidth = 19
         Me.cbo日付From.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo日付From.FormattingEnabled = True
         Me.cbo日付From.IntegralHeight = False
@@ -538,7 +538,7 @@ Partial Class mFrmプリント範囲
         Me.lbl店舗Note.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.lbl店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗Note.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl店舗Note.Location = New System.Drawing.Point(C_RBN1_2, 116)
+        Me.lbl店舗Note.Location = New System.Drawing.Point(32, 116)
         Me.lbl店舗Note.Name = "lbl店舗Note"
         Me.lbl店舗Note.Size = New System.Drawing.Size(436, 20)
         Me.lbl店舗Note.TabIndex = 297
@@ -624,7 +624,7 @@ Partial Class mFrmプリント範囲
         Me.gbox_rbn_1.Location = New System.Drawing.Point(464, 288)
         Me.gbox_rbn_1.Name = "gbox_rbn_1"
         Me.gbox_rbn_1.Size = New System.Drawing.Size(384, 62)
-        Me.gbox_rbn_1.TabIndex = C_RBN1_3
+        Me.gbox_rbn_1.TabIndex = 33
         Me.gbox_rbn_1.TabStop = False
         Me.gbox_rbn_1.Tag = "0"
         Me.gbox_rbn_1.Text = "GroupBox_rbn1"
@@ -632,7 +632,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_8
         '
-        Me.rbn1_8.Location = New System.Drawing.Point(C_CalendarWidth, 28)
+        Me.rbn1_8.Location = New System.Drawing.Point(136, 28)
         Me.rbn1_8.Name = "rbn1_8"
         Me.rbn1_8.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_8.TabIndex = 8
@@ -656,7 +656,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_6
         '
-        Me.rbn1_6.Location = New System.Drawing.Point(244, C_時間帯T)
+        Me.rbn1_6.Location = New System.Drawing.Point(244, 24)
         Me.rbn1_6.Name = "rbn1_6"
         Me.rbn1_6.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_6.TabIndex = 6
@@ -668,7 +668,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_5
         '
-        Me.rbn1_5.Location = New System.Drawing.Point(68, C_時間帯T)
+        Me.rbn1_5.Location = New System.Drawing.Point(68, 24)
         Me.rbn1_5.Name = "rbn1_5"
         Me.rbn1_5.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_5.TabIndex = 5
@@ -692,7 +692,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_3
         '
-        Me.rbn1_3.Location = New System.Drawing.Point(92, C_時間帯T)
+        Me.rbn1_3.Location = New System.Drawing.Point(92, 24)
         Me.rbn1_3.Name = "rbn1_3"
         Me.rbn1_3.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_3.TabIndex = 3
@@ -704,7 +704,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_2
         '
-        Me.rbn1_2.Location = New System.Drawing.Point(C_RBN3_2, C_時間帯T)
+        Me.rbn1_2.Location = New System.Drawing.Point(52, 24)
         Me.rbn1_2.Name = "rbn1_2"
         Me.rbn1_2.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_2.TabIndex = 2
@@ -716,7 +716,7 @@ Partial Class mFrmプリント範囲
         '
         'rbn1_1
         '
-        Me.rbn1_1.Location = New System.Drawing.Point(12, C_時間帯T)
+        Me.rbn1_1.Location = New System.Drawing.Point(12, 24)
         Me.rbn1_1.Name = "rbn1_1"
         Me.rbn1_1.Size = New System.Drawing.Size(135, 28)
         Me.rbn1_1.TabIndex = 1
@@ -770,7 +770,7 @@ Partial Class mFrmプリント範囲
         Me.lbl時間帯Note.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.lbl時間帯Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl時間帯Note.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl時間帯Note.Location = New System.Drawing.Point(C_RBN1_6, 120)
+        Me.lbl時間帯Note.Location = New System.Drawing.Point(36, 120)
         Me.lbl時間帯Note.Name = "lbl時間帯Note"
         Me.lbl時間帯Note.Size = New System.Drawing.Size(436, 20)
         Me.lbl時間帯Note.TabIndex = 572
@@ -803,7 +803,7 @@ Partial Class mFrmプリント範囲
         Me.lbl時間帯NmFrom.Location = New System.Drawing.Point(196, 104)
         Me.lbl時間帯NmFrom.Name = "lbl時間帯NmFrom"
         Me.lbl時間帯NmFrom.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
-        Me.lbl時間帯NmFrom.TabIndex = C_Left_E
+        Me.lbl時間帯NmFrom.TabIndex = 570
         Me.lbl時間帯NmFrom.Text = "　"
         Me.lbl時間帯NmFrom.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         Me.lbl時間帯NmFrom.Visible = False
@@ -830,7 +830,7 @@ Partial Class mFrmプリント範囲
         Me.txt時間帯To.NnsOnlyChar = ""
         Me.txt時間帯To.NnsSelAll = True
         Me.txt時間帯To.Nnsﾏｲﾅｽ = False
-        Me.txt時間帯To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt時間帯To.Size = New System.Drawing.Size(183, 26)
         Me.txt時間帯To.TabIndex = 569
         Me.txt時間帯To.Tag = "24"
         Me.txt時間帯To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -858,8 +858,8 @@ Partial Class mFrmプリント範囲
         Me.txt時間帯From.NnsOnlyChar = ""
         Me.txt時間帯From.NnsSelAll = True
         Me.txt時間帯From.Nnsﾏｲﾅｽ = False
-        Me.txt時間帯From.Size = New System.Drawing.Size(183, C_地区T)
-        Me.txt時間帯From.TabIndex = C_ComboBoxX_To
+        Me.txt時間帯From.Size = New System.Drawing.Size(183, 26)
+        Me.txt時間帯From.TabIndex = 568
         Me.txt時間帯From.Tag = "23"
         Me.txt時間帯From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txt時間帯From.Visible = False
@@ -970,7 +970,7 @@ Partial Class mFrmプリント範囲
         Me.txt手配From.NnsOnlyChar = ""
         Me.txt手配From.NnsSelAll = True
         Me.txt手配From.Nnsﾏｲﾅｽ = False
-        Me.txt手配From.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt手配From.Size = New System.Drawing.Size(183, 26)
         Me.txt手配From.TabIndex = 550
         Me.txt手配From.Tag = "19"
         Me.txt手配From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -998,7 +998,7 @@ Partial Class mFrmプリント範囲
         Me.txt手配To.NnsOnlyChar = ""
         Me.txt手配To.NnsSelAll = True
         Me.txt手配To.Nnsﾏｲﾅｽ = False
-        Me.txt手配To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt手配To.Size = New System.Drawing.Size(183, 26)
         Me.txt手配To.TabIndex = 551
         Me.txt手配To.Tag = "20"
         Me.txt手配To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1108,7 +1108,7 @@ Partial Class mFrmプリント範囲
         Me.txt食事場所From.NnsOnlyChar = ""
         Me.txt食事場所From.NnsSelAll = True
         Me.txt食事場所From.Nnsﾏｲﾅｽ = False
-        Me.txt食事場所From.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt食事場所From.Size = New System.Drawing.Size(183, 26)
         Me.txt食事場所From.TabIndex = 559
         Me.txt食事場所From.Tag = "21"
         Me.txt食事場所From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1161,7 +1161,7 @@ Partial Class mFrmプリント範囲
         Me.txt食事場所To.NnsOnlyChar = ""
         Me.txt食事場所To.NnsSelAll = True
         Me.txt食事場所To.Nnsﾏｲﾅｽ = False
-        Me.txt食事場所To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt食事場所To.Size = New System.Drawing.Size(183, 26)
         Me.txt食事場所To.TabIndex = 560
         Me.txt食事場所To.Tag = "22"
         Me.txt食事場所To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1186,7 +1186,7 @@ Partial Class mFrmプリント範囲
         Me.cbo日付To.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo日付To.FormattingEnabled = True
         Me.cbo日付To.IntegralHeight = False
-        Me.cbo日付To.Location = New System.Drawing.Point(C_RBN3_2, 140)
+        Me.cbo日付To.Location = New System.Drawing.Point(52, 140)
         Me.cbo日付To.Name = "cbo日付To"
         Me.cbo日付To.Size = New System.Drawing.Size(20, 28)
         Me.cbo日付To.TabIndex = 325
@@ -1283,7 +1283,7 @@ Partial Class mFrmプリント範囲
         '
         'cbo年月From
         '
-        Me.cbo年月From.DropDownWidth = C_手配F
+        Me.cbo年月From.DropDownWidth = 19
         Me.cbo年月From.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo年月From.FormattingEnabled = True
         Me.cbo年月From.IntegralHeight = False
@@ -1314,7 +1314,7 @@ Partial Class mFrmプリント範囲
         Me.cbo年月To.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo年月To.FormattingEnabled = True
         Me.cbo年月To.IntegralHeight = False
-        Me.cbo年月To.Location = New System.Drawing.Point(C_RBN3_2, 212)
+        Me.cbo年月To.Location = New System.Drawing.Point(52, 212)
         Me.cbo年月To.Name = "cbo年月To"
         Me.cbo年月To.Size = New System.Drawing.Size(20, 28)
         Me.cbo年月To.TabIndex = 0
@@ -1361,7 +1361,7 @@ Partial Class mFrmプリント範囲
         Me.lbl年月NmTo.Location = New System.Drawing.Point(80, 228)
         Me.lbl年月NmTo.Name = "lbl年月NmTo"
         Me.lbl年月NmTo.Size = New System.Drawing.Size(C_ComboBoxWidth, 20)
-        Me.lbl年月NmTo.TabIndex = C_Left_B
+        Me.lbl年月NmTo.TabIndex = 335
         Me.lbl年月NmTo.Text = "　"
         Me.lbl年月NmTo.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         Me.lbl年月NmTo.Visible = False
@@ -1380,7 +1380,7 @@ Partial Class mFrmプリント範囲
         Me.gbox_chk_2.Location = New System.Drawing.Point(448, 160)
         Me.gbox_chk_2.Name = "gbox_chk_2"
         Me.gbox_chk_2.Size = New System.Drawing.Size(380, 62)
-        Me.gbox_chk_2.TabIndex = C_RBN1_2
+        Me.gbox_chk_2.TabIndex = 32
         Me.gbox_chk_2.TabStop = False
         Me.gbox_chk_2.Tag = "0"
         Me.gbox_chk_2.Text = "GroupBox_CHK2"
@@ -1391,7 +1391,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_8.AutoSize = True
         Me.chk2_8.Location = New System.Drawing.Point(268, 20)
         Me.chk2_8.Name = "chk2_8"
-        Me.chk2_8.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_8.Size = New System.Drawing.Size(137, 25)
         Me.chk2_8.TabIndex = 8
         Me.chk2_8.Tag = "0"
         Me.chk2_8.Text = "CheckBox5"
@@ -1403,7 +1403,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_7.AutoSize = True
         Me.chk2_7.Location = New System.Drawing.Point(244, 20)
         Me.chk2_7.Name = "chk2_7"
-        Me.chk2_7.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_7.Size = New System.Drawing.Size(137, 25)
         Me.chk2_7.TabIndex = 7
         Me.chk2_7.Tag = "0"
         Me.chk2_7.Text = "CheckBox5"
@@ -1415,7 +1415,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_6.AutoSize = True
         Me.chk2_6.Location = New System.Drawing.Point(220, 20)
         Me.chk2_6.Name = "chk2_6"
-        Me.chk2_6.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_6.Size = New System.Drawing.Size(137, 25)
         Me.chk2_6.TabIndex = 6
         Me.chk2_6.Tag = "0"
         Me.chk2_6.Text = "CheckBox5"
@@ -1427,7 +1427,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_5.AutoSize = True
         Me.chk2_5.Location = New System.Drawing.Point(192, 20)
         Me.chk2_5.Name = "chk2_5"
-        Me.chk2_5.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_5.Size = New System.Drawing.Size(137, 25)
         Me.chk2_5.TabIndex = 5
         Me.chk2_5.Tag = "0"
         Me.chk2_5.Text = "CheckBox5"
@@ -1439,7 +1439,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_4.AutoSize = True
         Me.chk2_4.Location = New System.Drawing.Point(156, 20)
         Me.chk2_4.Name = "chk2_4"
-        Me.chk2_4.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_4.Size = New System.Drawing.Size(137, 25)
         Me.chk2_4.TabIndex = 4
         Me.chk2_4.Tag = "0"
         Me.chk2_4.Text = "CheckBox4"
@@ -1451,7 +1451,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_3.AutoSize = True
         Me.chk2_3.Location = New System.Drawing.Point(96, 20)
         Me.chk2_3.Name = "chk2_3"
-        Me.chk2_3.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_3.Size = New System.Drawing.Size(137, 25)
         Me.chk2_3.TabIndex = 3
         Me.chk2_3.Tag = "0"
         Me.chk2_3.Text = "CheckBox3"
@@ -1461,9 +1461,9 @@ Partial Class mFrmプリント範囲
         'chk2_2
         '
         Me.chk2_2.AutoSize = True
-        Me.chk2_2.Location = New System.Drawing.Point(C_RBN2_4, 20)
+        Me.chk2_2.Location = New System.Drawing.Point(44, 20)
         Me.chk2_2.Name = "chk2_2"
-        Me.chk2_2.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_2.Size = New System.Drawing.Size(137, 25)
         Me.chk2_2.TabIndex = 2
         Me.chk2_2.Tag = "0"
         Me.chk2_2.Text = "CheckBox2"
@@ -1475,7 +1475,7 @@ Partial Class mFrmプリント範囲
         Me.chk2_1.AutoSize = True
         Me.chk2_1.Location = New System.Drawing.Point(20, 20)
         Me.chk2_1.Name = "chk2_1"
-        Me.chk2_1.Size = New System.Drawing.Size(137, C_地区F)
+        Me.chk2_1.Size = New System.Drawing.Size(137, 25)
         Me.chk2_1.TabIndex = 1
         Me.chk2_1.Tag = "0"
         Me.chk2_1.Text = "CheckBox1"
@@ -1496,7 +1496,7 @@ Partial Class mFrmプリント範囲
         Me.gbox_rbn_2.Location = New System.Drawing.Point(448, 356)
         Me.gbox_rbn_2.Name = "gbox_rbn_2"
         Me.gbox_rbn_2.Size = New System.Drawing.Size(396, 62)
-        Me.gbox_rbn_2.TabIndex = C_RBN1_4
+        Me.gbox_rbn_2.TabIndex = 34
         Me.gbox_rbn_2.TabStop = False
         Me.gbox_rbn_2.Tag = "0"
         Me.gbox_rbn_2.Text = "GroupBox_rbn2"
@@ -1506,7 +1506,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn2_8.Location = New System.Drawing.Point(284, 20)
         Me.rbn2_8.Name = "rbn2_8"
-        Me.rbn2_8.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_8.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_8.TabIndex = 8
         Me.rbn2_8.TabStop = True
         Me.rbn2_8.Tag = "0"
@@ -1516,9 +1516,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_7
         '
-        Me.rbn2_7.Location = New System.Drawing.Point(236, C_RBN2_4)
+        Me.rbn2_7.Location = New System.Drawing.Point(236, 44)
         Me.rbn2_7.Name = "rbn2_7"
-        Me.rbn2_7.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_7.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_7.TabIndex = 7
         Me.rbn2_7.TabStop = True
         Me.rbn2_7.Tag = "0"
@@ -1528,9 +1528,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_6
         '
-        Me.rbn2_6.Location = New System.Drawing.Point(208, C_RBN2_4)
+        Me.rbn2_6.Location = New System.Drawing.Point(208, 44)
         Me.rbn2_6.Name = "rbn2_6"
-        Me.rbn2_6.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_6.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_6.TabIndex = 6
         Me.rbn2_6.TabStop = True
         Me.rbn2_6.Tag = "0"
@@ -1540,9 +1540,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_5
         '
-        Me.rbn2_5.Location = New System.Drawing.Point(C_Left_A, C_RBN1_6)
+        Me.rbn2_5.Location = New System.Drawing.Point(152, 36)
         Me.rbn2_5.Name = "rbn2_5"
-        Me.rbn2_5.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_5.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_5.TabIndex = 5
         Me.rbn2_5.TabStop = True
         Me.rbn2_5.Tag = "0"
@@ -1552,9 +1552,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_4
         '
-        Me.rbn2_4.Location = New System.Drawing.Point(C_CalendarWidth, 28)
+        Me.rbn2_4.Location = New System.Drawing.Point(136, 28)
         Me.rbn2_4.Name = "rbn2_4"
-        Me.rbn2_4.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_4.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_4.TabIndex = 4
         Me.rbn2_4.TabStop = True
         Me.rbn2_4.Tag = "0"
@@ -1564,9 +1564,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_3
         '
-        Me.rbn2_3.Location = New System.Drawing.Point(92, C_時間帯T)
+        Me.rbn2_3.Location = New System.Drawing.Point(92, 24)
         Me.rbn2_3.Name = "rbn2_3"
-        Me.rbn2_3.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_3.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_3.TabIndex = 3
         Me.rbn2_3.TabStop = True
         Me.rbn2_3.Tag = "0"
@@ -1576,9 +1576,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn2_2
         '
-        Me.rbn2_2.Location = New System.Drawing.Point(C_RBN2_4, 28)
+        Me.rbn2_2.Location = New System.Drawing.Point(44, 28)
         Me.rbn2_2.Name = "rbn2_2"
-        Me.rbn2_2.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_2.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_2.TabIndex = 2
         Me.rbn2_2.TabStop = True
         Me.rbn2_2.Tag = "0"
@@ -1590,7 +1590,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn2_1.Location = New System.Drawing.Point(8, 28)
         Me.rbn2_1.Name = "rbn2_1"
-        Me.rbn2_1.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn2_1.Size = New System.Drawing.Size(136, 28)
         Me.rbn2_1.TabIndex = 1
         Me.rbn2_1.TabStop = True
         Me.rbn2_1.Tag = "0"
@@ -1643,9 +1643,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn3_3
         '
-        Me.rbn3_3.Location = New System.Drawing.Point(92, C_時間帯T)
+        Me.rbn3_3.Location = New System.Drawing.Point(92, 24)
         Me.rbn3_3.Name = "rbn3_3"
-        Me.rbn3_3.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_3.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_3.TabIndex = 3
         Me.rbn3_3.TabStop = True
         Me.rbn3_3.Tag = "0"
@@ -1655,9 +1655,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn3_2
         '
-        Me.rbn3_2.Location = New System.Drawing.Point(C_RBN3_2, C_時間帯T)
+        Me.rbn3_2.Location = New System.Drawing.Point(52, 24)
         Me.rbn3_2.Name = "rbn3_2"
-        Me.rbn3_2.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_2.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_2.TabIndex = 2
         Me.rbn3_2.TabStop = True
         Me.rbn3_2.Tag = "0"
@@ -1667,9 +1667,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn3_1
         '
-        Me.rbn3_1.Location = New System.Drawing.Point(12, C_時間帯T)
+        Me.rbn3_1.Location = New System.Drawing.Point(12, 24)
         Me.rbn3_1.Name = "rbn3_1"
-        Me.rbn3_1.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_1.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_1.TabIndex = 1
         Me.rbn3_1.TabStop = True
         Me.rbn3_1.Tag = "0"
@@ -1679,9 +1679,9 @@ Partial Class mFrmプリント範囲
         '
         'rbn3_4
         '
-        Me.rbn3_4.Location = New System.Drawing.Point(144, C_時間帯T)
+        Me.rbn3_4.Location = New System.Drawing.Point(144, 24)
         Me.rbn3_4.Name = "rbn3_4"
-        Me.rbn3_4.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_4.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_4.TabIndex = 4
         Me.rbn3_4.TabStop = True
         Me.rbn3_4.Tag = "0"
@@ -1693,7 +1693,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn3_6.Location = New System.Drawing.Point(216, 20)
         Me.rbn3_6.Name = "rbn3_6"
-        Me.rbn3_6.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_6.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_6.TabIndex = 6
         Me.rbn3_6.TabStop = True
         Me.rbn3_6.Tag = "0"
@@ -1715,7 +1715,7 @@ Partial Class mFrmプリント範囲
         Me.gbox_rbn_3.Location = New System.Drawing.Point(448, 224)
         Me.gbox_rbn_3.Name = "gbox_rbn_3"
         Me.gbox_rbn_3.Size = New System.Drawing.Size(316, 62)
-        Me.gbox_rbn_3.TabIndex = C_RBN1_5
+        Me.gbox_rbn_3.TabIndex = 35
         Me.gbox_rbn_3.TabStop = False
         Me.gbox_rbn_3.Tag = "0"
         Me.gbox_rbn_3.Text = "GroupBox_rbn2"
@@ -1725,7 +1725,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn3_8.Location = New System.Drawing.Point(276, 20)
         Me.rbn3_8.Name = "rbn3_8"
-        Me.rbn3_8.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_8.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_8.TabIndex = 8
         Me.rbn3_8.TabStop = True
         Me.rbn3_8.Tag = "0"
@@ -1737,7 +1737,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn3_7.Location = New System.Drawing.Point(248, 20)
         Me.rbn3_7.Name = "rbn3_7"
-        Me.rbn3_7.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_7.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_7.TabIndex = 7
         Me.rbn3_7.TabStop = True
         Me.rbn3_7.Tag = "0"
@@ -1749,7 +1749,7 @@ Partial Class mFrmプリント範囲
         '
         Me.rbn3_5.Location = New System.Drawing.Point(180, 20)
         Me.rbn3_5.Name = "rbn3_5"
-        Me.rbn3_5.Size = New System.Drawing.Size(C_CalendarWidth, 28)
+        Me.rbn3_5.Size = New System.Drawing.Size(136, 28)
         Me.rbn3_5.TabIndex = 5
         Me.rbn3_5.TabStop = True
         Me.rbn3_5.Tag = "0"
@@ -1780,7 +1780,7 @@ Partial Class mFrmプリント範囲
         Me.txt店舗Free.NnsOnlyChar = ""
         Me.txt店舗Free.NnsSelAll = True
         Me.txt店舗Free.Nnsﾏｲﾅｽ = False
-        Me.txt店舗Free.Size = New System.Drawing.Size(C_地区F, 28)
+        Me.txt店舗Free.Size = New System.Drawing.Size(25, 28)
         Me.txt店舗Free.TabIndex = 489
         Me.txt店舗Free.TabStop = False
         Me.txt店舗Free.Tag = "36"
@@ -1869,7 +1869,7 @@ Partial Class mFrmプリント範囲
         Me.txt旅行To.NnsOnlyChar = ""
         Me.txt旅行To.NnsSelAll = True
         Me.txt旅行To.Nnsﾏｲﾅｽ = False
-        Me.txt旅行To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt旅行To.Size = New System.Drawing.Size(183, 26)
         Me.txt旅行To.TabIndex = 502
         Me.txt旅行To.Tag = "8"
         Me.txt旅行To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1910,7 +1910,7 @@ Partial Class mFrmプリント範囲
         Me.txt旅行From.NnsOnlyChar = ""
         Me.txt旅行From.NnsSelAll = True
         Me.txt旅行From.Nnsﾏｲﾅｽ = False
-        Me.txt旅行From.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt旅行From.Size = New System.Drawing.Size(183, 26)
         Me.txt旅行From.TabIndex = 501
         Me.txt旅行From.Tag = "7"
         Me.txt旅行From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2097,7 +2097,7 @@ Partial Class mFrmプリント範囲
         Me.lbl文字1.BackColor = System.Drawing.Color.Transparent
         Me.lbl文字1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl文字1.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl文字1.Location = New System.Drawing.Point(C_時間帯T, 364)
+        Me.lbl文字1.Location = New System.Drawing.Point(24, 364)
         Me.lbl文字1.Name = "lbl文字1"
         Me.lbl文字1.Size = New System.Drawing.Size(150, 28)
         Me.lbl文字1.TabIndex = 515
@@ -2135,9 +2135,9 @@ Partial Class mFrmプリント範囲
         'dgvTest
         '
         Me.dgvTest.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgvTest.Location = New System.Drawing.Point(0, C_ComboBoxX_To)
+        Me.dgvTest.Location = New System.Drawing.Point(0, 568)
         Me.dgvTest.Name = "dgvTest"
-        Me.dgvTest.RowTemplate.Height = C_食事場所F
+        Me.dgvTest.RowTemplate.Height = 21
         Me.dgvTest.Size = New System.Drawing.Size(320, 20)
         Me.dgvTest.TabIndex = 519
         Me.dgvTest.Visible = False
@@ -2426,7 +2426,7 @@ Partial Class mFrmプリント範囲
         Me.cboタイプFrom.Location = New System.Drawing.Point(348, 468)
         Me.cboタイプFrom.Name = "cboタイプFrom"
         Me.cboタイプFrom.Size = New System.Drawing.Size(20, 28)
-        Me.cboタイプFrom.TabIndex = C_CalendarX_From
+        Me.cboタイプFrom.TabIndex = 535
         Me.cboタイプFrom.TabStop = False
         Me.cboタイプFrom.Visible = False
         '
@@ -2617,7 +2617,7 @@ Partial Class mFrmプリント範囲
         Me.txtステータスFree.NnsOnlyChar = ""
         Me.txtステータスFree.NnsSelAll = True
         Me.txtステータスFree.Nnsﾏｲﾅｽ = False
-        Me.txtステータスFree.Size = New System.Drawing.Size(C_地区F, 28)
+        Me.txtステータスFree.Size = New System.Drawing.Size(25, 28)
         Me.txtステータスFree.TabIndex = 547
         Me.txtステータスFree.TabStop = False
         Me.txtステータスFree.Tag = "36"
@@ -2741,7 +2741,7 @@ Partial Class mFrmプリント範囲
         Me.txt地区To.NnsOnlyChar = ""
         Me.txt地区To.NnsSelAll = True
         Me.txt地区To.Nnsﾏｲﾅｽ = False
-        Me.txt地区To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt地区To.Size = New System.Drawing.Size(183, 26)
         Me.txt地区To.TabIndex = 578
         Me.txt地区To.Tag = "26"
         Me.txt地区To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2769,7 +2769,7 @@ Partial Class mFrmプリント範囲
         Me.txt地区From.NnsOnlyChar = ""
         Me.txt地区From.NnsSelAll = True
         Me.txt地区From.Nnsﾏｲﾅｽ = False
-        Me.txt地区From.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt地区From.Size = New System.Drawing.Size(183, 26)
         Me.txt地区From.TabIndex = 577
         Me.txt地区From.Tag = "25"
         Me.txt地区From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2892,7 +2892,7 @@ Partial Class mFrmプリント範囲
         Me.txt料理To.NnsOnlyChar = ""
         Me.txt料理To.NnsSelAll = True
         Me.txt料理To.Nnsﾏｲﾅｽ = False
-        Me.txt料理To.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt料理To.Size = New System.Drawing.Size(183, 26)
         Me.txt料理To.TabIndex = 587
         Me.txt料理To.Tag = "28"
         Me.txt料理To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2920,7 +2920,7 @@ Partial Class mFrmプリント範囲
         Me.txt料理From.NnsOnlyChar = ""
         Me.txt料理From.NnsSelAll = True
         Me.txt料理From.Nnsﾏｲﾅｽ = False
-        Me.txt料理From.Size = New System.Drawing.Size(183, C_地区T)
+        Me.txt料理From.Size = New System.Drawing.Size(183, 26)
         Me.txt料理From.TabIndex = 586
         Me.txt料理From.Tag = "27"
         Me.txt料理From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -2944,7 +2944,7 @@ Partial Class mFrmプリント範囲
         Me.lblVer.BackColor = System.Drawing.Color.LightGreen
         Me.lblVer.Location = New System.Drawing.Point(12, 39)
         Me.lblVer.Name = "lblVer"
-        Me.lblVer.Size = New System.Drawing.Size(112, C_食事場所F)
+        Me.lblVer.Size = New System.Drawing.Size(112, 21)
         Me.lblVer.TabIndex = 594
         Me.lblVer.Text = "Label1"
         Me.lblVer.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

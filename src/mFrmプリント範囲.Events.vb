@@ -385,8 +385,8 @@ Partial Public Class mFrmプリント範囲
         RaiseEvent Frmプリント範囲_ShownGo()
     End Sub
     Public Sub subFkey_Function()
-        ' Fkey must have at least C_時間帯T entries.
-        For intI As Integer = 1 To C_時間帯T
+        ' Fkey must have at least 24 entries.
+        For intI As Integer = 1 To 24
             CntFP.mcntFPintF_FUNC(intI) = Fkey(intI)
         Next intI
         CntFP.cntsubFP_Disp(1)
