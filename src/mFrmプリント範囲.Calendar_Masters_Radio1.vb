@@ -25,7 +25,7 @@ Partial Public Class mFrmプリント範囲
             ' preselection and caption unset here.
             Select Case mintTag
                 Case 3
-                    .Top = gudt項目Data(2).mintPosY + 28 + 2
+                    .Top = gudt項目Data(2).mintPosY + C_Top_A + 2
                     .Left = gudt項目Data(2).mintPosX + C_Left_B + 2
                     ' The month field holds yyyy/MM. Stripping the slash and appending day 01
                     ' builds a yyyyMMdd number: 2023/04 gives 202304 * 100 + 1 = 20230401, and the
@@ -42,7 +42,7 @@ Partial Public Class mFrmプリント範囲
                     End If
                     .Text = "年月の選択"
                 Case 4
-                    .Top = gudt項目Data(2).mintPosY + 28 + 5
+                    .Top = gudt項目Data(2).mintPosY + C_Top_A + 5
                     .Left = gudt項目Data(2).mintPosX + C_Left_E + 10
                     If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
@@ -51,7 +51,7 @@ Partial Public Class mFrmプリント範囲
                     End If
                     .Text = "年月の選択"
                 Case 5
-                    .Top = gudt項目Data(3).mintPosY + 28 + 2
+                    .Top = gudt項目Data(3).mintPosY + C_Top_A + 2
                     .Left = gudt項目Data(3).mintPosX + C_Left_B + 2
                     ' Date fields already hold yyyy/MM/dd, so no day is appended: 2023/04/15
                     ' becomes 20230415 and then 2023/04/15 again. The same number check comes
@@ -63,7 +63,7 @@ Partial Public Class mFrmプリント範囲
                     End If
                     .Text = "年月日の選択"
                 Case 6
-                    .Top = gudt項目Data(3).mintPosY + 28 + 5
+                    .Top = gudt項目Data(3).mintPosY + C_Top_A + 5
                     .Left = gudt項目Data(3).mintPosX + C_Left_E + 10
                     If IsNumeric(Replace(txt日付To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))

@@ -402,7 +402,7 @@ Partial Public Class mFrmプリント範囲
             ' For keys 1, 3 and 13 the text box exit check is switched off, so leaving a field
             ' with a bad value does not block the click. If an error is showing and no function
             ' button is in progress, the pending check is cancelled.
-            If (intI = 1) Or (intI = 3) Or (intI = 13) Then
+            If (intI = C_F終了) Or (intI = C_F中止) Or (intI = C_F担当) Then
                 NnsTextBox.NnsTextBox.NnsExitCheckSh = False
                 If (mblnERR_On = True) And (mblnFButton_On = False) Then
                     mblnChk_Cancel = True
@@ -421,12 +421,12 @@ Partial Public Class mFrmプリント範囲
     '===========================================================================================
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
         Select Case e
-            Case 1
+            Case C_F終了
                 ' Set the cancel flag before raising the event, so the host handler sees the field
                 ' check as cancelled.
                 mblnChk_Cancel = True
                 RaiseEvent Frmプリント範囲_Out(e)
-            Case 3
+            Case C_F中止
                 ' Clear the screen first, so the host handles key 3 on an already cleared screen.
                 sub画面初期化()
                 RaiseEvent Frmプリント範囲_Out(e)

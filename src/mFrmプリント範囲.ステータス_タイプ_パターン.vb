@@ -51,20 +51,20 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Private Sub subChangeState(ByVal mode As Integer)
         If mode = 0 Then
-            Fkey(3) = False
+            Fkey(C_F中止) = False
         Else
-            Fkey(3) = True
+            Fkey(C_F中止) = True
         End If
         If mbln有効(0) = False Then
-            Fkey(5) = True
-            Fkey(6) = True
-            Fkey(7) = True
-            Fkey(8) = True
+            Fkey(C_F印刷) = True
+            Fkey(C_F即印刷) = True
+            Fkey(C_FＰＤＦ) = True
+            Fkey(C_FＣＳＶ) = True
         Else
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(7) = False
-            Fkey(8) = False
+            Fkey(C_F印刷) = False
+            Fkey(C_F即印刷) = False
+            Fkey(C_FＰＤＦ) = False
+            Fkey(C_FＣＳＶ) = False
         End If
         Call subFkey_Function()
     End Sub
@@ -255,26 +255,26 @@ Partial Public Class mFrmプリント範囲
         ' While the list is open the combo is widened to C_ComboBoxWidth at offset C_Left_A;
         ' DropDownClosed shrinks it back to a 20x20 button at C_Left_B. Both use row 9's position,
         ' so the row index must match this field.
-        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_A, gudt項目Data(9).mintPosY, C_ComboBoxWidth, 20)
+        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_A, gudt項目Data(9).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboステータスFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboステータスFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboステータスFrom.DropDownClosed
-        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_B, gudt項目Data(9).mintPosY, 20, 20)
+        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_B, gudt項目Data(9).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboステータスFrom.Refresh()
         ' Closing the From list hands focus to the To box.
         txtステータスTo.Focus()
     End Sub
 
     Private Sub cboステータスTo_DropDown(sender As Object, e As EventArgs) Handles cboステータスTo.DropDown
-        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_D, gudt項目Data(9).mintPosY, C_ComboBoxWidth, 20)
+        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_D, gudt項目Data(9).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboステータスTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboステータスTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboステータスTo.DropDownClosed
-        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_E, gudt項目Data(9).mintPosY, 20, 20)
+        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_E, gudt項目Data(9).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboステータスTo.Refresh()
         txtステータスTo.Focus()
         ' Focus goes to To first so the next-control step starts from it and leaves the status
@@ -471,25 +471,25 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cboタイプFrom_DropDown(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDown
-        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_A, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
+        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_A, gudt項目Data(8).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboタイプFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboタイプFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDownClosed
-        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_B, gudt項目Data(8).mintPosY, 20, 20)
+        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_B, gudt項目Data(8).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboタイプFrom.Refresh()
         txtタイプTo.Focus()
     End Sub
 
     Private Sub cboタイプTo_DropDown(sender As Object, e As EventArgs) Handles cboタイプTo.DropDown
-        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_D, gudt項目Data(8).mintPosY, C_ComboBoxWidth, 20)
+        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_D, gudt項目Data(8).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboタイプTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboタイプTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboタイプTo.DropDownClosed
-        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_E, gudt項目Data(8).mintPosY, 20, 20)
+        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_E, gudt項目Data(8).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboタイプTo.Refresh()
         txtタイプTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -613,25 +613,25 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cboパターンFrom_DropDown(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDown
-        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboパターンFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboパターンFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDownClosed
-        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, 20, 20)
+        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboパターンFrom.Refresh()
         txtパターンTo.Focus()
     End Sub
 
     Private Sub cboパターンTo_DropDown(sender As Object, e As EventArgs) Handles cboパターンTo.DropDown
-        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, 20)
+        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboパターンTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboパターンTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboパターンTo.DropDownClosed
-        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, 20, 20)
+        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboパターンTo.Refresh()
         txtパターンTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -748,19 +748,19 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo地区From_DropDown(sender As Object, e As EventArgs) Handles cbo地区From.DropDown
-        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_A, gudt項目Data(13).mintPosY, C_ComboBoxWidth, 20)
+        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_A, gudt項目Data(13).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cbo地区From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo地区From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo地区From.DropDownClosed
-        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_B, gudt項目Data(13).mintPosY, 20, 20)
+        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_B, gudt項目Data(13).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo地区From.Refresh()
         txt地区To.Focus()
     End Sub
 
     Private Sub cbo地区To_DropDown(sender As Object, e As EventArgs) Handles cbo地区To.DropDown
-        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_D, gudt項目Data(13).mintPosY, C_ComboBoxWidth, 20)
+        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_D, gudt項目Data(13).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cbo地区To.MaxDropDownItems = 10
     End Sub

@@ -11,7 +11,7 @@ Partial Public Class mFrmプリント範囲
     ''' this screen use indexes 10, 5, 6, 14, 4 and 12.
     ''' </summary>
     Private Sub cbo地区To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo地区To.DropDownClosed
-        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_E, gudt項目Data(13).mintPosY, 20, 20)
+        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_E, gudt項目Data(13).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo地区To.Refresh()
         txt地区To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)
@@ -189,22 +189,22 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo手配From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDown
         ' While the list is open, the combo is widened to C_ComboBoxWidth at offset C_Left_A.
         ' DropDownClosed shrinks it back to 20 by 20 at C_Left_B. At most 10 rows are visible.
-        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_A, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)
+        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_A, gudt項目Data(10).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo手配From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo手配From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDownClosed
-        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_B, gudt項目Data(10).mintPosY, 20, 20)
+        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_B, gudt項目Data(10).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo手配From.Refresh()
         ' Closing the From list moves focus to the To text box, so entry continues with the other
         ' end of the range.
         txt手配To.Focus()
     End Sub
     Private Sub cbo手配To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配To.DropDown
-        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_D, gudt項目Data(10).mintPosY, C_ComboBoxWidth, 20)
+        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_D, gudt項目Data(10).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo手配To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo手配To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配To.DropDownClosed
-        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_E, gudt項目Data(10).mintPosY, 20, 20)
+        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_E, gudt項目Data(10).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo手配To.Refresh()
         txt手配To.Focus()
         ' Focus is put on the To text box first, then moved forward to the next tab stop, wrapping
@@ -430,20 +430,20 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cbo料理From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理From.DropDown
-        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_A, gudt項目Data(14).mintPosY, C_ComboBoxWidth, 20)
+        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_A, gudt項目Data(14).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo料理From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo料理From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理From.DropDownClosed
-        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_B, gudt項目Data(14).mintPosY, 20, 20)
+        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_B, gudt項目Data(14).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo料理From.Refresh()
         txt料理To.Focus()
     End Sub
     Private Sub cbo料理To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理To.DropDown
-        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_D, gudt項目Data(14).mintPosY, C_ComboBoxWidth, 20)
+        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_D, gudt項目Data(14).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo料理To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo料理To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理To.DropDownClosed
-        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_E, gudt項目Data(14).mintPosY, 20, 20)
+        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_E, gudt項目Data(14).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo料理To.Refresh()
         txt料理To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)
@@ -582,20 +582,20 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cbo旅行From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDown
-        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
+        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo旅行From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo旅行From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDownClosed
-        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, 20, 20)
+        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo旅行From.Refresh()
         txt旅行To.Focus()
     End Sub
     Private Sub cbo旅行To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行To.DropDown
-        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, 20)
+        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo旅行To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo旅行To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行To.DropDownClosed
-        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, 20, 20)
+        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo旅行To.Refresh()
         txt旅行To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)

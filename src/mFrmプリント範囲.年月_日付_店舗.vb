@@ -588,26 +588,26 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
 
         ' The combo is widened to full width while the list is open so that names can be read.
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)
+        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗From.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
 
         ' After the list closes the combo shrinks back to a 20-wide arrow beside the text boxes.
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, 20, 20)
+        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo店舗From.Refresh()
         txt店舗To.Focus()
     End Sub
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
 
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, 20)
+        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
 
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, 20, 20)
+        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo店舗To.Refresh()
         txt店舗To.Focus()
         ' Focus goes to txt店舗To first, so moving to the next control in tab order leaves the shop

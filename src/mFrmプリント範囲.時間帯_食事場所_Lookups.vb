@@ -69,7 +69,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo時間帯From_DropDown(sender As Object, e As EventArgs) Handles cbo時間帯From.DropDown
         ' The combo sits as a 20x20 button beside the text box. It is widened to C_ComboBoxWidth
         ' while open so the list is readable, then shrunk back on close.
-        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_A, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
+        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_A, gudt項目Data(12).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo時間帯From.MaxDropDownItems = 10
     End Sub
 
@@ -78,13 +78,13 @@ Partial Public Class mFrmプリント範囲
     ''' the chosen value.
     ''' </summary>
     Private Sub cbo時間帯From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo時間帯From.DropDownClosed
-        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_B, gudt項目Data(12).mintPosY, 20, 20)
+        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_B, gudt項目Data(12).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo時間帯From.Refresh()
         txt時間帯To.Focus()
     End Sub
 
     Private Sub cbo時間帯To_DropDown(sender As Object, e As EventArgs) Handles cbo時間帯To.DropDown
-        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_D, gudt項目Data(12).mintPosY, C_ComboBoxWidth, 20)
+        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_D, gudt項目Data(12).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo時間帯To.MaxDropDownItems = 10
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class mFrmプリント範囲
     ''' box's LostFocus also runs.
     ''' </summary>
     Private Sub cbo時間帯To_DropDownClosed(sender As Object, e As EventArgs) Handles cbo時間帯To.DropDownClosed
-        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_E, gudt項目Data(12).mintPosY, 20, 20)
+        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_E, gudt項目Data(12).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo時間帯To.Refresh()
         txt時間帯To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -374,23 +374,23 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo食事場所From_DropDown(sender As Object, e As EventArgs) Handles cbo食事場所From.DropDown
-        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_A, gudt項目Data(11).mintPosY, C_ComboBoxWidth, 20)
+        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_A, gudt項目Data(11).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo食事場所From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo食事場所From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo食事場所From.DropDownClosed
-        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_B, gudt項目Data(11).mintPosY, 20, 20)
+        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_B, gudt項目Data(11).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo食事場所From.Refresh()
         txt食事場所To.Focus()
     End Sub
 
     Private Sub cbo食事場所To_DropDown(sender As Object, e As EventArgs) Handles cbo食事場所To.DropDown
-        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_D, gudt項目Data(11).mintPosY, C_ComboBoxWidth, 20)
+        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_D, gudt項目Data(11).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo食事場所To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo食事場所To_DropDownClosed(sender As Object, e As EventArgs) Handles cbo食事場所To.DropDownClosed
-        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_E, gudt項目Data(11).mintPosY, 20, 20)
+        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_E, gudt項目Data(11).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo食事場所To.Refresh()
         txt食事場所To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

@@ -69,9 +69,9 @@ Partial Public Class mFrmプリント範囲
                         txt店舗To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo店舗To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl店舗NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl店舗NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl店舗Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl店舗NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl店舗NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl店舗Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl店舗NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl店舗NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl店舗Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -204,9 +204,9 @@ Partial Public Class mFrmプリント範囲
                         txt年月To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo年月To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl年月NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl年月NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl年月Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl年月NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl年月NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl年月Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl年月NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl年月NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl年月Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -300,9 +300,9 @@ Partial Public Class mFrmプリント範囲
                         txt日付To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo日付To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl日付NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl日付NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl日付Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl日付NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl日付NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl日付Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl日付NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl日付NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl日付Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -393,9 +393,9 @@ Partial Public Class mFrmプリント範囲
                         txt旅行To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo旅行To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl旅行NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl旅行NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl旅行Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl旅行NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl旅行NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl旅行Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl旅行NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl旅行NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl旅行Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -583,9 +583,9 @@ Partial Public Class mFrmプリント範囲
                         txtパターンTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cboパターンTo.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lblパターンNmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lblパターンNmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lblパターンNote.Top = gudt項目Data(intK).mintPosY + 28
+                        lblパターンNmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblパターンNmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblパターンNote.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lblパターンNmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lblパターンNmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lblパターンNote.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -668,9 +668,9 @@ Partial Public Class mFrmプリント範囲
                         txtタイプTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cboタイプTo.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lblタイプNmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lblタイプNmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lblタイプNote.Top = gudt項目Data(intK).mintPosY + 28
+                        lblタイプNmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblタイプNmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblタイプNote.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lblタイプNmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lblタイプNmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lblタイプNote.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -764,9 +764,9 @@ Partial Public Class mFrmプリント範囲
                         txtステータスTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cboステータスTo.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lblステータスNmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lblステータスNmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lblステータスNote.Top = gudt項目Data(intK).mintPosY + 28
+                        lblステータスNmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblステータスNmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lblステータスNote.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lblステータスNmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lblステータスNmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lblステータスNote.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -859,9 +859,9 @@ Partial Public Class mFrmプリント範囲
                         txt手配To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo手配To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl手配NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl手配NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl手配Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl手配NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl手配NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl手配Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl手配NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl手配NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl手配Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -942,9 +942,9 @@ Partial Public Class mFrmプリント範囲
                         txt食事場所To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo食事場所To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl食事場所NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl食事場所NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl食事場所Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl食事場所NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl食事場所NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl食事場所Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl食事場所NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl食事場所NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl食事場所Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -1025,9 +1025,9 @@ Partial Public Class mFrmプリント範囲
                         txt時間帯To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo時間帯To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl時間帯NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl時間帯NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl時間帯Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl時間帯NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl時間帯NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl時間帯Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl時間帯NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl時間帯NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl時間帯Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -1108,9 +1108,9 @@ Partial Public Class mFrmプリント範囲
                         txt地区To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo地区To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl地区NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl地区NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl地区Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl地区NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl地区NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl地区Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl地区NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl地区NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl地区Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
@@ -1191,9 +1191,9 @@ Partial Public Class mFrmプリント範囲
                         txt料理To.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         cbo料理To.Left = gudt項目Data(intK).mintPosX + C_Left_E
 
-                        lbl料理NmFrom.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl料理NmTo.Top = gudt項目Data(intK).mintPosY + 28
-                        lbl料理Note.Top = gudt項目Data(intK).mintPosY + 28
+                        lbl料理NmFrom.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl料理NmTo.Top = gudt項目Data(intK).mintPosY + C_Top_A
+                        lbl料理Note.Top = gudt項目Data(intK).mintPosY + C_Top_A
                         lbl料理NmFrom.Left = gudt項目Data(intK).mintPosX + C_Left_A
                         lbl料理NmTo.Left = gudt項目Data(intK).mintPosX + C_Left_D
                         lbl料理Note.Left = gudt項目Data(intK).mintPosX + C_Left_A
