@@ -24,9 +24,9 @@ Partial Public Class mFrmプリント範囲
             ' fields, 5 and 6 the date From and To fields. Any other value leaves position,
             ' preselection and caption unset here.
             Select Case mintTag
-                Case 3
-                    .Top = gudt項目Data(2).mintPosY + C_Top_A + 2
-                    .Left = gudt項目Data(2).mintPosX + C_Left_B + 2
+                Case C_年月F
+                    .Top = gudt項目Data(C_年月).mintPosY + C_Top_A + 2
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_B + 2
                     ' The month field holds yyyy/MM. Stripping the slash and appending day 01
                     ' builds a yyyyMMdd number: 2023/04 gives 202304 * 100 + 1 = 20230401, and the
                     ' mask turns that into 2023/04/01. CInt runs only when the field holds a number
@@ -41,18 +41,18 @@ Partial Public Class mFrmプリント範囲
                         .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
                     End If
                     .Text = "年月の選択"
-                Case 4
-                    .Top = gudt項目Data(2).mintPosY + C_Top_A + 5
-                    .Left = gudt項目Data(2).mintPosX + C_Left_E + 10
+                Case C_年月T
+                    .Top = gudt項目Data(C_年月).mintPosY + C_Top_A + 5
+                    .Left = gudt項目Data(C_年月).mintPosX + C_Left_E + 10
                     If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
                     End If
                     .Text = "年月の選択"
-                Case 5
-                    .Top = gudt項目Data(3).mintPosY + C_Top_A + 2
-                    .Left = gudt項目Data(3).mintPosX + C_Left_B + 2
+                Case C_日付F
+                    .Top = gudt項目Data(C_日付).mintPosY + C_Top_A + 2
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_B + 2
                     ' Date fields already hold yyyy/MM/dd, so no day is appended: 2023/04/15
                     ' becomes 20230415 and then 2023/04/15 again. The same number check comes
                     ' before CInt and IsDate.
@@ -62,9 +62,9 @@ Partial Public Class mFrmプリント範囲
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月日の選択"
-                Case 6
-                    .Top = gudt項目Data(3).mintPosY + C_Top_A + 5
-                    .Left = gudt項目Data(3).mintPosX + C_Left_E + 10
+                Case C_日付T
+                    .Top = gudt項目Data(C_日付).mintPosY + C_Top_A + 5
+                    .Left = gudt項目Data(C_日付).mintPosX + C_Left_E + 10
                     If IsNumeric(Replace(txt日付To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))
                     Else
@@ -81,18 +81,18 @@ Partial Public Class mFrmプリント範囲
                 Call mclMCalender_Get(objMCal.mdtmOutDate)
             Else
                 Select Case mintTag
-                    Case 3
+                    Case C_年月F
                         ' Moving forward from the field and then one step back puts focus on the
                         ' field itself by tab order.
                         Me.SelectNextControl(txt年月From, True, True, True, True)
                         Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
-                    Case 4
+                    Case C_年月T
                         Me.SelectNextControl(txt年月To, True, True, True, True)
                         Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
-                    Case 5
+                    Case C_日付F
                         Me.SelectNextControl(txt日付From, True, True, True, True)
                         Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
-                    Case 6
+                    Case C_日付T
                         txt日付To.Focus()
                         Me.SelectNextControl(txt日付To, True, True, True, True)
                         Me.SelectNextControl(Me.ActiveControl, False, True, True, True)
@@ -113,7 +113,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub mclMCalender_Get(ByVal dtmOutdate As Date)
         Dim lngYear_Month As Integer
         Select Case mintTag
-            Case 3
+            Case C_年月F
                 ' The yyyyMM string becomes an integer so the "0000/00" mask can insert the slash:
                 ' 202304 becomes 2023/04.
                 lngYear_Month = Format(dtmOutdate, "yyyyMM")
@@ -122,7 +122,7 @@ Partial Public Class mFrmプリント範囲
                 Call subSYyyyMm_To_SDate()
                 ' Flag 0 keeps the To month equal to From. Picking a From month then gives a
                 ' one-month range, and the end date is recomputed as well.
-                If gudt項目Data(2).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                     txt年月To.Text = txt年月From.Text
                     Call subEYyyyMm_To_EDate()
                 End If
@@ -130,22 +130,22 @@ Partial Public Class mFrmプリント範囲
                 ' control, as if the entry had been confirmed from the keyboard.
                 txt年月From.Focus()
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-            Case 4
+            Case C_年月T
                 lngYear_Month = Format(dtmOutdate, "yyyyMM")
                 txt年月To.Text = Format(lngYear_Month, "0000/00")
                 Call subEYyyyMm_To_EDate()
                 txt年月To.Focus()
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-            Case 5
+            Case C_日付F
                 txt日付From.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 ' Here the copy happens when the flag is 1, the opposite sense from the month flag
                 ' above.
-                If gudt項目Data(3).mintCopyFlag = 1 Then
+                If gudt項目Data(C_日付).mintCopyFlag = 1 Then
                     txt日付To.Text = txt日付From.Text
                 End If
                 txt日付From.Focus()
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-            Case 6
+            Case C_日付T
                 txt日付To.Text = Format(dtmOutdate, "yyyy/MM/dd")
                 txt日付To.Focus()
                 Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

@@ -293,18 +293,18 @@ Partial Public Class mFrmプリント範囲
 
         ' Odd indices are From fields and even indices are their To fields: 1/2 store, 3/4 month,
         ' 5/6 date, 7/8 travel, 9/10 number, 11/12 text.
-        cntTextBox(1) = txt店舗From
-        cntTextBox(3) = txt年月From
-        cntTextBox(5) = txt日付From
-        cntTextBox(7) = txt旅行From
-        cntTextBox(9) = txt数字1From
-        cntTextBox(11) = txt文字1From
-        cntTextBox(2) = txt店舗To
-        cntTextBox(4) = txt年月To
-        cntTextBox(6) = txt日付To
-        cntTextBox(8) = txt旅行To
-        cntTextBox(10) = txt数字1To
-        cntTextBox(12) = txt文字1To
+        cntTextBox(C_店舗F) = txt店舗From
+        cntTextBox(C_年月F) = txt年月From
+        cntTextBox(C_日付F) = txt日付From
+        cntTextBox(C_旅行F) = txt旅行From
+        cntTextBox(C_数字1F) = txt数字1From
+        cntTextBox(C_文字1F) = txt文字1From
+        cntTextBox(C_店舗T) = txt店舗To
+        cntTextBox(C_年月T) = txt年月To
+        cntTextBox(C_日付T) = txt日付To
+        cntTextBox(C_旅行T) = txt旅行To
+        cntTextBox(C_数字1T) = txt数字1To
+        cntTextBox(C_文字1T) = txt文字1To
 
         ' Only indices 1 to 12 are filled, so mintMax_項目 must not exceed 12.
         For a As Integer = 1 To mintMax_項目

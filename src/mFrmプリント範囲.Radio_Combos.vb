@@ -627,7 +627,7 @@ Partial Public Class mFrmプリント範囲
         cbo年月To.Visible = False
         ' The name labels change only when mintNoteFlag is 0; otherwise they keep whatever
         ' visibility they had.
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = False
             lbl年月NmTo.Visible = False
         End If
@@ -639,7 +639,7 @@ Partial Public Class mFrmプリント範囲
         txt日付To.Visible = False
         cbo日付To.Visible = False
         ' The date name labels follow the same rule, gated by item 3 instead of item 2.
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = False
         End If
@@ -680,7 +680,7 @@ Partial Public Class mFrmプリント範囲
         txt年月To.Visible = True
         cbo年月To.Visible = True
         ' As in sub通常指定, the name labels change only when mintNoteFlag is 0.
-        If gudt項目Data(2).mintNoteFlag = 0 Then
+        If gudt項目Data(C_年月).mintNoteFlag = 0 Then
             lbl年月NmFrom.Visible = True
             lbl年月NmTo.Visible = True
         End If
@@ -691,7 +691,7 @@ Partial Public Class mFrmプリント範囲
         lbl日付から.Visible = True
         txt日付To.Visible = True
         cbo日付To.Visible = True
-        If gudt項目Data(3).mintNoteFlag = 0 Then
+        If gudt項目Data(C_日付).mintNoteFlag = 0 Then
             lbl日付NmFrom.Visible = True
             lbl日付NmTo.Visible = True
         End If
@@ -707,7 +707,7 @@ Partial Public Class mFrmプリント範囲
         ' to txt年月From when mintToTxtFlag is 0. When the flag is nonzero, To keeps its previous
         ' text.
         subSYyyyMm_To_SDate()
-        If gudt項目Data(2).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
             txt年月To.Text = txt年月From.Text
         End If
         subEYyyyMm_To_EDate()
@@ -735,7 +735,7 @@ Partial Public Class mFrmプリント範囲
 
         ' A pair is bound only when the item's mintFlag is 1; otherwise both combos keep their
         ' previous DataSource. This method binds items 1, 4 and 7 to 14 only.
-        If gudt項目Data(1).mintFlag = 1 Then
+        If gudt項目Data(C_店舗).mintFlag = 1 Then
             ' From and To share one DataTable; the To combo has a BindingContext of its own, so
             ' each keeps its own current row and choosing an entry in one leaves the other.
             cbo店舗From.DataSource = gdtbTenpo
@@ -746,7 +746,7 @@ Partial Public Class mFrmプリント範囲
             cbo店舗To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(4).mintFlag = 1 Then
+        If gudt項目Data(C_旅行).mintFlag = 1 Then
             cbo旅行From.DataSource = gdtbRyokou
             cbo旅行From.DisplayMember = "NM"
             cbo旅行To.BindingContext = New BindingContext
@@ -754,7 +754,7 @@ Partial Public Class mFrmプリント範囲
             cbo旅行To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(7).mintFlag = 1 Then
+        If gudt項目Data(C_パターン).mintFlag = 1 Then
             cboパターンFrom.DataSource = gdtbPATTERN
             cboパターンFrom.DisplayMember = "NM"
             cboパターンTo.BindingContext = New BindingContext
@@ -762,7 +762,7 @@ Partial Public Class mFrmプリント範囲
             cboパターンTo.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(8).mintFlag = 1 Then
+        If gudt項目Data(C_タイプ).mintFlag = 1 Then
             cboタイプFrom.DataSource = gdtbTYPE
             cboタイプFrom.DisplayMember = "NM"
             cboタイプTo.BindingContext = New BindingContext
@@ -770,7 +770,7 @@ Partial Public Class mFrmプリント範囲
             cboタイプTo.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(9).mintFlag = 1 Then
+        If gudt項目Data(C_ステータス).mintFlag = 1 Then
             cboステータスFrom.DataSource = gdtbSTATUS
             cboステータスFrom.DisplayMember = "NM"
             cboステータスTo.BindingContext = New BindingContext
@@ -778,7 +778,7 @@ Partial Public Class mFrmプリント範囲
             cboステータスTo.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(10).mintFlag = 1 Then
+        If gudt項目Data(C_手配).mintFlag = 1 Then
             cbo手配From.DataSource = gdtbTehai
             cbo手配From.DisplayMember = "NM"
             cbo手配To.BindingContext = New BindingContext
@@ -786,7 +786,7 @@ Partial Public Class mFrmプリント範囲
             cbo手配To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(11).mintFlag = 1 Then
+        If gudt項目Data(C_食事場所).mintFlag = 1 Then
             cbo食事場所From.DataSource = gdtbSyoAdd
             cbo食事場所From.DisplayMember = "NM"
             cbo食事場所To.BindingContext = New BindingContext
@@ -794,7 +794,7 @@ Partial Public Class mFrmプリント範囲
             cbo食事場所To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(12).mintFlag = 1 Then
+        If gudt項目Data(C_時間帯).mintFlag = 1 Then
             cbo時間帯From.DataSource = gdtbTzAdd
             cbo時間帯From.DisplayMember = "NM"
             cbo時間帯To.BindingContext = New BindingContext
@@ -802,7 +802,7 @@ Partial Public Class mFrmプリント範囲
             cbo時間帯To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(13).mintFlag = 1 Then
+        If gudt項目Data(C_地区).mintFlag = 1 Then
             cbo地区From.DataSource = gdtbKenAdd
             cbo地区From.DisplayMember = "NM"
             cbo地区To.BindingContext = New BindingContext
@@ -810,7 +810,7 @@ Partial Public Class mFrmプリント範囲
             cbo地区To.DisplayMember = "NM"
         End If
 
-        If gudt項目Data(14).mintFlag = 1 Then
+        If gudt項目Data(C_料理).mintFlag = 1 Then
             cbo料理From.DataSource = gdtbRyouri
             cbo料理From.DisplayMember = "NM"
             cbo料理To.BindingContext = New BindingContext
@@ -932,18 +932,18 @@ Partial Public Class mFrmプリント範囲
         intSelect = intTag
 
         Select Case intSelect
-            Case 1, 2
-                lblMemo1.Text = gudt項目Data(1).mstrMemo1
-            Case 3, 4
-                lblMemo1.Text = gudt項目Data(2).mstrMemo1
-            Case 5, 6
-                lblMemo1.Text = gudt項目Data(3).mstrMemo1
-            Case 7, 8
-                lblMemo1.Text = gudt項目Data(4).mstrMemo1
-            Case 9, 10
-                lblMemo1.Text = gudt項目Data(5).mstrMemo1
-            Case 11, 12
-                lblMemo1.Text = gudt項目Data(6).mstrMemo1
+            Case C_店舗F, C_店舗T
+                lblMemo1.Text = gudt項目Data(C_店舗).mstrMemo1
+            Case C_年月F, C_年月T
+                lblMemo1.Text = gudt項目Data(C_年月).mstrMemo1
+            Case C_日付F, C_日付T
+                lblMemo1.Text = gudt項目Data(C_日付).mstrMemo1
+            Case C_旅行F, C_旅行T
+                lblMemo1.Text = gudt項目Data(C_旅行).mstrMemo1
+            Case C_数字1F, C_数字1T
+                lblMemo1.Text = gudt項目Data(C_数字1).mstrMemo1
+            Case C_文字1F, C_文字1T
+                lblMemo1.Text = gudt項目Data(C_文字1).mstrMemo1
         End Select
 
     End Sub

@@ -137,7 +137,7 @@ Partial Public Class mFrmプリント範囲
         '*  戻り値/Response      :   なし
         '*  備考/Remarks         :   なし 
         '**************************************************************
-        With gudt項目Data(1)
+        With gudt項目Data(C_店舗)
             '店舗FROM*************************************************************************************
 
             If .mintFlag = 10 Or .mintFlag = 11 Then
@@ -166,7 +166,7 @@ Partial Public Class mFrmプリント範囲
     ''' label plus the free text box.
     ''' </summary>
     Private Sub Sub画面項目ステータス()
-        With gudt項目Data(9)
+        With gudt項目Data(C_ステータス)
             txtステータスFrom.Visible = False
             cboステータスFrom.Visible = False
             lblステータスNmFrom.Visible = False

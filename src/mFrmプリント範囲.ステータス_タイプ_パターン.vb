@@ -182,7 +182,7 @@ Partial Public Class mFrmプリント範囲
             ' In VB an empty string equals Nothing, so a cleared box takes the default from row 9
             ' and mblnERR_On flags that it was filled in.
             If txtステータスFrom.Text = Nothing Then
-                txtステータスFrom.Text = gudt項目Data(9).mlngInitFrom
+                txtステータスFrom.Text = gudt項目Data(C_ステータス).mlngInitFrom
 
                 ' CInt needs numeric text; a non-numeric value throws here.
                 lblステータスNmFrom.Text = FncStatusNm_Get(CInt(txtステータスFrom.Text))
@@ -221,7 +221,7 @@ Partial Public Class mFrmプリント範囲
 
         If mblnChk_Cancel = True Or txtステータスTo.NnsErrValue = True Then
         ElseIf txtステータスTo.Text = Nothing Then
-            txtステータスTo.Text = gudt項目Data(9).mlngInitTo
+            txtステータスTo.Text = gudt項目Data(C_ステータス).mlngInitTo
 
             lblステータスNmTo.Text = FncStatusNm_Get(CInt(txtステータスTo.Text))
             ' Unlike the From side, focus is pulled back to To after the default is filled in.
@@ -241,7 +241,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txtステータスFrom_KeyDown(sender As Object, e As KeyEventArgs) Handles txtステータスFrom.KeyDown
         ' Copy is armed only when row 9 allows it and Enter is pressed on a value other than empty
         ' or "0"; entering 0 never copies into To.
-        If gudt項目Data(9).mintCopyFlag = 1 Then
+        If gudt項目Data(C_ステータス).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txtステータスFrom.Text = Nothing Then
                 ElseIf txtステータスFrom.Text = "0" Then
@@ -255,26 +255,26 @@ Partial Public Class mFrmプリント範囲
         ' While the list is open the combo is widened to C_ComboBoxWidth at offset C_Left_A;
         ' DropDownClosed shrinks it back to a 20x20 button at C_Left_B. Both use row 9's position,
         ' so the row index must match this field.
-        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_A, gudt項目Data(9).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboステータスFrom.SetBounds(gudt項目Data(C_ステータス).mintPosX + C_Left_A, gudt項目Data(C_ステータス).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboステータスFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboステータスFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboステータスFrom.DropDownClosed
-        cboステータスFrom.SetBounds(gudt項目Data(9).mintPosX + C_Left_B, gudt項目Data(9).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboステータスFrom.SetBounds(gudt項目Data(C_ステータス).mintPosX + C_Left_B, gudt項目Data(C_ステータス).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboステータスFrom.Refresh()
         ' Closing the From list hands focus to the To box.
         txtステータスTo.Focus()
     End Sub
 
     Private Sub cboステータスTo_DropDown(sender As Object, e As EventArgs) Handles cboステータスTo.DropDown
-        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_D, gudt項目Data(9).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboステータスTo.SetBounds(gudt項目Data(C_ステータス).mintPosX + C_Left_D, gudt項目Data(C_ステータス).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboステータスTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboステータスTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboステータスTo.DropDownClosed
-        cboステータスTo.SetBounds(gudt項目Data(9).mintPosX + C_Left_E, gudt項目Data(9).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboステータスTo.SetBounds(gudt項目Data(C_ステータス).mintPosX + C_Left_E, gudt項目Data(C_ステータス).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboステータスTo.Refresh()
         txtステータスTo.Focus()
         ' Focus goes to To first so the next-control step starts from it and leaves the status
@@ -293,7 +293,7 @@ Partial Public Class mFrmプリント範囲
         lblステータスNmFrom.Text = drRow("NM")
         ' A picked From value is copied to To at once when copying is on, without the Enter step
         ' the text box needs.
-        If gudt項目Data(9).mintCopyFlag = 1 Then
+        If gudt項目Data(C_ステータス).mintCopyFlag = 1 Then
             txtステータスTo.Text = txtステータスFrom.Text
             lblステータスNmTo.Text = lblステータスNmFrom.Text
         End If
@@ -309,9 +309,9 @@ Partial Public Class mFrmプリント範囲
     Private Sub lblステータス_MouseClick(sender As Object, e As MouseEventArgs) Handles lblステータス.MouseClick
         ' Flags 10 and 11 open the multi-select dialog; otherwise the tag handler runs only when
         ' mintToTxtFlag is 0.
-        If gudt項目Data(9).mintFlag = 10 Or gudt項目Data(9).mintFlag = 11 Then
+        If gudt項目Data(C_ステータス).mintFlag = 10 Or gudt項目Data(C_ステータス).mintFlag = 11 Then
             Call Subステータス自由選択()
-        ElseIf gudt項目Data(9).mintToTxtFlag = 0 Then
+        ElseIf gudt項目Data(C_ステータス).mintToTxtFlag = 0 Then
             ' A label cannot take focus, so its item's tag is handed to subタグ処理.
             Call subタグ処理(C_ステータスF)   'タグセット 
         End If
@@ -327,16 +327,16 @@ Partial Public Class mFrmプリント範囲
         Dim strBuf As String
         Dim strBuf2 As String
 
-        If gudt項目Data(9).mintFlag = 10 Or gudt項目Data(9).mintFlag = 11 Then
+        If gudt項目Data(C_ステータス).mintFlag = 10 Or gudt項目Data(C_ステータス).mintFlag = 11 Then
             objForm = gFrmステータス選択
             objForm.gobjcommDB = gobjCommDB
-            objForm.mintステータス選択 = gudt項目Data(9).mintFlag
+            objForm.mintステータス選択 = gudt項目Data(C_ステータス).mintFlag
 
             ' Strips "*" and ":" from the caption, e.g. "*ステータス:" becomes "ステータス".
             objForm.mstr名称 = Replace(Replace(lblステータス.Text, "*", ""), ":", "")
 
-            objForm.mintStatus_S = gudt項目Data(9).mlngInitFrom 'セット初期値(From)
-            objForm.mintStatus_E = gudt項目Data(9).mlngInitTo 'セット初期値(To)
+            objForm.mintStatus_S = gudt項目Data(C_ステータス).mlngInitFrom 'セット初期値(From)
+            objForm.mintStatus_E = gudt項目Data(C_ステータス).mlngInitTo 'セット初期値(To)
             objForm.gobjcommDB.mbln起動終了No_Log = True
 
             ' ShowDialog throws on a form that is already visible, so the shared instance is
@@ -404,7 +404,7 @@ Partial Public Class mFrmプリント範囲
             If txtタイプFrom.Text = Nothing Then
                 ' Type uses row 8 of gudt項目Data for its default, copy flag and combo position, as
                 ' pattern uses row 7 and district row 13.
-                txtタイプFrom.Text = gudt項目Data(8).mlngInitFrom
+                txtタイプFrom.Text = gudt項目Data(C_タイプ).mlngInitFrom
 
                 lblタイプNmFrom.Text = FncTypeNm_Get(CInt(txtタイプFrom.Text))
                 mblnERR_On = True
@@ -436,7 +436,7 @@ Partial Public Class mFrmプリント範囲
 
         If mblnChk_Cancel = True Or txtタイプTo.NnsErrValue = True Then
         ElseIf txtタイプTo.Text = Nothing Then
-            txtタイプTo.Text = gudt項目Data(8).mlngInitTo
+            txtタイプTo.Text = gudt項目Data(C_タイプ).mlngInitTo
 
             lblタイプNmTo.Text = FncTypeNm_Get(CInt(txtタイプTo.Text))
             txtタイプTo.Focus()
@@ -451,7 +451,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txtタイプFrom_KeyDown(sender As Object, e As KeyEventArgs) Handles txtタイプFrom.KeyDown
-        If gudt項目Data(8).mintCopyFlag = 1 Then
+        If gudt項目Data(C_タイプ).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txtタイプFrom.Text = Nothing Then
                 ElseIf txtタイプFrom.Text = "0" Then
@@ -464,32 +464,32 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub lblタイプ_MouseClick(sender As Object, e As MouseEventArgs) Handles lblタイプ.MouseClick
 
-        If gudt項目Data(8).mintFlag = 10 Or gudt項目Data(8).mintFlag = 11 Then
+        If gudt項目Data(C_タイプ).mintFlag = 10 Or gudt項目Data(C_タイプ).mintFlag = 11 Then
             '自由作成(未実装)
-        ElseIf gudt項目Data(8).mintToTxtFlag = 0 Then
+        ElseIf gudt項目Data(C_タイプ).mintToTxtFlag = 0 Then
             Call subタグ処理(C_タイプF)   'タグセット 
         End If
     End Sub
     Private Sub cboタイプFrom_DropDown(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDown
-        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_A, gudt項目Data(8).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboタイプFrom.SetBounds(gudt項目Data(C_タイプ).mintPosX + C_Left_A, gudt項目Data(C_タイプ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboタイプFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboタイプFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboタイプFrom.DropDownClosed
-        cboタイプFrom.SetBounds(gudt項目Data(8).mintPosX + C_Left_B, gudt項目Data(8).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboタイプFrom.SetBounds(gudt項目Data(C_タイプ).mintPosX + C_Left_B, gudt項目Data(C_タイプ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboタイプFrom.Refresh()
         txtタイプTo.Focus()
     End Sub
 
     Private Sub cboタイプTo_DropDown(sender As Object, e As EventArgs) Handles cboタイプTo.DropDown
-        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_D, gudt項目Data(8).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboタイプTo.SetBounds(gudt項目Data(C_タイプ).mintPosX + C_Left_D, gudt項目Data(C_タイプ).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboタイプTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboタイプTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboタイプTo.DropDownClosed
-        cboタイプTo.SetBounds(gudt項目Data(8).mintPosX + C_Left_E, gudt項目Data(8).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboタイプTo.SetBounds(gudt項目Data(C_タイプ).mintPosX + C_Left_E, gudt項目Data(C_タイプ).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboタイプTo.Refresh()
         txtタイプTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -499,7 +499,7 @@ Partial Public Class mFrmプリント範囲
         drRow = gdtbTYPE.Rows(cboタイプFrom.SelectedIndex)   '選択されたコンボｂｏｘの添字でデータベースの該当行を選ぶ
         txtタイプFrom.Text = Format(CInt(drRow("SUB")), "####0")
         lblタイプNmFrom.Text = drRow("NM")
-        If gudt項目Data(8).mintCopyFlag = 1 Then
+        If gudt項目Data(C_タイプ).mintCopyFlag = 1 Then
             txtタイプTo.Text = txtタイプFrom.Text
             lblタイプNmTo.Text = lblタイプNmFrom.Text
         End If
@@ -546,7 +546,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txtパターンFrom.NnsErrValue = True Then
         Else
             If txtパターンFrom.Text = Nothing Then
-                txtパターンFrom.Text = gudt項目Data(7).mlngInitFrom
+                txtパターンFrom.Text = gudt項目Data(C_パターン).mlngInitFrom
 
                 lblパターンNmFrom.Text = FncPatternNm_Get(CInt(txtパターンFrom.Text))
                 mblnERR_On = True
@@ -578,7 +578,7 @@ Partial Public Class mFrmプリント範囲
 
         If mblnChk_Cancel = True Or txtパターンTo.NnsErrValue = True Then
         ElseIf txtパターンTo.Text = Nothing Then
-            txtパターンTo.Text = gudt項目Data(7).mlngInitTo
+            txtパターンTo.Text = gudt項目Data(C_パターン).mlngInitTo
 
             lblパターンNmTo.Text = FncPatternNm_Get(CInt(txtパターンTo.Text))
             txtパターンTo.Focus()
@@ -593,7 +593,7 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub txtパターンFrom_KeyDown(sender As Object, e As KeyEventArgs) Handles txtパターンFrom.KeyDown
-        If gudt項目Data(7).mintCopyFlag = 1 Then
+        If gudt項目Data(C_パターン).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txtパターンFrom.Text = Nothing Then
                 ElseIf txtパターンFrom.Text = "0" Then
@@ -606,32 +606,32 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub lblパターン_MouseClick(sender As Object, e As MouseEventArgs) Handles lblパターン.MouseClick
 
-        If gudt項目Data(7).mintFlag = 10 Or gudt項目Data(7).mintFlag = 11 Then
+        If gudt項目Data(C_パターン).mintFlag = 10 Or gudt項目Data(C_パターン).mintFlag = 11 Then
             '自由作成(未実装)
-        ElseIf gudt項目Data(7).mintToTxtFlag = 0 Then
+        ElseIf gudt項目Data(C_パターン).mintToTxtFlag = 0 Then
             Call subタグ処理(C_パターンF)   'タグセット 
         End If
     End Sub
     Private Sub cboパターンFrom_DropDown(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDown
-        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_A, gudt項目Data(7).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboパターンFrom.SetBounds(gudt項目Data(C_パターン).mintPosX + C_Left_A, gudt項目Data(C_パターン).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboパターンFrom.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboパターンFrom_DropDownClosed(sender As Object, e As EventArgs) Handles cboパターンFrom.DropDownClosed
-        cboパターンFrom.SetBounds(gudt項目Data(7).mintPosX + C_Left_B, gudt項目Data(7).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboパターンFrom.SetBounds(gudt項目Data(C_パターン).mintPosX + C_Left_B, gudt項目Data(C_パターン).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboパターンFrom.Refresh()
         txtパターンTo.Focus()
     End Sub
 
     Private Sub cboパターンTo_DropDown(sender As Object, e As EventArgs) Handles cboパターンTo.DropDown
-        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_D, gudt項目Data(7).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cboパターンTo.SetBounds(gudt項目Data(C_パターン).mintPosX + C_Left_D, gudt項目Data(C_パターン).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cboパターンTo.MaxDropDownItems = 10
     End Sub
 
     Private Sub cboパターンTo_DropDownClosed(sender As Object, e As EventArgs) Handles cboパターンTo.DropDownClosed
-        cboパターンTo.SetBounds(gudt項目Data(7).mintPosX + C_Left_E, gudt項目Data(7).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cboパターンTo.SetBounds(gudt項目Data(C_パターン).mintPosX + C_Left_E, gudt項目Data(C_パターン).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cboパターンTo.Refresh()
         txtパターンTo.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -641,7 +641,7 @@ Partial Public Class mFrmプリント範囲
         drRow = gdtbPATTERN.Rows(cboパターンFrom.SelectedIndex)   '選択されたコンボｂｏｘの添字でデータベースの該当行を選ぶ
         txtパターンFrom.Text = Format(CInt(drRow("SUB")), "####0")
         lblパターンNmFrom.Text = drRow("NM")
-        If gudt項目Data(7).mintCopyFlag = 1 Then
+        If gudt項目Data(C_パターン).mintCopyFlag = 1 Then
             txtパターンTo.Text = txtパターンFrom.Text
             lblパターンNmTo.Text = lblパターンNmFrom.Text
         End If
@@ -688,7 +688,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt地区From.NnsErrValue = True Then
         Else
             If txt地区From.Text = Nothing Then
-                txt地区From.Text = gudt項目Data(13).mlngInitFrom
+                txt地区From.Text = gudt項目Data(C_地区).mlngInitFrom
 
                 lbl地区NmFrom.Text = FncKenAddNm_Get(CInt(txt地区From.Text))
                 mblnERR_On = True
@@ -720,7 +720,7 @@ Partial Public Class mFrmプリント範囲
 
         If mblnChk_Cancel = True Or txt地区To.NnsErrValue = True Then
         ElseIf txt地区To.Text = Nothing Then
-            txt地区To.Text = gudt項目Data(13).mlngInitTo
+            txt地区To.Text = gudt項目Data(C_地区).mlngInitTo
 
             lbl地区NmTo.Text = FncKenAddNm_Get(CInt(txt地区To.Text))
             txt地区To.Focus()
@@ -736,7 +736,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub txt地区From_KeyDown(sender As Object, e As KeyEventArgs) Handles txt地区From.KeyDown
-        If gudt項目Data(13).mintCopyFlag = 1 Then
+        If gudt項目Data(C_地区).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt地区From.Text = Nothing Then
                 ElseIf txt地区From.Text = "0" Then
@@ -748,19 +748,19 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo地区From_DropDown(sender As Object, e As EventArgs) Handles cbo地区From.DropDown
-        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_A, gudt項目Data(13).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo地区From.SetBounds(gudt項目Data(C_地区).mintPosX + C_Left_A, gudt項目Data(C_地区).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cbo地区From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo地区From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo地区From.DropDownClosed
-        cbo地区From.SetBounds(gudt項目Data(13).mintPosX + C_Left_B, gudt項目Data(13).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo地区From.SetBounds(gudt項目Data(C_地区).mintPosX + C_Left_B, gudt項目Data(C_地区).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo地区From.Refresh()
         txt地区To.Focus()
     End Sub
 
     Private Sub cbo地区To_DropDown(sender As Object, e As EventArgs) Handles cbo地区To.DropDown
-        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_D, gudt項目Data(13).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo地区To.SetBounds(gudt項目Data(C_地区).mintPosX + C_Left_D, gudt項目Data(C_地区).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
 
         cbo地区To.MaxDropDownItems = 10
     End Sub

@@ -7,11 +7,11 @@ Imports System.Runtime.InteropServices
 Partial Public Class mFrmプリント範囲
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' gudt項目Data(13) holds the position and copy settings for the region item. The other items on
+    ''' gudt項目Data(C_地区) holds the position and copy settings for the region item. The other items on
     ''' this screen use indexes 10, 5, 6, 14, 4 and 12.
     ''' </summary>
     Private Sub cbo地区To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo地区To.DropDownClosed
-        cbo地区To.SetBounds(gudt項目Data(13).mintPosX + C_Left_E, gudt項目Data(13).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo地区To.SetBounds(gudt項目Data(C_地区).mintPosX + C_Left_E, gudt項目Data(C_地区).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo地区To.Refresh()
         txt地区To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)
@@ -28,7 +28,7 @@ Partial Public Class mFrmプリント範囲
         lbl地区NmFrom.Text = datRow.Item("NM")
         ' With the copy flag on, one pick fills both ends and gives a single-value range. The To
         ' side can still be changed afterwards.
-        If gudt項目Data(13).mintCopyFlag = 1 Then
+        If gudt項目Data(C_地区).mintCopyFlag = 1 Then
             txt地区To.Text = txt地区From.Text
             lbl地区NmTo.Text = lbl地区NmFrom.Text
         End If
@@ -114,7 +114,7 @@ Partial Public Class mFrmプリント範囲
             If txt手配From.Text = "" Then
                 ' An empty From is replaced by the configured default, and mblnERR_On records that
                 ' a substitution happened.
-                txt手配From.Text = gudt項目Data(10).mlngInitFrom
+                txt手配From.Text = gudt項目Data(C_手配).mlngInitFrom
                 ' The Text is converted to Long implicitly, so text that is not a number throws
                 ' InvalidCastException here.
                 lbl手配NmFrom.Text = FncTehai_Nm_Get(txt手配From.Text)
@@ -146,7 +146,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         ElseIf txt手配To.Text = "" Then
             ' An empty To is filled with the item's default To value before its name is looked up.
-            txt手配To.Text = gudt項目Data(10).mlngInitTo
+            txt手配To.Text = gudt項目Data(C_手配).mlngInitTo
             lbl手配NmTo.Text = FncTehai_Nm_Get(txt手配To.Text)
             ' After the default is filled in, focus stays on the To field instead of moving on.
             txt手配To.Focus()
@@ -165,7 +165,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt手配From_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txt手配From.KeyDown
         Dim KeyCode As Integer = eventArgs.KeyCode
 
-        If gudt項目Data(10).mintCopyFlag = 1 Then
+        If gudt項目Data(C_手配).mintCopyFlag = 1 Then
             If KeyCode = System.Windows.Forms.Keys.Enter Then
                 ' Empty and "0" are excluded, so Enter on a blank or zero From does not arm the
                 ' copy into To.
@@ -179,8 +179,8 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub lbl手配_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lbl手配.MouseClick
         ' Clicks on the label are ignored when the item's mintFlag is 10 or 11.
-        If gudt項目Data(10).mintFlag = 10 Or gudt項目Data(10).mintFlag = 11 Then Exit Sub
-        If gudt項目Data(10).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_手配).mintFlag = 10 Or gudt項目Data(C_手配).mintFlag = 11 Then Exit Sub
+        If gudt項目Data(C_手配).mintToTxtFlag = 0 Then
             ' The label hands its item's tag to subタグ処理; the focused control's Tag is left as it
             ' is.
             subタグ処理(C_手配F)
@@ -189,22 +189,22 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo手配From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDown
         ' While the list is open, the combo is widened to C_ComboBoxWidth at offset C_Left_A.
         ' DropDownClosed shrinks it back to 20 by 20 at C_Left_B. At most 10 rows are visible.
-        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_A, gudt項目Data(10).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo手配From.SetBounds(gudt項目Data(C_手配).mintPosX + C_Left_A, gudt項目Data(C_手配).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo手配From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo手配From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配From.DropDownClosed
-        cbo手配From.SetBounds(gudt項目Data(10).mintPosX + C_Left_B, gudt項目Data(10).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo手配From.SetBounds(gudt項目Data(C_手配).mintPosX + C_Left_B, gudt項目Data(C_手配).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo手配From.Refresh()
         ' Closing the From list moves focus to the To text box, so entry continues with the other
         ' end of the range.
         txt手配To.Focus()
     End Sub
     Private Sub cbo手配To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配To.DropDown
-        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_D, gudt項目Data(10).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo手配To.SetBounds(gudt項目Data(C_手配).mintPosX + C_Left_D, gudt項目Data(C_手配).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo手配To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo手配To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo手配To.DropDownClosed
-        cbo手配To.SetBounds(gudt項目Data(10).mintPosX + C_Left_E, gudt項目Data(10).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo手配To.SetBounds(gudt項目Data(C_手配).mintPosX + C_Left_E, gudt項目Data(C_手配).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo手配To.Refresh()
         txt手配To.Focus()
         ' Focus is put on the To text box first, then moved forward to the next tab stop, wrapping
@@ -218,7 +218,7 @@ Partial Public Class mFrmプリント範囲
         ' Arrangement codes are read as Long; 0 shows as "0" and 1234 as "1234".
         txt手配From.Text = Format(CLng(datRow.Item("CD")), "####0")
         lbl手配NmFrom.Text = datRow.Item("NM")
-        If gudt項目Data(10).mintCopyFlag = 1 Then
+        If gudt項目Data(C_手配).mintCopyFlag = 1 Then
             txt手配To.Text = txt手配From.Text
             lbl手配NmTo.Text = lbl手配NmFrom.Text
         End If
@@ -236,13 +236,13 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt数字1From.Text = "" Then
-                txt数字1From.Text = gudt項目Data(5).mlngInitFrom
+                txt数字1From.Text = gudt項目Data(C_数字1).mlngInitFrom
                 mblnERR_On = True
             End If
             ' Only the literal "0" is kept from being copied; "00" would still be copied into To.
             If txt数字1From.Text = "0" Then
             Else
-                If gudt項目Data(5).mintCopyFlag = 1 Then
+                If gudt項目Data(C_数字1).mintCopyFlag = 1 Then
                     txt数字1To.Text = txt数字1From.Text
                 End If
             End If
@@ -260,7 +260,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt数字1To.Text = "" Then
-                txt数字1To.Text = gudt項目Data(5).mlngInitTo
+                txt数字1To.Text = gudt項目Data(C_数字1).mlngInitTo
                 mblnERR_On = True
             End If
             ' This compares Long values, so From "9" with To "10" passes. Both texts must hold
@@ -298,14 +298,14 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt文字1From.Text = "" Then
-                txt文字1From.Text = gudt項目Data(6).mstrInitFrom
+                txt文字1From.Text = gudt項目Data(C_文字1).mstrInitFrom
                 mblnERR_On = True
             End If
             ' The default for this text item may itself be empty, and then nothing is copied into
             ' To.
             If txt文字1From.Text = "" Then
             Else
-                If gudt項目Data(6).mintCopyFlag = 1 Then
+                If gudt項目Data(C_文字1).mintCopyFlag = 1 Then
                     txt文字1To.Text = txt文字1From.Text
                 End If
             End If
@@ -323,7 +323,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt文字1To.Text = "" Then
-                txt文字1To.Text = gudt項目Data(6).mstrInitTo
+                txt文字1To.Text = gudt項目Data(C_文字1).mstrInitTo
                 mblnERR_On = True
             End If
             ' This compares text, not numbers: From "9" with To "10" triggers the warning because
@@ -377,7 +377,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt料理From.Text = "" Then
-                txt料理From.Text = gudt項目Data(14).mlngInitFrom
+                txt料理From.Text = gudt項目Data(C_料理).mlngInitFrom
                 lbl料理NmFrom.Text = FncRyouri_Nm_Get(txt料理From.Text)
                 mblnERR_On = True
             Else
@@ -403,7 +403,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt料理To.NnsErrValue Then
             '次項目へ
         ElseIf txt料理To.Text = "" Then
-            txt料理To.Text = gudt項目Data(14).mlngInitTo
+            txt料理To.Text = gudt項目Data(C_料理).mlngInitTo
             lbl料理NmTo.Text = FncRyouri_Nm_Get(txt料理To.Text)
             txt料理To.Focus()
             mblnERR_On = True
@@ -419,7 +419,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt料理From_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txt料理From.KeyDown
         Dim KeyCode As Integer = eventArgs.KeyCode
 
-        If gudt項目Data(14).mintCopyFlag = 1 Then
+        If gudt項目Data(C_料理).mintCopyFlag = 1 Then
             If KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txt料理From.Text = "" Then
                 ElseIf txt料理From.Text = "0" Then
@@ -430,20 +430,20 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub cbo料理From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理From.DropDown
-        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_A, gudt項目Data(14).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo料理From.SetBounds(gudt項目Data(C_料理).mintPosX + C_Left_A, gudt項目Data(C_料理).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo料理From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo料理From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理From.DropDownClosed
-        cbo料理From.SetBounds(gudt項目Data(14).mintPosX + C_Left_B, gudt項目Data(14).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo料理From.SetBounds(gudt項目Data(C_料理).mintPosX + C_Left_B, gudt項目Data(C_料理).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo料理From.Refresh()
         txt料理To.Focus()
     End Sub
     Private Sub cbo料理To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理To.DropDown
-        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_D, gudt項目Data(14).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo料理To.SetBounds(gudt項目Data(C_料理).mintPosX + C_Left_D, gudt項目Data(C_料理).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo料理To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo料理To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo料理To.DropDownClosed
-        cbo料理To.SetBounds(gudt項目Data(14).mintPosX + C_Left_E, gudt項目Data(14).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo料理To.SetBounds(gudt項目Data(C_料理).mintPosX + C_Left_E, gudt項目Data(C_料理).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo料理To.Refresh()
         txt料理To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)
@@ -455,7 +455,7 @@ Partial Public Class mFrmプリント範囲
         ' Dish codes use "###0", so 0 shows as "0" and 25 as "25".
         txt料理From.Text = Format(CInt(datRow.Item("CD")), "###0")
         lbl料理NmFrom.Text = datRow.Item("NM")
-        If gudt項目Data(14).mintCopyFlag = 1 Then
+        If gudt項目Data(C_料理).mintCopyFlag = 1 Then
             txt料理To.Text = txt料理From.Text
             lbl料理NmTo.Text = lbl料理NmFrom.Text
         End If
@@ -524,7 +524,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt旅行From.Text = "" Then
-                txt旅行From.Text = gudt項目Data(4).mlngInitFrom
+                txt旅行From.Text = gudt項目Data(C_旅行).mlngInitFrom
                 lbl旅行NmFrom.Text = FncRyokou_Nm_Get(txt旅行From.Text)
                 mblnERR_On = True
             Else
@@ -550,7 +550,7 @@ Partial Public Class mFrmプリント範囲
         If mblnChk_Cancel = True Or txt旅行To.NnsErrValue Then
             '次項目へ
         ElseIf txt旅行To.Text = "" Then
-            txt旅行To.Text = gudt項目Data(4).mlngInitTo
+            txt旅行To.Text = gudt項目Data(C_旅行).mlngInitTo
             lbl旅行NmTo.Text = FncRyokou_Nm_Get(txt旅行To.Text)
             txt旅行To.Focus() : mblnERR_On = True
         Else
@@ -565,7 +565,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt旅行From_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txt旅行From.KeyDown
         Dim KeyCode As Integer = eventArgs.KeyCode
 
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_旅行).mintCopyFlag = 1 Then
             If KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txt旅行From.Text = "" Then
                 ElseIf txt旅行From.Text = "0" Then
@@ -576,26 +576,26 @@ Partial Public Class mFrmプリント範囲
         End If
     End Sub
     Private Sub lbl旅行_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lbl旅行.MouseClick
-        If gudt項目Data(4).mintFlag = 10 Or gudt項目Data(4).mintFlag = 11 Then Exit Sub
-        If gudt項目Data(4).mintToTxtFlag = 0 Then
+        If gudt項目Data(C_旅行).mintFlag = 10 Or gudt項目Data(C_旅行).mintFlag = 11 Then Exit Sub
+        If gudt項目Data(C_旅行).mintToTxtFlag = 0 Then
             subタグ処理(C_旅行F)
         End If
     End Sub
     Private Sub cbo旅行From_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDown
-        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_A, gudt項目Data(4).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo旅行From.SetBounds(gudt項目Data(C_旅行).mintPosX + C_Left_A, gudt項目Data(C_旅行).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo旅行From.MaxDropDownItems = 10
     End Sub
     Private Sub cbo旅行From_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行From.DropDownClosed
-        cbo旅行From.SetBounds(gudt項目Data(4).mintPosX + C_Left_B, gudt項目Data(4).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo旅行From.SetBounds(gudt項目Data(C_旅行).mintPosX + C_Left_B, gudt項目Data(C_旅行).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo旅行From.Refresh()
         txt旅行To.Focus()
     End Sub
     Private Sub cbo旅行To_DropDown(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行To.DropDown
-        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_D, gudt項目Data(4).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo旅行To.SetBounds(gudt項目Data(C_旅行).mintPosX + C_Left_D, gudt項目Data(C_旅行).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo旅行To.MaxDropDownItems = 10
     End Sub
     Private Sub cbo旅行To_DropDownClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cbo旅行To.DropDownClosed
-        cbo旅行To.SetBounds(gudt項目Data(4).mintPosX + C_Left_E, gudt項目Data(4).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo旅行To.SetBounds(gudt項目Data(C_旅行).mintPosX + C_Left_E, gudt項目Data(C_旅行).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo旅行To.Refresh()
         txt旅行To.Focus()
         Me.SelectNextControl(ActiveControl, True, True, True, True)
@@ -606,7 +606,7 @@ Partial Public Class mFrmプリント範囲
         datRow = gdtbRyokou.Rows(cbo旅行From.SelectedIndex)
         txt旅行From.Text = Format(CLng(datRow.Item("CD")), "####0")
         lbl旅行NmFrom.Text = datRow.Item("NM")
-        If gudt項目Data(4).mintCopyFlag = 1 Then
+        If gudt項目Data(C_旅行).mintCopyFlag = 1 Then
             txt旅行To.Text = txt旅行From.Text
             lbl旅行NmTo.Text = lbl旅行NmFrom.Text
         End If
@@ -648,7 +648,7 @@ Partial Public Class mFrmプリント範囲
             '次項目へ
         Else
             If txt時間帯From.Text = "" Then
-                txt時間帯From.Text = gudt項目Data(12).mlngInitFrom
+                txt時間帯From.Text = gudt項目Data(C_時間帯).mlngInitFrom
                 ' CInt limits the code to the Integer range: an entry such as 3000000000
                 ' overflows, and non-numeric text throws before the lookup.
                 lbl時間帯NmFrom.Text = FncTzAddNm_Get(CInt(txt時間帯From.Text))

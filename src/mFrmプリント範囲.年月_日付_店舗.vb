@@ -48,7 +48,7 @@ Partial Public Class mFrmプリント範囲
                 mblnERR_On = True
             Else
                 'ERR-OFF
-                If gudt項目Data(2).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                     '処理年月To追加
                     txt年月To.Text = txt年月From.Text
                 End If
@@ -56,7 +56,7 @@ Partial Public Class mFrmプリント範囲
             End If
             'To差分計算
             subSYyyyMm_To_SDate()
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 '処理年月To追加
                 txt年月To.Text = txt年月From.Text
                 'To差分計算
@@ -82,7 +82,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If gudt項目Data(2).mintCopyFlag = 1 Then
+        If gudt項目Data(C_年月).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt年月From.Text = Nothing Then
                 Else
@@ -167,7 +167,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If gudt項目Data(2).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_年月).mintToTxtFlag <> 1 Then
             If IsNumeric(Replace(txt年月From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
             Else
@@ -175,7 +175,7 @@ Partial Public Class mFrmプリント範囲
             End If
             '-------------------------------------------------------------------
             'タグ処理設定
-            subタグ処理(3)
+            subタグ処理(C_年月F)
             'カーソル移動
             mcl_NotUse.Focus()
         End If
@@ -299,7 +299,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If gudt項目Data(3).mintCopyFlag = 1 Then
+        If gudt項目Data(C_日付).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt日付From.Text = Nothing Then
                 Else
@@ -379,7 +379,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If gudt項目Data(3).mintToTxtFlag <> 1 Then
+        If gudt項目Data(C_日付).mintToTxtFlag <> 1 Then
             If IsDate(txt日付From.Text) Then
                 mcl_NotUse.SelectionEnd = CDate(txt日付From.Text)
             Else
@@ -387,7 +387,7 @@ Partial Public Class mFrmプリント範囲
             End If
             ' Unlike the year-month label, this only sets the tag. It does not call subタグ処理 or
             ' move focus to the calendar.
-            Me.ActiveControl.Tag = 5
+            Me.ActiveControl.Tag = C_日付F
         End If
     End Sub
     Private Sub cbo日付From_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo日付From.Click
@@ -429,7 +429,7 @@ Partial Public Class mFrmプリント範囲
         Dim data_Row_Sel As DataRow
 
         strName = ""
-        If gudt項目Data(1).mintFlag > 0 Then
+        If gudt項目Data(C_店舗).mintFlag > 0 Then
             ReDim w_row(0)
             w_row(0) = intCd
             ' Rows.Find needs a primary key on gdtbTenpo and matches the code against it.
@@ -464,7 +464,7 @@ Partial Public Class mFrmプリント範囲
             '空欄入力時初期値セット
             If txt店舗From.Text = Nothing Then
                 ' Unlike the To box, focus is not returned here after the default is filled.
-                txt店舗From.Text = gudt項目Data(1).mlngInitFrom
+                txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
                 lbl店舗NmFrom.Text = fncTenpo_Nm_Get(txt店舗From.Text)
                 mblnERR_On = True
             Else
@@ -506,7 +506,7 @@ Partial Public Class mFrmプリント範囲
         Else
             '空欄入力時初期値セット
             If txt店舗To.Text = Nothing Then
-                txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                 lbl店舗NmTo.Text = fncTenpo_Nm_Get(txt店舗To.Text)
                 txt店舗To.Focus()
                 mblnERR_On = True
@@ -544,7 +544,7 @@ Partial Public Class mFrmプリント範囲
         '   [Out] なし
         '   [Ext] なし
         '-------------------------------------------------------------------
-        If gudt項目Data(1).mintCopyFlag = 1 Then
+        If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
             If e.KeyCode = Keys.Enter Then
                 If txt店舗From.Text = Nothing Then
                 Else
@@ -566,13 +566,13 @@ Partial Public Class mFrmプリント範囲
         '   [Ext] なし
         '-------------------------------------------------------------------
         If gintIni処理店舗 = 99999 Then
-            If gudt項目Data(1).mintFlag = 10 Or gudt項目Data(1).mintFlag = 11 Then
+            If gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then
             Else
-                If gudt項目Data(1).mintToTxtFlag = 0 Then
+                If gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
                     '←「branch-from⇔to」に繋がり
 
                     'タグ処理設定
-                    subタグ処理(1)
+                    subタグ処理(C_店舗F)
 
                 End If
             End If
@@ -588,26 +588,26 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo店舗From_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDown
 
         ' The combo is widened to full width while the list is open so that names can be read.
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_A, gudt項目Data(1).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_A, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗From.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo店舗From_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.DropDownClosed
 
         ' After the list closes the combo shrinks back to a 20-wide arrow beside the text boxes.
-        cbo店舗From.SetBounds(gudt項目Data(1).mintPosX + C_Left_B, gudt項目Data(1).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo店舗From.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_B, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo店舗From.Refresh()
         txt店舗To.Focus()
     End Sub
     Private Sub cbo店舗To_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDown
 
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_D, gudt項目Data(1).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_D, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo店舗To.MaxDropDownItems = 10
 
     End Sub
     Private Sub cbo店舗To_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.DropDownClosed
 
-        cbo店舗To.SetBounds(gudt項目Data(1).mintPosX + C_Left_E, gudt項目Data(1).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo店舗To.SetBounds(gudt項目Data(C_店舗).mintPosX + C_Left_E, gudt項目Data(C_店舗).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo店舗To.Refresh()
         txt店舗To.Focus()
         ' Focus goes to txt店舗To first, so moving to the next control in tab order leaves the shop
@@ -632,7 +632,7 @@ Partial Public Class mFrmプリント範囲
         txt店舗From.Text = Format(CInt(data_row.Item("CD")), "####0")
         lbl店舗NmFrom.Text = data_row.Item("NM")
         ' Only the From selection copies into To. A To selection never changes From.
-        If gudt項目Data(1).mintCopyFlag = 1 Then
+        If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
             txt店舗To.Text = txt店舗From.Text
             lbl店舗NmTo.Text = lbl店舗NmFrom.Text
         End If

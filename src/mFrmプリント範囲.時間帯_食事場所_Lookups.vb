@@ -33,7 +33,7 @@ Partial Public Class mFrmプリント範囲
         ElseIf txt時間帯To.Text = vbNullString Then
             ' An empty To is filled with the configured initial value and refocused, with
             ' mblnERR_On raised.
-            txt時間帯To.Text = gudt項目Data(12).mlngInitTo
+            txt時間帯To.Text = gudt項目Data(C_時間帯).mlngInitTo
             lbl時間帯NmTo.Text = FncTzAddNm_Get(txt時間帯To.Text)
             txt時間帯To.Focus()
             mblnERR_On = True
@@ -52,7 +52,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub txt時間帯From_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt時間帯From.KeyDown
         ' Enter with a non-empty value other than "0" requests a From-to-To copy. That copy is
         ' done by the From box's LostFocus handler, which then clears mblnFromTo.
-        If gudt項目Data(12).mintCopyFlag = 1 Then
+        If gudt項目Data(C_時間帯).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txt時間帯From.Text = vbNullString Then
                 Else
@@ -69,7 +69,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub cbo時間帯From_DropDown(sender As Object, e As EventArgs) Handles cbo時間帯From.DropDown
         ' The combo sits as a 20x20 button beside the text box. It is widened to C_ComboBoxWidth
         ' while open so the list is readable, then shrunk back on close.
-        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_A, gudt項目Data(12).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo時間帯From.SetBounds(gudt項目Data(C_時間帯).mintPosX + C_Left_A, gudt項目Data(C_時間帯).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo時間帯From.MaxDropDownItems = 10
     End Sub
 
@@ -78,13 +78,13 @@ Partial Public Class mFrmプリント範囲
     ''' the chosen value.
     ''' </summary>
     Private Sub cbo時間帯From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo時間帯From.DropDownClosed
-        cbo時間帯From.SetBounds(gudt項目Data(12).mintPosX + C_Left_B, gudt項目Data(12).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo時間帯From.SetBounds(gudt項目Data(C_時間帯).mintPosX + C_Left_B, gudt項目Data(C_時間帯).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo時間帯From.Refresh()
         txt時間帯To.Focus()
     End Sub
 
     Private Sub cbo時間帯To_DropDown(sender As Object, e As EventArgs) Handles cbo時間帯To.DropDown
-        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_D, gudt項目Data(12).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo時間帯To.SetBounds(gudt項目Data(C_時間帯).mintPosX + C_Left_D, gudt項目Data(C_時間帯).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo時間帯To.MaxDropDownItems = 10
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class mFrmプリント範囲
     ''' box's LostFocus also runs.
     ''' </summary>
     Private Sub cbo時間帯To_DropDownClosed(sender As Object, e As EventArgs) Handles cbo時間帯To.DropDownClosed
-        cbo時間帯To.SetBounds(gudt項目Data(12).mintPosX + C_Left_E, gudt項目Data(12).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo時間帯To.SetBounds(gudt項目Data(C_時間帯).mintPosX + C_Left_E, gudt項目Data(C_時間帯).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo時間帯To.Refresh()
         txt時間帯To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -112,7 +112,7 @@ Partial Public Class mFrmプリント範囲
 
         ' A From choice is copied to To only when the item allows copying. A To choice never
         ' changes From.
-        If gudt項目Data(12).mintCopyFlag = 1 Then
+        If gudt項目Data(C_時間帯).mintCopyFlag = 1 Then
             txt時間帯To.Text = txt時間帯From.Text
             lbl時間帯NmTo.Text = lbl時間帯NmFrom.Text
         End If
@@ -282,7 +282,7 @@ Partial Public Class mFrmプリント範囲
             ' An empty From falls back to the item's configured initial value and raises
             ' mblnERR_On. Unlike the To box, focus is not forced back here.
             If txt食事場所From.Text = vbNullString Then
-                txt食事場所From.Text = gudt項目Data(11).mlngInitFrom
+                txt食事場所From.Text = gudt項目Data(C_食事場所).mlngInitFrom
                 lbl食事場所NmFrom.Text = FncSyoAddNm_Get(txt食事場所From.Text)
                 mblnERR_On = True
             Else
@@ -325,7 +325,7 @@ Partial Public Class mFrmプリント範囲
         ElseIf txt食事場所To.Text = vbNullString Then
             ' An empty To is filled with the configured initial value and focus is pulled back so
             ' the user sees the substituted value.
-            txt食事場所To.Text = gudt項目Data(11).mlngInitTo
+            txt食事場所To.Text = gudt項目Data(C_食事場所).mlngInitTo
             lbl食事場所NmTo.Text = FncSyoAddNm_Get(txt食事場所To.Text)
             txt食事場所To.Focus()
             mblnERR_On = True
@@ -346,7 +346,7 @@ Partial Public Class mFrmプリント範囲
     ''' to To.
     ''' </summary>
     Private Sub txt食事場所From_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt食事場所From.KeyDown
-        If gudt項目Data(11).mintCopyFlag = 1 Then
+        If gudt項目Data(C_食事場所).mintCopyFlag = 1 Then
             If e.KeyCode = System.Windows.Forms.Keys.Enter Then
                 If txt食事場所From.Text = vbNullString Then
                 Else
@@ -364,9 +364,9 @@ Partial Public Class mFrmプリント範囲
     ''' No lookup when mintFlag is 10 or 11, or when mintToTxtFlag is non-zero.
     ''' </summary>
     Private Sub lbl食事場所_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl食事場所.MouseClick
-        If gudt項目Data(11).mintFlag = 10 Or gudt項目Data(11).mintFlag = 11 Then
+        If gudt項目Data(C_食事場所).mintFlag = 10 Or gudt項目Data(C_食事場所).mintFlag = 11 Then
         Else
-            If gudt項目Data(11).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_食事場所).mintToTxtFlag = 0 Then
                 ' The item's tag is handed to subタグ処理; the focused control's Tag is left as it is.
                 Call subタグ処理(C_食事場所F)
             End If
@@ -374,23 +374,23 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub cbo食事場所From_DropDown(sender As Object, e As EventArgs) Handles cbo食事場所From.DropDown
-        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_A, gudt項目Data(11).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo食事場所From.SetBounds(gudt項目Data(C_食事場所).mintPosX + C_Left_A, gudt項目Data(C_食事場所).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo食事場所From.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo食事場所From_DropDownClosed(sender As Object, e As EventArgs) Handles cbo食事場所From.DropDownClosed
-        cbo食事場所From.SetBounds(gudt項目Data(11).mintPosX + C_Left_B, gudt項目Data(11).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo食事場所From.SetBounds(gudt項目Data(C_食事場所).mintPosX + C_Left_B, gudt項目Data(C_食事場所).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo食事場所From.Refresh()
         txt食事場所To.Focus()
     End Sub
 
     Private Sub cbo食事場所To_DropDown(sender As Object, e As EventArgs) Handles cbo食事場所To.DropDown
-        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_D, gudt項目Data(11).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
+        cbo食事場所To.SetBounds(gudt項目Data(C_食事場所).mintPosX + C_Left_D, gudt項目Data(C_食事場所).mintPosY, C_ComboBoxWidth, C_ComboBoxHeight)
         cbo食事場所To.MaxDropDownItems = 10
     End Sub
 
     Private Sub cbo食事場所To_DropDownClosed(sender As Object, e As EventArgs) Handles cbo食事場所To.DropDownClosed
-        cbo食事場所To.SetBounds(gudt項目Data(11).mintPosX + C_Left_E, gudt項目Data(11).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
+        cbo食事場所To.SetBounds(gudt項目Data(C_食事場所).mintPosX + C_Left_E, gudt項目Data(C_食事場所).mintPosY, C_ComboBoxWidth_Org, C_ComboBoxHeight)
         cbo食事場所To.Refresh()
         txt食事場所To.Focus()
         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -404,7 +404,7 @@ Partial Public Class mFrmプリント範囲
         txt食事場所From.Text = Format(CInt(dr("SUB")), "####0")
         lbl食事場所NmFrom.Text = dr("NM")
 
-        If gudt項目Data(11).mintCopyFlag = 1 Then
+        If gudt項目Data(C_食事場所).mintCopyFlag = 1 Then
             txt食事場所To.Text = txt食事場所From.Text
             lbl食事場所NmTo.Text = lbl食事場所NmFrom.Text
         End If
@@ -436,30 +436,30 @@ Partial Public Class mFrmプリント範囲
             mintTag = Me.ActiveControl.Tag
         End If
         Select Case mintTag
-            Case 1, 2
-                Koumoku = 1
-            Case 3, 4
-                Koumoku = 2
-            Case 5, 6
-                Koumoku = 3
-            Case 7, 8
-                Koumoku = 4
-            Case 13, 14
-                Koumoku = 7
-            Case 15, 16
-                Koumoku = 8
-            Case 17, 18
-                Koumoku = 9
-            Case 19, 20
-                Koumoku = 10
-            Case 21, 22
-                Koumoku = 11
-            Case 23, 24
-                Koumoku = 12
-            Case 25, 26
-                Koumoku = 13
-            Case 27, 28
-                Koumoku = 14
+            Case C_店舗F, C_店舗T
+                Koumoku = C_店舗
+            Case C_年月F, C_年月T
+                Koumoku = C_年月
+            Case C_日付F, C_日付T
+                Koumoku = C_日付
+            Case C_旅行F, C_旅行T
+                Koumoku = C_旅行
+            Case C_パターンF, C_パターンT
+                Koumoku = C_パターン
+            Case C_タイプF, C_タイプT
+                Koumoku = C_タイプ
+            Case C_ステータスF, C_ステータスT
+                Koumoku = C_ステータス
+            Case C_手配F, C_手配T
+                Koumoku = C_手配
+            Case C_食事場所F, C_食事場所T
+                Koumoku = C_食事場所
+            Case C_時間帯F, C_時間帯T
+                Koumoku = C_時間帯
+            Case C_地区F, C_地区T
+                Koumoku = C_地区
+            Case C_料理F, C_料理T
+                Koumoku = C_料理
         End Select
 
         ' A zero mintHome means the item has no lookup, so double-click or label click does
@@ -536,123 +536,123 @@ Partial Public Class mFrmプリント範囲
                     ' mintCopyFlag is 1. Even tags are To boxes and set only themselves. Tags with
                     ' no case here ignore the dialog result.
                     Select Case mintTag
-                        Case 1
+                        Case C_店舗F
                             txt店舗From.Text = Format(.mlngOutCD, "####0")
                             lbl店舗NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(1).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_店舗).mintCopyFlag = 1 Then
                                 txt店舗To.Text = txt店舗From.Text
                                 lbl店舗NmTo.Text = lbl店舗NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 2
+                        Case C_店舗T
                             txt店舗To.Text = Format(.mlngOutCD, "####0")
                             lbl店舗NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 7
+                        Case C_旅行F
                             txt旅行From.Text = Format(.mlngOutCD, "####0")
                             lbl旅行NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(4).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_旅行).mintCopyFlag = 1 Then
                                 txt旅行To.Text = txt旅行From.Text
                                 lbl旅行NmTo.Text = lbl旅行NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 8
+                        Case C_旅行T
                             txt旅行To.Text = Format(.mlngOutCD, "####0")
                             lbl旅行NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 13
+                        Case C_パターンF
                             txtパターンFrom.Text = Format(.mlngOutCD, "####0")
                             lblパターンNmFrom.Text = .mstrOutNM
-                            If gudt項目Data(7).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_パターン).mintCopyFlag = 1 Then
                                 txtパターンTo.Text = txtパターンFrom.Text
                                 lblパターンNmTo.Text = lblパターンNmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 14
+                        Case C_パターンT
                             txtパターンTo.Text = Format(.mlngOutCD, "####0")
                             lblパターンNmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 15
+                        Case C_タイプF
                             txtタイプFrom.Text = Format(.mlngOutCD, "####0")
                             lblタイプNmFrom.Text = .mstrOutNM
-                            If gudt項目Data(8).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_タイプ).mintCopyFlag = 1 Then
                                 txtタイプTo.Text = txtタイプFrom.Text
                                 lblタイプNmTo.Text = lblタイプNmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 16
+                        Case C_タイプT
                             txtタイプTo.Text = Format(.mlngOutCD, "####0")
                             lblタイプNmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 17
+                        Case C_ステータスF
                             txtステータスFrom.Text = Format(.mlngOutCD, "####0")
                             lblステータスNmFrom.Text = .mstrOutNM
-                            If gudt項目Data(9).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_ステータス).mintCopyFlag = 1 Then
                                 txtステータスTo.Text = txtステータスFrom.Text
                                 lblステータスNmTo.Text = lblステータスNmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 18
+                        Case C_ステータスT
                             txtステータスTo.Text = Format(.mlngOutCD, "####0")
                             lblステータスNmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 19
+                        Case C_手配F
                             txt手配From.Text = Format(.mlngOutCD, "####0")
                             lbl手配NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(10).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_手配).mintCopyFlag = 1 Then
                                 txt手配To.Text = txt手配From.Text
                                 lbl手配NmTo.Text = lbl手配NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 20
+                        Case C_手配T
                             txt手配To.Text = Format(.mlngOutCD, "####0")
                             lbl手配NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 21
+                        Case C_食事場所F
                             txt食事場所From.Text = Format(.mlngOutCD, "####0")
                             lbl食事場所NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(11).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_食事場所).mintCopyFlag = 1 Then
                                 txt食事場所To.Text = txt食事場所From.Text
                                 lbl食事場所NmTo.Text = lbl食事場所NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 22
+                        Case C_食事場所T
                             txt食事場所To.Text = Format(.mlngOutCD, "####0")
                             lbl食事場所NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 23
+                        Case C_時間帯F
                             txt時間帯From.Text = Format(.mlngOutCD, "####0")
                             lbl時間帯NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(12).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_時間帯).mintCopyFlag = 1 Then
                                 txt時間帯To.Text = txt時間帯From.Text
                                 lbl時間帯NmTo.Text = lbl時間帯NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 24
+                        Case C_時間帯T
                             txt時間帯To.Text = Format(.mlngOutCD, "####0")
                             lbl時間帯NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 25
+                        Case C_地区F
                             txt地区From.Text = Format(.mlngOutCD, "####0")
                             lbl地区NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(13).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_地区).mintCopyFlag = 1 Then
                                 txt地区To.Text = txt地区From.Text
                                 lbl地区NmTo.Text = lbl地区NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 26
+                        Case C_地区T
                             txt地区To.Text = Format(.mlngOutCD, "####0")
                             lbl地区NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 27
+                        Case C_料理F
                             txt料理From.Text = Format(.mlngOutCD, "###0")
                             lbl料理NmFrom.Text = .mstrOutNM
-                            If gudt項目Data(14).mintCopyFlag = 1 Then
+                            If gudt項目Data(C_料理).mintCopyFlag = 1 Then
                                 txt料理To.Text = txt料理From.Text
                                 lbl料理NmTo.Text = lbl料理NmFrom.Text
                             End If
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                        Case 28
+                        Case C_料理T
                             txt料理To.Text = Format(.mlngOutCD, "###0")
                             lbl料理NmTo.Text = .mstrOutNM
                             Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -680,15 +680,15 @@ Partial Public Class mFrmプリント範囲
 
             If .mblnOutFlag = True Then
                 Select Case mintTag
-                    Case 7
+                    Case C_旅行F
                         txt旅行From.Text = Format(.mlngOutCD, "####0")
                         lbl旅行NmFrom.Text = .mstrOutNM
-                        If gudt項目Data(4).mintCopyFlag = 1 Then
+                        If gudt項目Data(C_旅行).mintCopyFlag = 1 Then
                             txt旅行To.Text = txt旅行From.Text
                             lbl旅行NmTo.Text = lbl旅行NmFrom.Text
                         End If
                         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                    Case 8
+                    Case C_旅行T
                         txt旅行To.Text = Format(.mlngOutCD, "####0")
                         lbl旅行NmTo.Text = .mstrOutNM
                         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
@@ -713,15 +713,15 @@ Partial Public Class mFrmプリント範囲
 
             If .mblnOutFlag = True Then
                 Select Case mintTag
-                    Case 19
+                    Case C_手配F
                         txt手配From.Text = Format(.mlngOutCD, "####0")
                         lbl手配NmFrom.Text = .mstrOutNM
-                        If gudt項目Data(10).mintCopyFlag = 1 Then
+                        If gudt項目Data(C_手配).mintCopyFlag = 1 Then
                             txt手配To.Text = txt手配From.Text
                             lbl手配NmTo.Text = lbl手配NmFrom.Text
                         End If
                         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)
-                    Case 20
+                    Case C_手配T
                         txt手配To.Text = Format(.mlngOutCD, "####0")
                         lbl手配NmTo.Text = .mstrOutNM
                         Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

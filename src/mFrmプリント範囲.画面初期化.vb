@@ -14,14 +14,14 @@ Partial Public Class mFrmプリント範囲
         For i = 1 To mintMax_項目
             cntTextBox(i).Text = ""
         Next
-        If gudt項目Data(1).mintFlag > 0 Then
+        If gudt項目Data(C_店舗).mintFlag > 0 Then
             '#### 28 ■処理デフォルト店舗が99999の場合は、マスターデフォルト店舗をFromTo[範囲]に入れる 2014.07.02
             If gintIni処理店舗 = 99999 Then
                 ' Only flags 1, 10 and 11 take the configured range; any other positive flag
                 ' leaves the store boxes blank.
-                If gudt項目Data(1).mintFlag = 1 Or gudt項目Data(1).mintFlag = 10 Or gudt項目Data(1).mintFlag = 11 Then
-                    txt店舗From.Text = gudt項目Data(1).mlngInitFrom
-                    txt店舗To.Text = gudt項目Data(1).mlngInitTo
+                If gudt項目Data(C_店舗).mintFlag = 1 Or gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then
+                    txt店舗From.Text = gudt項目Data(C_店舗).mlngInitFrom
+                    txt店舗To.Text = gudt項目Data(C_店舗).mlngInitTo
                     ' CInt throws if the default is not numeric, so the configured store defaults
                     ' must be numbers.
                     lbl店舗NmFrom.Text = fncTenpo_Nm_Get(CInt(txt店舗From.Text))
@@ -47,78 +47,78 @@ Partial Public Class mFrmプリント範囲
             .Fnc日付範囲取得()
 
             ' 0 means no preset, so the computed start month is used; 202404 formats as 2024/04.
-            If CInt(gudt項目Data(2).mlngInitFrom) = 0 Then
+            If CInt(gudt項目Data(C_年月).mlngInitFrom) = 0 Then
                 txt年月From.Text = Format(.mintStart年月度, "0000/00")
             Else
-                txt年月From.Text = Format(CInt(gudt項目Data(2).mlngInitFrom), "0000/00")
+                txt年月From.Text = Format(CInt(gudt項目Data(C_年月).mlngInitFrom), "0000/00")
             End If
             ' 999999 is the open upper bound, replaced by the computed end month.
-            If CInt(gudt項目Data(2).mlngInitTo) = 999999 Then
+            If CInt(gudt項目Data(C_年月).mlngInitTo) = 999999 Then
                 txt年月To.Text = Format(.mintEnd年月度, "0000/00")
             Else
-                txt年月To.Text = Format(CInt(gudt項目Data(2).mlngInitTo), "0000/00")
+                txt年月To.Text = Format(CInt(gudt項目Data(C_年月).mlngInitTo), "0000/00")
             End If
         End With
 
         ' Flag 1 makes the period month-based, with the dates derived from the months. The start
         ' date is derived before To may be overwritten, and the end date only after, so a single
         ' month like 2024/04 to 2024/04 gives the end date of that same month.
-        If (gudt項目Data(2).mintFlag = 1) Then
+        If (gudt項目Data(C_年月).mintFlag = 1) Then
             Call subSYyyyMm_To_SDate()
-            If gudt項目Data(2).mintToTxtFlag = 0 Then
+            If gudt項目Data(C_年月).mintToTxtFlag = 0 Then
                 txt年月To.Text = txt年月From.Text
             End If
             Call subEYyyyMm_To_EDate()
         Else
             ' 0 and 99999999 are the open ends; each falls back to the business date, so the
             ' default range is that one day.
-            If CInt(gudt項目Data(3).mlngInitFrom) = 0 Then
+            If CInt(gudt項目Data(C_日付).mlngInitFrom) = 0 Then
                 txt日付From.Text = Format(gintSTART_Date, "0000/00/00")
             Else
-                txt日付From.Text = Format(CInt(gudt項目Data(3).mlngInitFrom), "0000/00/00")
+                txt日付From.Text = Format(CInt(gudt項目Data(C_日付).mlngInitFrom), "0000/00/00")
             End If
-            If CInt(gudt項目Data(3).mlngInitTo) = 99999999 Then
+            If CInt(gudt項目Data(C_日付).mlngInitTo) = 99999999 Then
                 txt日付To.Text = Format(gintSTART_Date, "0000/00/00")
             Else
-                txt日付To.Text = Format(CInt(gudt項目Data(3).mlngInitTo), "0000/00/00")
+                txt日付To.Text = Format(CInt(gudt項目Data(C_日付).mlngInitTo), "0000/00/00")
             End If
         End If
         '各項目をセット
-        txt旅行From.Text = gudt項目Data(4).mlngInitFrom         '旅行From
-        txt旅行To.Text = gudt項目Data(4).mlngInitTo             '旅行To
-        txt数字1From.Text = gudt項目Data(5).mlngInitFrom        '数字1From
-        txt数字1To.Text = gudt項目Data(5).mlngInitTo            '数字1To
-        txt文字1From.Text = gudt項目Data(6).mstrInitFrom        '文字1From
-        txt文字1To.Text = gudt項目Data(6).mstrInitTo            '文字1To
+        txt旅行From.Text = gudt項目Data(C_旅行).mlngInitFrom         '旅行From
+        txt旅行To.Text = gudt項目Data(C_旅行).mlngInitTo             '旅行To
+        txt数字1From.Text = gudt項目Data(C_数字1).mlngInitFrom        '数字1From
+        txt数字1To.Text = gudt項目Data(C_数字1).mlngInitTo            '数字1To
+        txt文字1From.Text = gudt項目Data(C_文字1).mstrInitFrom        '文字1From
+        txt文字1To.Text = gudt項目Data(C_文字1).mstrInitTo            '文字1To
         'パターン項目
-        txtパターンFrom.Text = gudt項目Data(7).mlngInitFrom    'パターンFrom
-        txtパターンTo.Text = gudt項目Data(7).mlngInitTo        'パターンTo
+        txtパターンFrom.Text = gudt項目Data(C_パターン).mlngInitFrom    'パターンFrom
+        txtパターンTo.Text = gudt項目Data(C_パターン).mlngInitTo        'パターンTo
         'タイプ項目
-        txtタイプFrom.Text = gudt項目Data(8).mlngInitFrom      'タイプFrom
-        txtタイプTo.Text = gudt項目Data(8).mlngInitTo          'タイプTo
+        txtタイプFrom.Text = gudt項目Data(C_タイプ).mlngInitFrom      'タイプFrom
+        txtタイプTo.Text = gudt項目Data(C_タイプ).mlngInitTo          'タイプTo
         'ステータス項目
-        txtステータスFrom.Text = gudt項目Data(9).mlngInitFrom  'ステータスFrom
-        txtステータスTo.Text = gudt項目Data(9).mlngInitTo      'ステータスTo
+        txtステータスFrom.Text = gudt項目Data(C_ステータス).mlngInitFrom  'ステータスFrom
+        txtステータスTo.Text = gudt項目Data(C_ステータス).mlngInitTo      'ステータスTo
 
         '手配
-        txt手配From.Text = gudt項目Data(10).mlngInitFrom
-        txt手配To.Text = gudt項目Data(10).mlngInitTo
+        txt手配From.Text = gudt項目Data(C_手配).mlngInitFrom
+        txt手配To.Text = gudt項目Data(C_手配).mlngInitTo
         '食事場所
-        txt食事場所From.Text = gudt項目Data(11).mlngInitFrom
-        txt食事場所To.Text = gudt項目Data(11).mlngInitTo
+        txt食事場所From.Text = gudt項目Data(C_食事場所).mlngInitFrom
+        txt食事場所To.Text = gudt項目Data(C_食事場所).mlngInitTo
         '時間帯
-        txt時間帯From.Text = gudt項目Data(12).mlngInitFrom
-        txt時間帯To.Text = gudt項目Data(12).mlngInitTo
+        txt時間帯From.Text = gudt項目Data(C_時間帯).mlngInitFrom
+        txt時間帯To.Text = gudt項目Data(C_時間帯).mlngInitTo
         '地区
-        txt地区From.Text = gudt項目Data(13).mlngInitFrom
-        txt地区To.Text = gudt項目Data(13).mlngInitTo
+        txt地区From.Text = gudt項目Data(C_地区).mlngInitFrom
+        txt地区To.Text = gudt項目Data(C_地区).mlngInitTo
         '料理
-        txt料理From.Text = gudt項目Data(14).mlngInitFrom
-        txt料理To.Text = gudt項目Data(14).mlngInitTo
+        txt料理From.Text = gudt項目Data(C_料理).mlngInitFrom
+        txt料理To.Text = gudt項目Data(C_料理).mlngInitTo
 
         '★チェックボタンのセット
         chk1_1.Checked = gudtチェックボックス項目Data(1).mblnchkNm1_Chk
-        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk Or gudt項目Data(1).mintFlag <= 0
+        chk1_2.Checked = gudtチェックボックス項目Data(1).mblnchkNm2_Chk Or gudt項目Data(C_店舗).mintFlag <= 0
         chk1_3.Checked = gudtチェックボックス項目Data(1).mblnchkNm3_Chk
         chk1_4.Checked = gudtチェックボックス項目Data(1).mblnchkNm4_Chk
         chk1_5.Checked = gudtチェックボックス項目Data(1).mblnchkNm5_Chk

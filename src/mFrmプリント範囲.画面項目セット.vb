@@ -23,7 +23,7 @@ Partial Public Class mFrmプリント範囲
             If gudt項目Data(intK).mintFlag = 0 Or gudt項目Data(intK).mintIndex = 0 Then Continue For
             Select Case intK
                 '店舗の場合
-                Case 1
+                Case C_店舗
                     If gudt項目Data(intK).mintFlag <> 0 Then
                         lbl店舗.Text = gudt項目Data(intK).mstrName
                         With txt店舗From
@@ -166,7 +166,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '年月の場合
-                Case 2
+                Case C_年月
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         ' The caption text comes from configuration, so the same row can carry a
@@ -264,7 +264,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '日付の場合
-                Case 3
+                Case C_日付
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl日付.Text = gudt項目Data(intK).mstrName
@@ -356,7 +356,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '旅行の場合
-                Case 4
+                Case C_旅行
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         ' The caption text comes from configuration.
@@ -440,7 +440,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '数字１の場合
-                Case 5
+                Case C_数字1
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl数字1.Text = gudt項目Data(intK).mstrName
@@ -493,7 +493,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '文字１の場合
-                Case 6
+                Case C_文字1
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl文字1.Text = gudt項目Data(intK).mstrName
@@ -547,7 +547,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     'パターンの場合
-                Case 7
+                Case C_パターン
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lblパターン.Text = gudt項目Data(intK).mstrName
@@ -632,7 +632,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     'タイプの場合
-                Case 8
+                Case C_タイプ
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lblタイプ.Text = gudt項目Data(intK).mstrName
@@ -715,7 +715,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     'ステータスの場合
-                Case 9
+                Case C_ステータス
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lblステータス.Text = gudt項目Data(intK).mstrName
@@ -824,7 +824,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '手配の場合
-                Case 10
+                Case C_手配
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl手配.Text = gudt項目Data(intK).mstrName
@@ -906,7 +906,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '食事場所の場合
-                Case 11
+                Case C_食事場所
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl食事場所.Text = gudt項目Data(intK).mstrName
@@ -989,7 +989,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '時間帯の場合
-                Case 12
+                Case C_時間帯
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl時間帯.Text = gudt項目Data(intK).mstrName
@@ -1072,7 +1072,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '地区の場合
-                Case 13
+                Case C_地区
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl地区.Text = gudt項目Data(intK).mstrName
@@ -1155,7 +1155,7 @@ Partial Public Class mFrmプリント範囲
                     End If
 
                     '料理の場合
-                Case 14
+                Case C_料理
                     If gudt項目Data(intK).mintFlag <> 0 Then
 
                         lbl料理.Text = gudt項目Data(intK).mstrName
