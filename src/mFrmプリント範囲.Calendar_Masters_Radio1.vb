@@ -38,7 +38,7 @@ Partial Public Class mFrmプリント範囲
                         ' This is the fallback when the typed month is not a real date.
                         ' gintSTART_Date goes through the same yyyyMMdd mask, so it must be an
                         ' eight-digit date number.
-                        .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月の選択"
                 Case C_年月T
@@ -47,7 +47,7 @@ Partial Public Class mFrmプリント範囲
                     If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) = True Then
                         .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
                     Else
-                        .mclMCalender1.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                        .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
                     .Text = "年月の選択"
                 Case C_日付F
@@ -57,7 +57,7 @@ Partial Public Class mFrmプリント範囲
                     ' becomes 20230415 and then 2023/04/15 again. The same number check comes
                     ' before CInt and IsDate.
                     If IsNumeric(Replace(txt日付From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt日付From.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -66,7 +66,7 @@ Partial Public Class mFrmプリント範囲
                     .Top = gudt項目Data(C_日付).mintPosY + C_Top_A + 5
                     .Left = gudt項目Data(C_日付).mintPosX + C_Left_E + 10
                     If IsNumeric(Replace(txt日付To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")) = True Then
-                        .mclMCalender1.SelectionEnd = Format(Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00"))
+                        .mclMCalender1.SelectionEnd = Format(CInt(Replace(txt日付To.Text, "/", "")), "0000/00/00")
                     Else
                         .mclMCalender1.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
                     End If
@@ -117,7 +117,6 @@ Partial Public Class mFrmプリント範囲
                 ' The yyyyMM string becomes an integer so the "0000/00" mask can insert the slash:
                 ' 202304 becomes 2023/04.
                 lngYear_Month = Format(dtmOutdate, "yyyyMM")
-                lngYear_Month = Format(dtmOutdate, "yyyyMM")
                 txt年月From.Text = Format(lngYear_Month, "0000/00")
                 Call subSYyyyMm_To_SDate()
                 ' Flag 0 keeps the To month equal to From. Picking a From month then gives a
@@ -157,10 +156,7 @@ Partial Public Class mFrmプリント範囲
     ''' Builds the shop lookup columns and fills the table for the company in gintIni会社.
     ''' </summary>
     Private Sub subGetTenpoNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
 
         ' Columns.Add throws if the column name already exists, so each loader may run only once
         ' per table instance. The primary key is set before the fill, so the table enforces unique
@@ -177,10 +173,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetTantoNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbTanto.Columns.Add("CD", GetType(Int64))
         gdtbTanto.PrimaryKey = keys
         gdtbTanto.Columns.Add("NM", GetType(String))
@@ -196,10 +189,7 @@ Partial Public Class mFrmプリント範囲
     ''' status and other lookup tables.
     ''' </summary>
     Private Sub subGetSnameNM()
-        Dim strSQL As String
         Dim keys(1) As DataColumn
-
-        strSQL = ""
 
         ' MAIN and SUB together form the key, so each pair appears once. As primary key columns
         ' they never hold DBNull, and the CInt calls in the builders rely on that.
@@ -376,10 +366,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetRyokouNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbRyokou.Columns.Add("CD", GetType(Int64))
         gdtbRyokou.PrimaryKey = keys
         gdtbRyokou.Columns.Add("NM", GetType(String))
@@ -396,10 +383,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetTehaiNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbTehai.Columns.Add("CD", GetType(Int64))
         gdtbTehai.PrimaryKey = keys
         gdtbTehai.Columns.Add("NM", GetType(String))
@@ -413,10 +397,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetAnnaiNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbAnnai.Columns.Add("CD", GetType(Integer))
         gdtbAnnai.PrimaryKey = keys
         gdtbAnnai.Columns.Add("NM", GetType(String))
@@ -431,10 +412,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetTenjyoNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbTenjyo.Columns.Add("CD", GetType(Int64))
         gdtbTenjyo.PrimaryKey = keys
         gdtbTenjyo.Columns.Add("NM", GetType(String))
@@ -447,10 +425,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetRyouriNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbRyouri.Columns.Add("CD", GetType(Integer))
         gdtbRyouri.PrimaryKey = keys
         gdtbRyouri.Columns.Add("NM", GetType(String))
@@ -463,10 +438,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetHotelNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbHotel.Columns.Add("CD", GetType(Integer))
         gdtbHotel.PrimaryKey = keys
         gdtbHotel.Columns.Add("NM", GetType(String))
@@ -479,10 +451,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     Private Sub subGetBusNM()
-        Dim strSQL As String
         Dim keys(0) As DataColumn
-
-        strSQL = ""
         keys(0) = gdtbBus.Columns.Add("CD", GetType(Integer))
         gdtbBus.PrimaryKey = keys
         gdtbBus.Columns.Add("NM", GetType(String))

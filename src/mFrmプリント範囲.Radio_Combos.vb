@@ -927,11 +927,7 @@ Partial Public Class mFrmプリント範囲
     Private Sub subメモ設定(ByVal intTag As Integer)
         ' Each pair of tags maps to one item: tag n reads gudt項目Data((n + 1) \ 2), so tags 7 and 8
         ' both read item 4. A tag outside 1 to 12 leaves lblMemo1 unchanged.
-        Dim intSelect As Integer = 0
-
-        intSelect = intTag
-
-        Select Case intSelect
+        Select Case intTag
             Case C_店舗F, C_店舗T
                 lblMemo1.Text = gudt項目Data(C_店舗).mstrMemo1
             Case C_年月F, C_年月T

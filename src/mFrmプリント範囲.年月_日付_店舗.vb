@@ -16,7 +16,7 @@ Partial Public Class mFrmプリント範囲
         Else
             ' gintSTART_Date is already yyyyMMdd, so it only needs slashes. The text is converted
             ' to a date on assignment.
-            mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+            mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
         End If
         '-------------------------------------------------------------------
         'タグ処理設定
@@ -104,7 +104,7 @@ Partial Public Class mFrmプリント範囲
         If IsNumeric(Replace(txt年月To.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
             mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月To.Text, "/", "")) * 100 + 1, "0000/00/00")
         Else
-            mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+            mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
         End If
         '-------------------------------------------------------------------
         'タグ処理設定
@@ -171,7 +171,7 @@ Partial Public Class mFrmプリント範囲
             If IsNumeric(Replace(txt年月From.Text, "/", "")) AndAlso IsDate(Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")) Then
                 mcl_NotUse.SelectionEnd = Format(CInt(Replace(txt年月From.Text, "/", "")) * 100 + 1, "0000/00/00")
             Else
-                mcl_NotUse.SelectionEnd = Format(Int(gintSTART_Date), "0000/00/00")
+                mcl_NotUse.SelectionEnd = Format(gintSTART_Date, "0000/00/00")
             End If
             '-------------------------------------------------------------------
             'タグ処理設定

@@ -483,8 +483,6 @@ Partial Public Class mFrmプリント範囲
         mintHomeFlag = 0
 
 
-        Dim intCheck_Code As Integer = 0
-
         ' These home codes open their own dialogs and return early, so none of the generic lookup
         ' setup below runs for them: 900 the calendar, 201 旅行 and 202 手配.
         If intHomeCode = 900 Then
@@ -507,7 +505,6 @@ Partial Public Class mFrmプリント範囲
             .mlngInCond1_From = 0
             .mlngInCond1_To = 0
 
-            intCheck_Code = 1
             .mblnInCond2_Flag = False
             .mstrInCond2_Name = ""
             .mlngInCond2_From = 0
