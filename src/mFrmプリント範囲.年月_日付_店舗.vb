@@ -206,7 +206,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Sub subSYyyyMm_To_SDate()
         '-------------------------------------------------------------------
-        '   開始year month to date
+        '   開始年月→日付
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -224,7 +224,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Sub subEYyyyMm_To_EDate()
         '-------------------------------------------------------------------
-        '   終了year month to date
+        '   終了年月→日付
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -236,7 +236,7 @@ Partial Public Class mFrmプリント範囲
         txt日付To.Refresh()
     End Sub
     '-----------------------------------------------------------------------
-    '  ACCESS>>　処理日付
+    '  <<ACCESS>>　処理日付
     '-----------------------------------------------------------------------
     Private Sub txt日付From_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付From.DoubleClick
         '-------------------------------------------------------------------
@@ -259,7 +259,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub txt日付From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付From.LostFocus
         '-------------------------------------------------------------------
-        '   Ｘ年月日　LOSTFOCUS（処理branchFrom）
+        '   Ｘ年月日　LOSTFOCUS（処理日付From）
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -294,7 +294,7 @@ Partial Public Class mFrmプリント範囲
     '---------------------------------------------------------
     Private Sub txt日付From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt日付From.KeyDown
         '-------------------------------------------------------------------
-        '   Ｘ年月日　KEYDOWN（処理branchFrom）
+        '   Ｘ年月日　KEYDOWN（処理日付From）
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -314,7 +314,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub txt日付To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt日付To.LostFocus
         '-------------------------------------------------------------------
-        '   Ｘ年月日　LOSTFOCUS（処理branchTo）
+        '   Ｘ年月日　LOSTFOCUS（処理日付To）
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -411,7 +411,7 @@ Partial Public Class mFrmプリント範囲
         subタグ処理()
     End Sub
     '-----------------------------------------------------------------------
-    '  <<ACCESS>>　処理branch
+    '  <<ACCESS>>　処理店舗
     '-----------------------------------------------------------------------
     ''' <summary>
     ''' Returns "" when the shop item's mintFlag is 0 or less, or when the code is not found.
@@ -419,7 +419,7 @@ Partial Public Class mFrmプリント範囲
     ''' </summary>
     Public Function fncTenpo_Nm_Get(ByVal intCd As Integer) As String
         '-------------------------------------------------------------------
-        '   Name（UPDATE前）  問い合わせ前コードgets
+        '   名称（UPDATE前）  問い合わせ前コード取得
         '   [In]  なし
         '   [Out] 名称
         '   [Ext] なし
@@ -449,7 +449,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub txt店舗From_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt店舗From.LostFocus
         '-------------------------------------------------------------------
-        '   branchFrom　LostFocus
+        '   店舗From　LostFocus
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -492,7 +492,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub txt店舗To_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt店舗To.LostFocus
         '-------------------------------------------------------------------
-        '   branchTo　LostFocus
+        '   店舗To　LostFocus
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -539,7 +539,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
     Private Sub txt店舗From_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt店舗From.KeyDown
         '-------------------------------------------------------------------
-        '   branchFrom　KeyDown
+        '   店舗From　KeyDown
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -560,7 +560,7 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub lbl店舗_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl店舗.MouseClick
         '-------------------------------------------------------------------
-        '   branch　MouseClick
+        '   店舗　MouseClick
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -569,7 +569,7 @@ Partial Public Class mFrmプリント範囲
             If gudt項目Data(C_店舗).mintFlag = 10 Or gudt項目Data(C_店舗).mintFlag = 11 Then
             Else
                 If gudt項目Data(C_店舗).mintToTxtFlag = 0 Then
-                    '←「branch-from⇔to」に繋がり
+                    '←「店舗from⇔to」に繋がり
 
                     'タグ処理設定
                     subタグ処理(C_店舗F)
@@ -581,7 +581,7 @@ Partial Public Class mFrmプリント範囲
 
     '-----------------------------------------------------------------------
     '
-    ' branch
+    ' 店舗
     '
     '-----------------------------------------------------------------------
 
@@ -617,7 +617,7 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub cbo店舗From_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗From.SelectionChangeCommitted
         '-------------------------------------------------------------------
-        '   branchFrom こんぼすぼっくす　index　変更
+        '   店舗From　コンボボックス　index　変更
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -640,7 +640,7 @@ Partial Public Class mFrmプリント範囲
 
     Private Sub cbo店舗To_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbo店舗To.SelectionChangeCommitted
         '-------------------------------------------------------------------
-        '   branchTo　こんぼすぼっくす　index　変更
+        '   店舗To　コンボボックス　index　変更
         '   [In]  なし
         '   [Out] なし
         '   [Ext] なし
@@ -660,7 +660,7 @@ Partial Public Class mFrmプリント範囲
     '-----------------------------------------------------------------------
     Public Function fncTanto_Nm_Get(ByVal intCd As Long) As String
         '-------------------------------------------------------------------
-        '   Name（UPDATE前）  問い合わせ前コードgets
+        '   名称（UPDATE前）  問い合わせ前コード取得
         '   [In]  なし
         '   [Out] 名称
         '   [Ext] なし
