@@ -721,16 +721,16 @@ Partial Public Class mFrmプリント範囲
 
         ' Sorting must come before binding. Each sort call replaces the table variable with a new
         ' sorted table and empties the old one, so binding first would leave the combos on an
-        ' empty table. SubCboBox_Sort orders by CD and SubCboBox_Sort1 by SUB.
+        ' empty table. SubCboBox_Sort orders by CD and SubCboBox_Sort_SUB by SUB.
         SubCboBox_Sort(gdtbTenpo)
         SubCboBox_Sort(gdtbRyokou)
-        SubCboBox_Sort1(gdtbPATTERN)
-        SubCboBox_Sort1(gdtbTYPE)
-        SubCboBox_Sort1(gdtbSTATUS)
+        SubCboBox_Sort_SUB(gdtbPATTERN)
+        SubCboBox_Sort_SUB(gdtbTYPE)
+        SubCboBox_Sort_SUB(gdtbSTATUS)
         SubCboBox_Sort(gdtbTehai)
-        SubCboBox_Sort1(gdtbSyoAdd)
-        SubCboBox_Sort1(gdtbTzAdd)
-        SubCboBox_Sort1(gdtbKenAdd)
+        SubCboBox_Sort_SUB(gdtbSyoAdd)
+        SubCboBox_Sort_SUB(gdtbTzAdd)
+        SubCboBox_Sort_SUB(gdtbKenAdd)
         SubCboBox_Sort(gdtbRyouri)
 
         ' A pair is bound only when the item's mintFlag is 1; otherwise both combos keep their
@@ -824,7 +824,7 @@ Partial Public Class mFrmプリント範囲
     '戻値：なし
     '備考：なし
     '*******************************************************************************
-    Private Sub SubCboBox_Sort1(ByRef dtbtable As DataTable)
+    Private Sub SubCboBox_Sort_SUB(ByRef dtbtable As DataTable)
         ' Replaces the caller's table with a copy of its rows sorted by SUB ascending. ByRef is
         ' required because the new table reaches the caller only through this parameter.
         Dim strSort As String
@@ -852,7 +852,7 @@ Partial Public Class mFrmプリント範囲
     End Sub
 
     ''' <summary>
-    ''' This works like SubCboBox_Sort1 but sorts by CD ascending. The order follows the column
+    ''' This works like SubCboBox_Sort_SUB but sorts by CD ascending. The order follows the column
     ''' type, so for a text CD "10" sorts before "9".
     ''' </summary>
     Private Sub SubCboBox_Sort(ByRef dtbtable As DataTable)
@@ -900,7 +900,7 @@ Partial Public Class mFrmプリント範囲
     ''' This uses the same copy-and-replace sort, ordered by CD descending so the highest code comes
     ''' first.
     ''' </summary>
-    Private Sub SubCboBox_Sort_CD(ByRef dtbtable As DataTable)
+    Private Sub SubCboBox_Sort_CD_DESC(ByRef dtbtable As DataTable)
         Dim strSort As String
         Dim dvView As DataView
         Dim dtbWk As DataTable
