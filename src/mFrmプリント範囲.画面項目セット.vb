@@ -4,8 +4,8 @@ Partial Public Class mFrmプリント範囲
 #Region "Sub画面項目セット処理()"
     ''' <summary>
     ''' Lays out the whole screen from the configuration arrays gudt項目Data, gudtチェックボックス項目Data and
-    ''' gudtラジオボックス項目Data. These must be filled before the call. Rows and groups not enabled in
-    ''' configuration are left exactly as they were.
+    ''' gudtラジオボックス項目Data. These must be filled before the call. Rows not enabled in configuration are
+    ''' left as they were; the group boxes take their configured bounds whether enabled or not.
     ''' </summary>
     Public Sub sub画面項目セット処理()
 
